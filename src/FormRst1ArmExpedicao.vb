@@ -436,4 +436,40 @@ Partial Public Class FormRst1ArmExpedicao
     End Sub
 
 
+    Private Sub limpaValoresDocumento()
+        Throw New NotImplementedException("Shipment")
+    End Sub
+
+    Private Sub LimpaValoresEncomenda()
+        Throw New NotImplementedException("Shipment")
+    End Sub
+
+    Private Sub LimpaValoresGeralSSCCMistoCab()
+        Throw New NotImplementedException("Shipment")
+    End Sub
+
+    Private Sub LimpaValoresGeralSSCCMistoLin()
+        Throw New NotImplementedException("Shipment")
+    End Sub
+
+    Private Sub LimpaValoresMovCab()
+        Throw New NotImplementedException("Shipment")
+    End Sub
+
+    Private Sub CarregaListaSeries()
+        Throw New NotImplementedException("Shipment")
+    End Sub
+
+    Private Sub actualizaBotoesLinhaSSCC()
+        Throw New NotImplementedException("Shipment")
+    End Sub
+
+    Private Sub actualizaSSCCbotons()
+        Throw New NotImplementedException("Shipment")
+    End Sub
+
+    Private Sub actualizaSSCCExpedidos()
+        Throw New NotImplementedException("Shipment")
+    End Sub
+
 End Class

@@ -524,4 +524,12 @@ Partial Public Class FormRst1Entradas
     Private Sub ButtonRstSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
     End Sub
+    Private Sub FormEntradasLimpaValores()
+        Throw New NotImplementedException("Receipt")
+    End Sub
+
+    Private Sub ListaSsccRecepcionados()
+        Throw New NotImplementedException("Receipt")
+    End Sub
+
 End Class

@@ -627,4 +627,8 @@ Partial Public Class FormRst1Producao
     End Sub
 
 
+    Private Sub actualizaformSscc()
+        Throw New NotImplementedException("Production")
+    End Sub
+
 End Class

@@ -335,4 +335,9 @@ Public Class FormRst2Keyboard
 
 
 
+    ''' <summary>Shows keybString in the text box.</summary>
+    Private Sub atualizaTextBox1()
+        TextBox1.Text = keybString
+    End Sub
+
 End Class

@@ -1,0 +1,3 @@
+Public Class FormRst1DevolucoesFornecedor
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class FormRst1MudaPassword
+    Inherits System.Windows.Forms.Form
+End Class

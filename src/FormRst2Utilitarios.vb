@@ -1,0 +1,3 @@
+Public Class FormRst2Utilitarios
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class FormRst3CentralMensagens
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class FormRstCalculadora
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class FormRstTabGrupoArtigos
+    Inherits System.Windows.Forms.Form
+End Class

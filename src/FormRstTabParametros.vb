@@ -1,0 +1,3 @@
+Public Class FormRstTabParametros
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class FormRstTabTiposParametro
+    Inherits System.Windows.Forms.Form
+End Class

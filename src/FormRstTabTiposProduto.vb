@@ -1,0 +1,3 @@
+Public Class FormRstTabTiposProduto
+    Inherits System.Windows.Forms.Form
+End Class

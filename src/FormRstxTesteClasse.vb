@@ -1,0 +1,3 @@
+Public Class FormRstxTesteClasse
+    Inherits System.Windows.Forms.Form
+End Class

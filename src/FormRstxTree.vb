@@ -1,0 +1,3 @@
+Public Class FormRstxTree
+    Inherits System.Windows.Forms.Form
+End Class

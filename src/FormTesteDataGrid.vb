@@ -1,0 +1,3 @@
+Public Class FormTesteDataGrid
+    Inherits System.Windows.Forms.Form
+End Class
