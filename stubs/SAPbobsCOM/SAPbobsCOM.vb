@@ -1,6 +1,7 @@
 ' Stand-in for the ERP's DI API (SAPbobsCOM), a COM library that can't be had: the members the
 ' program calls.
 Imports System.Collections.Generic
+Imports System.Data.SqlClient
 Imports System.Reflection
 
 Namespace SAPbobsCOM
@@ -53,6 +54,10 @@ Namespace SAPbobsCOM
         bopotStandard = 0
     End Enum
 
+    ''' <summary>
+    ''' The ERP company: its database, opened by Connect through System.Data.SqlClient (so through
+    ''' the SQL Server stand-in), and the last error.
+    ''' </summary>
     Public Class Company
         Public Property Server As String
         Public Property DbServerType As BoDataServerTypes
@@ -63,16 +68,38 @@ Namespace SAPbobsCOM
         Public Property CompanyDB As String
         Public Property language As BoSuppLangs
 
+        Friend Ligacao As SqlConnection
+        Private UltimoErro As Integer
+        Private UltimaDescricao As String = ""
+
+        Friend Sub DefineErro(ByVal codigo As Integer, ByVal descricao As String)
+            UltimoErro = codigo
+            UltimaDescricao = descricao
+        End Sub
+
+        ''' <summary>0 on success, else the error's number, its text kept for GetLastError.</summary>
         Public Function Connect() As Integer
-            Throw New NotImplementedException("SQL Server stand-in")
+            Try
+                Dim cadeia As New SqlConnectionStringBuilder With {.DataSource = Server, .InitialCatalog = CompanyDB, .UserID = DbUserName, .Password = DbPassword}
+                Ligacao = New SqlConnection(cadeia.ConnectionString)
+                Ligacao.Open()
+                DefineErro(0, "")
+                Return 0
+            Catch ex As Exception
+                Ligacao = Nothing
+                DefineErro(If(TypeOf ex Is SqlException, CType(ex, SqlException).Number, -1), ex.Message)
+                Return UltimoErro
+            End Try
         End Function
 
         Public Sub Disconnect()
-            Throw New NotImplementedException("SQL Server stand-in")
+            If Ligacao IsNot Nothing Then Ligacao.Close()
+            Ligacao = Nothing
         End Sub
 
         Public Sub GetLastError(ByRef errCode As Integer, ByRef errMsg As String)
-            Throw New NotImplementedException("SQL Server stand-in")
+            errCode = UltimoErro
+            errMsg = UltimaDescricao
         End Sub
 
         Public Function GetLastErrorDescription() As String

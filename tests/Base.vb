@@ -1,0 +1,56 @@
+Imports System.Data.SqlClient
+Imports Microsoft.Win32
+Imports LORRAVIA
+
+''' <summary>
+''' The settings and databases the tests run on: the SQL Server stand-in on this machine, its
+''' login, the system database and the company database that the start command creates.
+''' </summary>
+Module Base
+
+    Public Const Empresa As String = "LORRAVIA"
+
+    ''' <summary>Stores the settings as the settings panel does, with no earlier ones.</summary>
+    Public Sub Configura(Optional ByVal senhaSql As String = "lorravia")
+        Registry.CurrentUser.DeleteSubKeyTree("Software\CybeZo", False)
+        Dim registo As New Obj_RstRegistry
+        registo.NovaBase("localhost", Empresa, "2026", "A", "", "lorravia", senhaSql, "1234", "560", "FabrikamSistema", "manager", "", "PDF")
+    End Sub
+
+    Public Function Ligacao(ByVal base As String) As SqlConnection
+        Dim c As New SqlConnection("Data Source=localhost;Initial Catalog=" & base & ";User ID=lorravia;Password=lorravia")
+        c.Open()
+        Return c
+    End Function
+
+    Public Function Consulta(ByVal base As String, ByVal sql As String) As Object
+        Using c = Ligacao(base)
+            Return New SqlCommand(sql, c).ExecuteScalar()
+        End Using
+    End Function
+
+    Public Function Executa(ByVal base As String, ByVal sql As String) As Integer
+        Using c = Ligacao(base)
+            Return New SqlCommand(sql, c).ExecuteNonQuery()
+        End Using
+    End Function
+
+    ''' <summary>Logs in through the login window, as a user does; the main window when it opens.</summary>
+    Public Function Entra(ByVal ecra As Ecra, ByVal utilizador As String, ByVal senha As String) As FormRst0Principal
+        Dim login As New FormRst0Login
+        login.Show()
+        login.UsernameTextBox.Text = utilizador
+        login.PasswordTextBox.Text = senha
+        login.OK.PerformClick()
+        Ecra.Espera(100)
+        Return Application.OpenForms.OfType(Of FormRst0Principal).FirstOrDefault()
+    End Function
+
+    Public Function Corre(ByVal programa As String, ByVal argumentos As String) As String
+        Dim p = Process.Start(New ProcessStartInfo(programa, argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim saida = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return saida
+    End Function
+
+End Module

@@ -1,0 +1,115 @@
+Imports Microsoft.Win32
+Imports LORRAVIA
+
+Public Class PrincipalTestes
+
+    <Fact>
+    Public Sub Login_ErradoAvisaECertoAbreAJanelaPrincipal()
+        Configura()
+        Using ecra As New Ecra
+            Assert.Null(Entra(ecra, "admin", "errada"))
+            Assert.Contains("Utilizador ou password erradas", ecra.Mensagens)
+
+            Dim entradas = CInt(Consulta("FabrikamSistema", "select count(*) from USR_GALRANEX_T000_Logs where BitT1000In = 1 and StrT1000Login = 'admin'"))
+            Corre("lpoptions", "-d LORRAVIA-TESTE")
+            Dim principal = Entra(ecra, "admin", "admin")
+            Assert.NotNull(principal)
+            Assert.Contains(ecra.Mensagens, Function(m) m.Contains("Ligacao efectuada com exito ao SAP"))
+            Assert.True(principal.ToolStripButtonLigaGestao.Available)
+            Assert.Equal("admin", principal.LabelRstUtilizador.Text)
+            Assert.Equal(entradas + 1, CInt(Consulta("FabrikamSistema", "select count(*) from USR_GALRANEX_T000_Logs where BitT1000In = 1 and StrT1000Login = 'admin'")))
+            Assert.Contains("PDF", Corre("lpstat", "-d"))
+            Assert.Equal("FabrikamSistema", Registry.GetValue("HKEY_CURRENT_USER\Software\CybeZo\LorraViaZenvilor\v2.0", "CybeZoSistema", ""))
+
+            ' Log-off writes the exit and shows the login again with an empty password.
+            principal.Adm_LogOff.PerformClick()
+            Dim login = Application.OpenForms.OfType(Of FormRst0Login).Last()
+            Assert.True(login.Visible)
+            Assert.Equal("", login.PasswordTextBox.Text)
+            Assert.Equal(1, CInt(Consulta("FabrikamSistema", "select count(*) from (select BitT1000In from USR_GALRANEX_T000_Logs order by IntT1000Id desc limit 1) u where not BitT1000In")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub JanelaPrincipal_TipoDeSqlEErroDeLigacaoAoErp()
+        Configura()
+        Using ecra As New Ecra
+            Dim login As New FormRst0Login
+            login.Show()
+            login.ComboBoxTipoSQL.Text = "SQL 2000"
+            login.UsernameTextBox.Text = "admin"
+            login.PasswordTextBox.Text = "admin"
+            ' The main window closes itself in its Load; Mono then refuses to show it.
+            Record.Exception(Sub() login.OK.PerformClick())
+            Assert.Contains("Seleccione um tipo de SQL Correcto", ecra.Mensagens)
+        End Using
+        Using ecra As New Ecra
+            Dim login As New FormRst0Login
+            login.Show()
+            login.UsernameTextBox.Text = "admin"
+            login.PasswordTextBox.Text = "admin"
+            ' The ERP's database does not exist: its error number and text are shown.
+            login.ComboBoxRstBd.Text = "SEMBASE"
+            login.OK.PerformClick()
+            Assert.Contains(ecra.Mensagens, Function(m) m.StartsWith("Erro -18456- "))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Menus_SeguemOPerfil()
+        Configura()
+        Executa("FabrikamSistema", "update USR_GALRANEX_T1002AcessosMenus set BitT1002Activo = 0 where IntT1002IdPerfil = 1 and StrT1002NomeMenu in ('Arm_ConsultaStocks', 'Rec_Entradas')")
+        Try
+            Using ecra As New Ecra
+                Dim principal = Entra(ecra, "admin", "admin")
+                Assert.False(principal.Arm_ConsultaStocks.Enabled)
+                Assert.False(principal.ToolStripButton3.Enabled)
+                Assert.False(principal.Rec_Entradas.Enabled)
+                Assert.False(principal.ToolStripEntradas.Enabled)
+                Assert.True(principal.Arm_TransferenciasArmazem.Enabled)
+                Assert.True(principal.ToolStripButton11.Enabled)
+            End Using
+        Finally
+            Executa("FabrikamSistema", "update USR_GALRANEX_T1002AcessosMenus set BitT1002Activo = 1")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Lembretes_BotaoSoComLembretesDeHoje()
+        Configura()
+        Executa(Empresa, "delete from USR_Galranex_Lembretes")
+        Using ecra As New Ecra
+            Dim principal = Entra(ecra, "admin", "admin")
+            Assert.False(principal.ToolStripButton9.Available)
+            Executa(Empresa, "insert into USR_Galranex_Lembretes (IntIdUtilizador, DtmDataDoLembrete, StrTexto) values (1, current_date, 'Telefonar')")
+            principal.TimerRstLembretes.Stop()
+            principal.TimerRstLembretes.Interval = 10
+            principal.TimerRstLembretes.Start()
+            Ecra.Espera(300)
+            Assert.True(principal.ToolStripButton9.Available)
+        End Using
+        Executa(Empresa, "delete from USR_Galranex_Lembretes")
+    End Sub
+
+    <Fact>
+    Public Sub Impressora_EscolhidaFicaPorDefeitoENoRegisto()
+        Configura()
+        Using ecra As New Ecra
+            Dim principal = Entra(ecra, "admin", "admin")
+            Corre("lpoptions", "-d LORRAVIA-TESTE")
+            Dim botoes As New List(Of String)
+            ecra.AoAbrir(Of FormRst2ArtigosEAN)(
+                Sub(f)
+                    Dim lista = f.FlowLayoutPanelRstArtigosEAN.Controls.OfType(Of Button)().ToList()
+                    botoes.AddRange(lista.Select(Function(b) b.Text))
+                    lista.First(Function(b) b.Text = "PDF").PerformClick()
+                End Sub)
+            principal.Util_SelectImpressora.PerformClick()
+            Assert.Contains("PDF", botoes)
+            Assert.Contains("LORRAVIA-TESTE", botoes)
+            Assert.Contains("PDF", Corre("lpstat", "-d"))
+            Assert.Equal("PDF", Registry.GetValue("HKEY_CURRENT_USER\Software\CybeZo\LorraViaZenvilor\v2.0", "PrintDefault", ""))
+        End Using
+    End Sub
+
+End Class
