@@ -30,7 +30,7 @@ cria_base() {
     done
 }
 cria_base FabrikamSistema db/sistema.sql
-cria_base LORRAVIA db/empresa.sql
+cria_base LORRAVIA stubs/SAPbobsCOM/erp.sql db/empresa.sql
 
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q >/dev/null
 pkill -f SqlServer.dll || true

@@ -46,6 +46,13 @@ Module Base
         Return Application.OpenForms.OfType(Of FormRst0Principal).FirstOrDefault()
     End Function
 
+    ''' <summary>Connects the program's ERP company (Module2.oCompany) as the main window does.</summary>
+    Public Function LigaErp() As SAPbobsCOM.Company
+        Module2.oCompany = New SAPbobsCOM.CompanyClass With {.Server = "localhost", .CompanyDB = Empresa, .DbUserName = "lorravia", .DbPassword = "lorravia"}
+        Assert.Equal(0, Module2.oCompany.Connect())
+        Return Module2.oCompany
+    End Function
+
     Public Function Corre(ByVal programa As String, ByVal argumentos As String) As String
         Dim p = Process.Start(New ProcessStartInfo(programa, argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim saida = p.StandardOutput.ReadToEnd()

@@ -1,8 +1,8 @@
 ' Stand-in for the ERP's DI API (SAPbobsCOM), a COM library that can't be had: the members the
-' program calls.
+' program calls, doing their work on the company database through System.Data.SqlClient.
 Imports System.Collections.Generic
+Imports System.Data
 Imports System.Data.SqlClient
-Imports System.Reflection
 
 Namespace SAPbobsCOM
 
@@ -56,7 +56,7 @@ Namespace SAPbobsCOM
 
     ''' <summary>
     ''' The ERP company: its database, opened by Connect through System.Data.SqlClient (so through
-    ''' the SQL Server stand-in), and the last error.
+    ''' the SQL Server stand-in), the business objects over it, its transaction and last error.
     ''' </summary>
     Public Class Company
         Public Property Server As String
@@ -68,11 +68,13 @@ Namespace SAPbobsCOM
         Public Property CompanyDB As String
         Public Property language As BoSuppLangs
 
-        Friend Ligacao As SqlConnection
+        Private Ligacao As SqlConnection
         Private UltimoErro As Integer
         Private UltimaDescricao As String = ""
+        Private EmTransaccao As Boolean
+        Private UltimaChave As String = ""
 
-        Friend Sub DefineErro(ByVal codigo As Integer, ByVal descricao As String)
+        Private Sub DefineErro(ByVal codigo As Integer, ByVal descricao As String)
             UltimoErro = codigo
             UltimaDescricao = descricao
         End Sub
@@ -103,43 +105,121 @@ Namespace SAPbobsCOM
         End Sub
 
         Public Function GetLastErrorDescription() As String
-            Throw New NotImplementedException("ERP DI API stand-in")
+            Return UltimaDescricao
         End Function
 
         Public Function GetBusinessObject(ByVal Object_Type As BoObjectTypes) As Object
-            Throw New NotImplementedException("ERP DI API stand-in")
+            Select Case Object_Type
+                Case BoObjectTypes.BoRecordset
+                    Return New Recordset With {.Empresa = Me}
+                Case BoObjectTypes.oItems
+                    Return New Items With {.Empresa = Me}
+                Case BoObjectTypes.oWarehouses
+                    Return New Warehouses
+                Case BoObjectTypes.oProductionOrders
+                    Return New ProductionOrders With {.Empresa = Me}
+                Case BoObjectTypes.oStockTransfer
+                    Return New StockTransfer With {.Empresa = Me, .Tipo = Object_Type}
+                Case Else
+                    Return New Documents With {.Empresa = Me, .Tipo = Object_Type}
+            End Select
         End Function
 
+        ''' <summary>One database transaction over all that is added until EndTransaction.</summary>
         Public Sub StartTransaction()
-            Throw New NotImplementedException("ERP DI API stand-in")
+            Executa("BEGIN TRANSACTION")
+            EmTransaccao = True
         End Sub
 
         Public ReadOnly Property InTransaction As Boolean
             Get
-                Throw New NotImplementedException("ERP DI API stand-in")
+                Return EmTransaccao
             End Get
         End Property
 
         Public Sub EndTransaction(ByVal endType As BoWfTransOpt)
-            Throw New NotImplementedException("ERP DI API stand-in")
+            Executa(If(endType = BoWfTransOpt.wf_Commit, "COMMIT", "ROLLBACK"))
+            EmTransaccao = False
         End Sub
 
+        ''' <summary>The key of the last object added ("" when the last Add failed).</summary>
         Public Sub GetNewObjectCode(ByRef objectKey As String)
-            Throw New NotImplementedException("ERP DI API stand-in")
+            objectKey = UltimaChave
         End Sub
+
+        Friend Function Consulta(ByVal sql As String, ByVal ParamArray valores As Object()) As DataTable
+            Dim tabela As New DataTable
+            Call New SqlDataAdapter(Comando(sql, valores)).Fill(tabela)
+            Return tabela
+        End Function
+
+        Friend Function Executa(ByVal sql As String, ByVal ParamArray valores As Object()) As Integer
+            Return Comando(sql, valores).ExecuteNonQuery()
+        End Function
+
+        Private Function Comando(ByVal sql As String, ByVal valores As Object()) As SqlCommand
+            Dim cmd As New SqlCommand(sql, Ligacao)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, If(valores(i), DBNull.Value))
+            Next
+            Return cmd
+        End Function
+
+        ''' <summary>
+        ''' Runs an Add or Update as one unit, inside the caller's transaction or in its own, and
+        ''' keeps the key it gives. Returns 0, or the code of the refusal with its text kept.
+        ''' </summary>
+        Friend Function Grava(ByVal trabalho As Func(Of String)) As Integer
+            UltimaChave = ""
+            Dim propria = Not EmTransaccao
+            Try
+                If propria Then Executa("BEGIN TRANSACTION")
+                Dim chave = trabalho()
+                If propria Then Executa("COMMIT")
+                UltimaChave = chave
+                DefineErro(0, "")
+                Return 0
+            Catch ex As ErroErp
+                If propria Then Executa("ROLLBACK")
+                DefineErro(ex.Codigo, ex.Message)
+            Catch ex As SqlException
+                If propria Then Executa("ROLLBACK")
+                DefineErro(-1, ex.Message)
+            End Try
+            Return UltimoErro
+        End Function
     End Class
 
     Public Class CompanyClass
         Inherits Company
     End Class
 
+    ''' <summary>A refusal of the ERP, with its code.</summary>
+    Friend Class ErroErp
+        Inherits Exception
+        Public ReadOnly Codigo As Integer
+
+        Public Sub New(ByVal codigo As Integer, ByVal mensagem As String)
+            MyBase.New(mensagem)
+            Me.Codigo = codigo
+        End Sub
+    End Class
+
     Public Class Field
         Public Property Value As Object
     End Class
 
+    ''' <summary>The current row's fields, by name (case aside) or position.</summary>
     Public Class Fields
+        Friend ReadOnly Valores As New Dictionary(Of String, Field)(StringComparer.OrdinalIgnoreCase)
+        Friend ReadOnly Ordem As New List(Of Field)
+
         Public Function Item(ByVal index As Object) As Field
-            Throw New NotImplementedException("ERP DI API stand-in")
+            If TypeOf index Is String Then
+                If Not Valores.ContainsKey(CStr(index)) Then Valores(CStr(index)) = New Field
+                Return Valores(CStr(index))
+            End If
+            Return Ordem(CInt(index))
         End Function
     End Class
 
@@ -147,192 +227,47 @@ Namespace SAPbobsCOM
         Public ReadOnly Property Fields As New Fields
     End Class
 
+    ''' <summary>A query's rows on the company database; with no row, each field is Nothing.</summary>
     Public Class Recordset
+        Friend Empresa As Company
+        Private Linhas As DataTable
+        Private Posicao As Integer
+
         Public ReadOnly Property Fields As New Fields
+
         Public ReadOnly Property RecordCount As Integer
-        Public ReadOnly Property EoF As Boolean
-
-        Public Sub DoQuery(ByVal QueryStr As String)
-            Throw New NotImplementedException("ERP DI API stand-in")
-        End Sub
-
-        Public Sub MoveNext()
-            Throw New NotImplementedException("ERP DI API stand-in")
-        End Sub
-    End Class
-
-    ''' <summary>
-    ''' A collection of lines edited through one current line, as the DI API's are: the derived
-    ''' class's own fields are the current line, and SetCurrentLine or Add keeps a copy of them.
-    ''' </summary>
-    Public MustInherit Class Linhas
-        Private ReadOnly Guardadas As New List(Of Linhas) From {Nothing}
-        Private Indice As Integer
-
-        Public ReadOnly Property Count As Integer
             Get
-                Return Guardadas.Count
+                Return If(Linhas Is Nothing, 0, Linhas.Rows.Count)
             End Get
         End Property
 
-        Public Sub SetCurrentLine(ByVal LineNum As Integer)
-            Guarda()
-            Indice = LineNum
-            Carrega(Guardadas(Indice))
+        Public ReadOnly Property EoF As Boolean
+            Get
+                Return Posicao >= RecordCount
+            End Get
+        End Property
+
+        Public Sub DoQuery(ByVal QueryStr As String)
+            Linhas = Empresa.Consulta(QueryStr)
+            Posicao = 0
+            Mostra()
         End Sub
 
-        Public Sub Add()
-            Guarda()
-            Guardadas.Add(Nova())
-            Indice = Guardadas.Count - 1
-            Carrega(Guardadas(Indice))
+        Public Sub MoveNext()
+            Posicao += 1
+            Mostra()
         End Sub
 
-        ''' <summary>Every line, the current one included.</summary>
-        Public Function Todas() As List(Of Linhas)
-            Guarda()
-            Return New List(Of Linhas)(Guardadas)
-        End Function
-
-        Protected MustOverride Function Nova() As Linhas
-
-        Private Sub Guarda()
-            Guardadas(Indice) = CType(MemberwiseClone(), Linhas)
-        End Sub
-
-        Private Sub Carrega(ByVal origem As Linhas)
-            For Each campo In [GetType]().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
-                campo.SetValue(Me, campo.GetValue(origem))
+        Private Sub Mostra()
+            Fields.Valores.Clear()
+            Fields.Ordem.Clear()
+            For Each coluna As DataColumn In Linhas.Columns
+                Dim campo As New Field
+                If Not EoF AndAlso Not IsDBNull(Linhas.Rows(Posicao)(coluna)) Then campo.Value = Linhas.Rows(Posicao)(coluna)
+                Fields.Valores(coluna.ColumnName) = campo
+                Fields.Ordem.Add(campo)
             Next
         End Sub
-    End Class
-
-    Public Class BatchNumbers
-        Inherits Linhas
-        Public Property BatchNumber As String
-        Public Property Quantity As Double
-        Public Property ExpiryDate As Date
-
-        Protected Overrides Function Nova() As Linhas
-            Return New BatchNumbers
-        End Function
-    End Class
-
-    Public Class Document_Lines
-        Inherits Linhas
-        Public Property LineNum As Integer
-        Public Property ItemCode As String
-        Public Property ItemDescription As String
-        Public Property Quantity As Double
-        Public Property Price As Double
-        Public Property WarehouseCode As String
-        Public Property BaseType As Integer
-        Public Property BaseEntry As Integer
-        Public Property BaseLine As Integer
-        Public Property RemainingOpenQuantity As Double
-        Public Property LineStatus As BoStatus
-        Public Property SalesPersonCode As Integer
-        Public Property BarCode As String
-        Public Property BatchNumbers As New BatchNumbers
-
-        Protected Overrides Function Nova() As Linhas
-            Return New Document_Lines
-        End Function
-    End Class
-
-    Public Class Documents
-        Public Property DocEntry As Integer
-        Public Property DocNum As Integer
-        Public Property Series As Integer
-        Public Property DocDate As Date
-        Public Property CardCode As String
-        Public Property CardName As String
-        Public Property Address As String
-        Public Property Comments As String
-        Public Property ShipToCode As String
-        Public Property SalesPersonCode As Integer
-        Public Property DocumentStatus As BoStatus
-        Public ReadOnly Property UserFields As New UserFields
-        Public ReadOnly Property Lines As New Document_Lines
-
-        Public Function GetByKey(ByVal DocEntry As Integer) As Boolean
-            Throw New NotImplementedException("ERP DI API stand-in")
-        End Function
-
-        Public Function Add() As Integer
-            Throw New NotImplementedException("ERP DI API stand-in")
-        End Function
-    End Class
-
-    Public Class ProductionOrders_Lines
-        Inherits Linhas
-        Public Property LineNumber As Integer
-        Public Property ItemNo As String
-        Public Property Warehouse As String
-        Public Property BaseQuantity As Double
-
-        Protected Overrides Function Nova() As Linhas
-            Return New ProductionOrders_Lines
-        End Function
-    End Class
-
-    Public Class ProductionOrders
-        Public Property AbsoluteEntry As Integer
-        Public Property Series As Integer
-        Public Property DueDate As Date
-        Public Property ProductionOrderType As BoProductionOrderTypeEnum
-        Public Property ProductionOrderStatus As BoProductionOrderStatusEnum
-        Public Property ItemNo As String
-        Public Property Warehouse As String
-        Public Property PlannedQuantity As Double
-        Public ReadOnly Property Lines As New ProductionOrders_Lines
-
-        Public Function GetByKey(ByVal AbsoluteEntry As Integer) As Boolean
-            Throw New NotImplementedException("ERP DI API stand-in")
-        End Function
-
-        Public Function Add() As Integer
-            Throw New NotImplementedException("ERP DI API stand-in")
-        End Function
-
-        Public Function Update() As Integer
-            Throw New NotImplementedException("ERP DI API stand-in")
-        End Function
-    End Class
-
-    Public Class StockTransfer_Lines
-        Inherits Linhas
-        Public Property ItemCode As String
-        Public Property Quantity As Double
-        Public Property Price As Double
-        Public Property WarehouseCode As String
-        Public Property BatchNumbers As New BatchNumbers
-
-        Protected Overrides Function Nova() As Linhas
-            Return New StockTransfer_Lines
-        End Function
-    End Class
-
-    Public Class StockTransfer
-        Public Property Series As Integer
-        Public Property FromWarehouse As String
-        Public ReadOnly Property Lines As New StockTransfer_Lines
-
-        Public Function Add() As Integer
-            Throw New NotImplementedException("ERP DI API stand-in")
-        End Function
-    End Class
-
-    Public Class Items
-        Public Property ManageBatchNumbers As BoYesNoEnum
-        Public Property AvgStdPrice As Double
-
-        Public Function GetByKey(ByVal ItemCode As String) As Boolean
-            Throw New NotImplementedException("ERP DI API stand-in")
-        End Function
-    End Class
-
-    Public Class Warehouses
     End Class
 
 End Namespace
