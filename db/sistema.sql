@@ -10,14 +10,14 @@ create table USR_GALRANEX_T1001Utilizadores (
     StrT1001Login varchar(50),
     StrT1001Utilizador varchar(100),
     IntT1001IdPerfil integer,
-    IntT1001IdEticadata integer,
-    Str1001Lingua varchar(20),
-    StrT1001Password varchar(50),
-    Str1001Email varchar(100),
-    Str1001Telefone varchar(30),
-    Str1001Telemovel varchar(30),
-    Str1001VoipUser varchar(50),
-    Str1001VoipPassword varchar(50),
+    IntT1001IdEticadata integer default 0,
+    Str1001Lingua varchar(20) default '',
+    StrT1001Password varchar(50) default '',
+    Str1001Email varchar(100) default '',
+    Str1001Telefone varchar(30) default '',
+    Str1001Telemovel varchar(30) default '',
+    Str1001VoipUser varchar(50) default '',
+    Str1001VoipPassword varchar(50) default '',
     Bln1001SuperUtilizador boolean default false
 );
 

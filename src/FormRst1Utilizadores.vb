@@ -555,6 +555,7 @@ Public Class FormRst1Utilizadores
     Private Sub DataGridViewRstUtilizadores_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridViewRstUtilizadores.SelectionChanged
         Dim UnUtilizador As New Class_RstUtilizador
         Dim IdUtilizador As Integer
+        If IsNothing(Me.DataGridViewRstUtilizadores.CurrentRow) Then Exit Sub
         IdUtilizador = Me.DataGridViewRstUtilizadores.CurrentRow.Cells("IntT1001IdUtilizador").Value
         UnUtilizador.IdUtilizador = IdUtilizador
         UnUtilizador.editar()
@@ -594,7 +595,7 @@ Public Class FormRst1Utilizadores
     Sub SeleccionaTodosOsMenus(ByVal valor As Boolean)
         Dim Linhas As Integer = 0
         If Me.DataGridViewRstMenus.Rows.Count > 0 Then
-            While Linhas < Me.DataGridViewRstMenus.Rows.Count
+            While Linhas < Me.DataGridViewRstMenus.Rows.Count - 1
                 Me.DataGridViewRstMenus.Rows(Linhas).Cells("BitT1002Activo").Value = valor
                 Linhas = Linhas + 1
             End While

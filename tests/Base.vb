@@ -15,6 +15,7 @@ Module Base
         Registry.CurrentUser.DeleteSubKeyTree("Software\CybeZo", False)
         Dim registo As New Obj_RstRegistry
         registo.NovaBase("localhost", Empresa, "2026", "A", "", "lorravia", senhaSql, "1234", "560", "FabrikamSistema", "manager", "", "PDF")
+        Class_RstGlobais.LerRegistry()
     End Sub
 
     Public Function Ligacao(ByVal base As String) As SqlConnection

@@ -61,10 +61,11 @@ Public Class Ecra
         Dispara(controlo, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
     End Sub
 
+    ''' <summary>Closes the test's forms, still closing the message boxes they may show meanwhile.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Relogio.Stop()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        Relogio.Stop()
     End Sub
 End Class
