@@ -23,3 +23,88 @@ create table USR_LorraVia_ValoresPorDefeitoNoModulo (
 create view USR_LorraVia_view_ValoresPorDefeitoNoModulo as
     select strT2010Codigo, intT2007IdDocumento, strT2007Abreviatura, intT2006IdDepartamento, strT2006Descricao
     from USR_LorraVia_ValoresPorDefeitoNoModulo;
+
+-- Pallets (SSCC): the header of each pallet and, for production, the lines taken from others.
+create table USR_Galranex_M2003_SSCC_Cab (
+    intM2003IdCab serial primary key,
+    strM2003IA_00_SSCC varchar(18) unique,
+    strM2003ArtigoCodigo varchar(50),
+    strM2003ArtigoDescricao varchar(100),
+    intM2003ArtigoId integer,
+    dtmM2003DataRegisto timestamp,
+    strM2003IA_01_GTIN varchar(20),
+    strM2003IA_10_Lote varchar(36),
+    strM2003IA_11_DataProducao varchar(20),
+    strM2003IA_15_DataMinValidade varchar(20),
+    strM2003IA_17_DataMaxValidade varchar(20),
+    strM2003Modulo varchar(20),
+    fltM2003QtdInicial float,
+    fltM2003QtdActual float,
+    intM2003CodTipoMovimento integer,
+    bitM2003Producao boolean,
+    strM2003LinhaProducao varchar(50),
+    strCodArmazem varchar(8),
+    StrM2003Localizacao varchar(50),
+    dtmM2003Abertura timestamp,
+    dtmM2003DataAlteracao timestamp,
+    strM2003UserAlteracao varchar(50),
+    StrM2003DocumentoSAP varchar(20)
+);
+
+create table USR_Galranex_M2004_SSCC_Lin (
+    intM2004IdLin serial primary key,
+    intM2003IdCab integer,
+    StrM2003SSCCCab varchar(18),
+    intM2004LineNum integer,
+    strM2004SSCCOrigem varchar(18),
+    strM2004CodArtigo varchar(50),
+    intM2004ArtigoId integer,
+    strM2004Lote varchar(36),
+    fltM2004Qtd float,
+    dtmM2004DataRegisto timestamp,
+    strM2004Utilizador varchar(50),
+    strM2004DocumentoSAP varchar(20)
+);
+
+-- Lots, with their expiry.
+create table USR_Galranex_M2005_Lotes (
+    intM2005IdLote serial primary key,
+    strM2005Lote varchar(36),
+    strM2005CodArtigo varchar(50),
+    dtmM2005DataMinValidade timestamp,
+    dtmM2005DataMaxValidade timestamp
+);
+
+-- Receipts from suppliers: the header of each entry and a line per pallet received.
+create table USR_Galranex_M2001_EntradasCab (
+    intM2001IdCab serial primary key,
+    intM2001IdTipoDocumento integer,
+    intM2001NumEntrada integer,
+    strM2001TipoDocumento varchar(50),
+    strM2001NumDocumento varchar(50),
+    strM2001NumFornecedor varchar(15),
+    dtmM2001DataDocumento timestamp,
+    strM2001Utilizador varchar(50),
+    strM2001Matricula varchar(20),
+    intM2001IdDepartamento integer,
+    dtmM2001DataRegisto timestamp
+);
+
+create table USR_Galranex_M2002_EntradasLin (
+    intM2002IdLin serial primary key,
+    intM2002IdTipoLinha integer,
+    intM2001IdCab integer,
+    strM2002NumLinha varchar(10),
+    intM2002IdLinEncomenda integer,
+    intM2002NumEncomenda integer,
+    strM2002SSCC varchar(18),
+    strM2002LoteFornecedor varchar(36),
+    strM2002LoteInterno varchar(36),
+    intM2005IdLote integer,
+    fltM2002Quantidade float,
+    bitM2002Anulado boolean,
+    strM2002Utilizador varchar(50),
+    dtmM2002DataRegisto timestamp,
+    strM2002CodArtigo varchar(50),
+    strM2002CodArmazem varchar(8)
+);

@@ -94,6 +94,21 @@ Module Class_RstGlobais
         End Try
     End Function
 
+    ''' <summary>
+    ''' Runs a command on the company database (conecçao) with its values as @p0, @p1, ...; gives
+    ''' the first column of the first row it returns (a new id), or Nothing.
+    ''' </summary>
+    Public Function ExecutaNaEmpresa(ByVal sql As String, ByVal ParamArray valores As Object()) As Object
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand(sql, con)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, If(valores(i), DBNull.Value))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
     ''' <summary>Makes the named printer the default, as the printer selection screen does.</summary>
     Public Sub SetDefaultPrinter(ByVal Nome As String)
         Dim myScope As New ManagementObjectSearcher("Select * from Win32_Printer")

@@ -1,6 +1,10 @@
 Partial Class FormRst1Entradas
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'NOTA: o procedimento a seguir é exigido pelo Windows Form Designer
     'Pode ser modificado utilizando o Windows Form Designer.  
     'Não o modifique utilizando o editor de códigos.

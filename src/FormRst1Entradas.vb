@@ -182,7 +182,7 @@ Partial Public Class FormRst1Entradas
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxRstNossaEncomenda.KeyDown
         ' Only the Enter key loads the order; other keys are ignored.
         If e.KeyCode = Keys.Enter Then
             CarregaEncomenda()
@@ -296,7 +296,7 @@ Partial Public Class FormRst1Entradas
         PrintDialog1.ShowDialog()
     End Sub
 
-    Private Sub ButtonRstImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonRstImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRstImprimir.Click
         ' Nonconformities can only be opened once an article line has been chosen.
         If Not LabelRstCodigoArtigo.Text = "" Then
             FormRst2Inconformidades.LabelRstConfirmadesCodArtigo.Text = LabelRstCodigoArtigo.Text
@@ -306,7 +306,7 @@ Partial Public Class FormRst1Entradas
         End If
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRstGrava.Click
         ''Gravar apenas linha com valores
         ''Validação de campos necessários
         If TextBoxRstNossaEncomenda.Text = "" Then
@@ -479,7 +479,7 @@ Partial Public Class FormRst1Entradas
         ListaSsccRecepcionados()
     End Sub
 
-    Private Sub TimerPrint_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerPrint_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerPrint.Tick
         ' The timer is disabled first so each label is printed once. The form is closed after
         ' printing so the next label starts from a fresh form.
         TimerPrint.Enabled = False
@@ -487,7 +487,7 @@ Partial Public Class FormRst1Entradas
         FormRst9Etiqueta1.Close()
     End Sub
 
-    Private Sub ButtonCancela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonCancela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancela.Click
 
         FlowLayoutPanelRstLinhasEncomenda.Controls.Clear()
 
@@ -521,15 +521,51 @@ Partial Public Class FormRst1Entradas
         FormEntradasLimpaValores()
     End Sub
 
-    Private Sub ButtonRstSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonRstSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRstSair.Click
         Me.Close()
     End Sub
-    Private Sub FormEntradasLimpaValores()
-        Throw New NotImplementedException("Receipt")
+    Private Sub Timeretiquetapequena_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timeretiquetapequena.Tick
+        ' As TimerPrint_Tick does for the large label.
+        Timeretiquetapequena.Enabled = False
+        FormRst9Etiqueta2.PrintForm1.Print()
+        FormRst9Etiqueta2.Close()
     End Sub
 
+    ' Clears the line fields that respondebotoes fills.
+    Private Sub FormEntradasLimpaValores()
+        LabelRstIdLinEnc.Text = 0
+        LabelRstQtdPend.Text = ""
+        LabelRstCodigoArtigo.Text = ""
+        LabelRstQtdEnc.Text = ""
+        LabelRstDescrição.Text = ""
+        TextBoxRstLoteFor.Text = ""
+        DateTimePickerRstDataValidade.Value = Format(Now, "dd-MM-yyyy")
+        TextBoxRstQtdSSCC.Text = ""
+        TextBoxRstDeposito.Text = ""
+        LabelRstGeralCodLocalArm.Text = ""
+        TextBoxRstArmazemDestino.Text = ""
+        TextBoxRstArmazemDestino.Tag = Nothing
+        CheckBoxRstConfirmaEncomenda.Checked = False
+        LabelRstGTIN.Text = ""
+    End Sub
+
+    ' The pallets received in this entry, as buttons.
     Private Sub ListaSsccRecepcionados()
-        Throw New NotImplementedException("Receipt")
+        FlowLayoutPanelRstSSCCRecepcionados.Controls.Clear()
+        Dim ligacao As New SqlConnection(Class_RstGlobais.conecçao)
+        ligacao.Open()
+        Dim comando As New SqlCommand("select strM2002SSCC, strM2002CodArtigo, fltM2002Quantidade from USR_Galranex_M2002_EntradasLin where intM2001IdCab = @IdCab order by intM2002IdLin", ligacao)
+        comando.Parameters.AddWithValue("@IdCab", LabelRstIdCab.Text)
+        Dim leitor As SqlDataReader = comando.ExecuteReader
+        While leitor.Read
+            Dim r As New Button
+            r.Text = leitor("strM2002SSCC") & Chr(13) & Chr(10) & leitor("strM2002CodArtigo") & " - " & leitor("fltM2002Quantidade")
+            r.Width = 160
+            r.Height = 50
+            FlowLayoutPanelRstSSCCRecepcionados.Controls.Add(r)
+        End While
+        leitor.Close()
+        ligacao.Close()
     End Sub
 
 End Class
