@@ -108,3 +108,40 @@ create table USR_Galranex_M2002_EntradasLin (
     strM2002CodArtigo varchar(50),
     strM2002CodArmazem varchar(8)
 );
+
+-- A produced pallet's lines per component, and per lot.
+create view USR_LorraVia_View_ConsultaSSCCLinAgrupado as
+    select StrM2003SSCCCab, intM2004LineNum, strM2004CodArtigo, sum(fltM2004Qtd) as Qtd
+    from USR_Galranex_M2004_SSCC_Lin group by StrM2003SSCCCab, intM2004LineNum, strM2004CodArtigo order by StrM2003SSCCCab, intM2004LineNum;
+
+create view USR_LorraVia_View_ConsultaSSCCLinAgrupado_Lotes as
+    select StrM2003SSCCCab, strM2004CodArtigo, strM2004Lote, sum(fltM2004Qtd) as Qtd
+    from USR_Galranex_M2004_SSCC_Lin group by StrM2003SSCCCab, strM2004CodArtigo, strM2004Lote;
+
+-- What reversing a produced pallet returns: its components with the warehouse of the pallet
+-- each came from, and per lot.
+create view USR_LorraVia_View_ConsultaLinhasSSCCEliminar as
+    select l.StrM2003SSCCCab as strM2003SSCCCab, l.strM2004CodArtigo, sum(l.fltM2004Qtd) as Qtd, o.strCodArmazem
+    from USR_Galranex_M2004_SSCC_Lin l left join USR_Galranex_M2003_SSCC_Cab o on o.strM2003IA_00_SSCC = l.strM2004SSCCOrigem
+    group by l.StrM2003SSCCCab, l.strM2004CodArtigo, o.strCodArmazem;
+
+create view USR_LorraVia_View_ConsultaLinhasSSCCEliminarLotes as
+    select StrM2003SSCCCab as strM2003SSCCCab, strM2004CodArtigo, sum(fltM2004Qtd) as Qtd, strM2004Lote as strM2003IA_10_Lote
+    from USR_Galranex_M2004_SSCC_Lin group by StrM2003SSCCCab, strM2004CodArtigo, strM2004Lote;
+
+-- Stock of the pallets by article, depot (warehouse) and lot.
+create view USR_LorraVia_View_StockVinagreiraGeral as
+    select strM2003ArtigoCodigo, strM2003ArtigoDescricao, sum(fltM2003QtdActual) as Stock
+    from USR_Galranex_M2003_SSCC_Cab where fltM2003QtdActual > 0 group by strM2003ArtigoCodigo, strM2003ArtigoDescricao;
+
+create view USR_LorraVia_View_StockVinagreiraPorDeposito as
+    select strM2003ArtigoCodigo, strM2003ArtigoDescricao, sum(fltM2003QtdActual) as Stock, strCodArmazem as StrM2003Deposito
+    from USR_Galranex_M2003_SSCC_Cab where fltM2003QtdActual > 0 group by strM2003ArtigoCodigo, strM2003ArtigoDescricao, strCodArmazem;
+
+create view USR_LorraVia_View_StockVinagreiraPorLote as
+    select strM2003ArtigoCodigo, strM2003ArtigoDescricao, sum(fltM2003QtdActual) as Stock, strM2003IA_10_Lote, strCodArmazem as StrM2003Deposito
+    from USR_Galranex_M2003_SSCC_Cab where fltM2003QtdActual > 0 group by strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, strCodArmazem;
+
+-- The locations that pallets stand in.
+create view USR_LorraVia_View_ListaLocalizacoes as
+    select distinct StrM2003Localizacao from USR_Galranex_M2003_SSCC_Cab where StrM2003Localizacao <> '' order by StrM2003Localizacao;

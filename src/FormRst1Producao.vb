@@ -9,7 +9,7 @@ Partial Public Class FormRst1Producao
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub ButtonRstPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonRstPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRstPrint.Click
 
         Dim i As Integer
         Dim br As Integer
@@ -547,6 +547,7 @@ Partial Public Class FormRst1Producao
             Dim Cursor As SqlConnection
             Cursor = New SqlConnection(Class_RstGlobais.conecçao)
 
+            For i = 0 To DataGridView1.Rows.Count - 2
             OficialQty = DataGridView1.Rows(i).Cells("QtdUtilizada").Value
 
             ' The consumed quantity is subtracted from the current quantity of the source pallet
@@ -560,6 +561,7 @@ Partial Public Class FormRst1Producao
             command.Connection = Cursor
             command.ExecuteNonQuery()
             Cursor.Close()
+            Next i
 
             ' Actualização do campo na tabela do SQL para identificação do documento no sap
             Dim Actualiza_Doc_Das_Ordens As New SqlConnection(Class_RstGlobais.conecçao)
@@ -627,8 +629,83 @@ Partial Public Class FormRst1Producao
     End Sub
 
 
+    Private Sub TextBoxRstNumOrdemProducao_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxRstNumOrdemProducao.TextChanged
+        actualizaformSscc()
+    End Sub
+
+    ' Fills the form from the production order whose number is in TextBoxRstNumOrdemProducao: its
+    ' DocEntry in the Tag, the produced item, the pallet's values from what is entered, and a grid
+    ' row per component line with the pallet it is taken from (NumOrdLote 0 when none has stock).
     Private Sub actualizaformSscc()
-        Throw New NotImplementedException("Production")
+        DataGridView1.Columns.Clear()
+        For Each coluna In {"IdLin", "codigo", "SSCC", "Lote", "QtdUtilizada", "NumOrdLote"}
+            DataGridView1.Columns.Add(coluna, coluna)
+        Next
+        Dim numero As Integer
+        If Not Integer.TryParse(TextBoxRstNumOrdemProducao.Text, numero) Then Exit Sub
+        Dim ligacao As New SqlConnection(Class_RstGlobais.conecçao)
+        ligacao.Open()
+        Dim ordem As New SqlCommand("select w.DocEntry, w.ItemCode, w.Warehouse, i.ItemName, i.CodeBars from OWOR w inner join OITM i on i.ItemCode = w.ItemCode where w.DocNum = @numero", ligacao)
+        ordem.Parameters.AddWithValue("@numero", numero)
+        Dim leitor As SqlDataReader = ordem.ExecuteReader
+        If Not leitor.Read Then
+            leitor.Close()
+            ligacao.Close()
+            Exit Sub
+        End If
+        TextBoxRstNumOrdemProducao.Tag = leitor("DocEntry")
+        LabelRst2CodigoArtigoProduzido.Text = leitor("ItemCode")
+        LabelRstGeralCodigoArtigo.Text = leitor("ItemCode")
+        LabelRst2DescArtProd.Text = leitor("ItemName") & ""
+        LabelRstGeral01GTIN.Text = leitor("CodeBars") & ""
+        If TextBoxRst2CodArmazem.Text = "" Then TextBoxRst2CodArmazem.Text = leitor("Warehouse") & ""
+        leitor.Close()
+
+        Dim quantidade As Double = If(IsNumeric(TextBoxRst2Qtd.Text), CDbl(TextBoxRst2Qtd.Text), 0)
+        LabelRstGeral10Lote.Text = UCase(TextBoxRst2Lote.Text)
+        LabelRstGeral11DataProducao.Text = Format(DateTimePicker1.Value, "yyMMdd")
+        LabelRstGeral15DataMinValidade.Text = Format(DateTimePickerRst2Validade.Value, "yyMMdd")
+        LabelRstGeral17DataMaxValidade.Text = Format(DateTimePickerRst2Validade.Value, "yyMMdd")
+        LabelRstGeral30Quantidade.Text = TextBoxRst2Qtd.Text
+        LabelRstGeralQuantidadeInicial.Text = quantidade
+        LabelRstGeralQuantidadeActual.Text = quantidade
+        LabelRstGeralDataRegisto.Text = Format(DateTimePicker1.Value, "dd-MM-yyyy")
+        LabelRstGeralLinhaProducao.Text = TextBoxRstLinha.Text
+        LabelRstGeralCodLocalArm.Text = 0
+        LabelRstGeralArtigoId.Text = 0
+        LabelRstGeralCodTipoMovimento.Text = 2
+        LabelRstGeralSSCCMisto.Text = False
+
+        Dim componentes As New SqlCommand("select LineNum, ItemCode, wareHouse, BaseQty from WOR1 where DocEntry = @entrada order by LineNum", ligacao)
+        componentes.Parameters.AddWithValue("@entrada", TextBoxRstNumOrdemProducao.Tag)
+        Dim linhas As New DataTable
+        linhas.Load(componentes.ExecuteReader)
+        For Each linha As DataRow In linhas.Rows
+            Dim palete As New SqlCommand("select strM2003IA_00_SSCC, strM2003IA_10_Lote, count(*) over () as Paletes from USR_Galranex_M2003_SSCC_Cab " &
+                                         "where strM2003ArtigoCodigo = @artigo and strCodArmazem = @armazem and fltM2003QtdActual > 0 order by intM2003IdCab", ligacao)
+            palete.Parameters.AddWithValue("@artigo", linha("ItemCode"))
+            palete.Parameters.AddWithValue("@armazem", linha("wareHouse"))
+            leitor = palete.ExecuteReader
+            If leitor.Read Then
+                DataGridView1.Rows.Add(linha("LineNum"), linha("ItemCode"), leitor("strM2003IA_00_SSCC"), leitor("strM2003IA_10_Lote"), Math.Round(linha("BaseQty") * quantidade, 5), leitor("Paletes"))
+            Else
+                DataGridView1.Rows.Add(linha("LineNum"), linha("ItemCode"), "", "", Math.Round(linha("BaseQty") * quantidade, 5), 0)
+            End If
+            leitor.Close()
+        Next
+        ligacao.Close()
+    End Sub
+
+    Private Sub TimerPrint_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerPrint.Tick
+        TimerPrint.Enabled = False
+        FormRst9Etiqueta1.PrintForm1.Print()
+        FormRst9Etiqueta1.Close()
+    End Sub
+
+    Private Sub Timeretiquetapequena_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timeretiquetapequena.Tick
+        Timeretiquetapequena.Enabled = False
+        FormRst9Etiqueta2.PrintForm1.Print()
+        FormRst9Etiqueta2.Close()
     End Sub
 
 End Class

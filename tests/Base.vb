@@ -14,7 +14,7 @@ Module Base
     Public Sub Configura(Optional ByVal senhaSql As String = "lorravia")
         Registry.CurrentUser.DeleteSubKeyTree("Software\CybeZo", False)
         Dim registo As New Obj_RstRegistry
-        registo.NovaBase("localhost", Empresa, "2026", "A", "", "lorravia", senhaSql, "1234", "560", "FabrikamSistema", "manager", "", "PDF")
+        registo.NovaBase("localhost", Empresa, "2026", "26", "", "lorravia", senhaSql, "1234", "560", "FabrikamSistema", "manager", "", "PDF")
         Class_RstGlobais.LerRegistry()
     End Sub
 
