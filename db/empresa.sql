@@ -145,3 +145,26 @@ create view USR_LorraVia_View_StockVinagreiraPorLote as
 -- The locations that pallets stand in.
 create view USR_LorraVia_View_ListaLocalizacoes as
     select distinct StrM2003Localizacao from USR_Galranex_M2003_SSCC_Cab where StrM2003Localizacao <> '' order by StrM2003Localizacao;
+
+-- Shipments: the pallets shipped per order line, until integrated into an ERP delivery note.
+create table USR_Galranex_M2011_MovimentosExpedicao_lin (
+    intM2011IdLin serial primary key,
+    intM2011NumEncomenda integer,
+    intM2011IdEncLin integer,
+    strM2011SSCC varchar(18),
+    strM2011CodArtigo varchar(50),
+    strM2011LoteInterno varchar(36),
+    fltM2011QtdExpedida float,
+    bitM2011Bonus boolean default false,
+    bitM2011Integrado boolean default false,
+    strM2011DocSAP varchar(20)
+);
+
+-- Shipment lines not yet integrated, per order line, and per internal lot.
+create view USR_LorraVia_View_ExpedicaoIntegrar_Lin as
+    select intM2011NumEncomenda, intM2011IdEncLin, bitM2011Bonus as bonus, sum(fltM2011QtdExpedida) as Qtd_Expedida
+    from USR_Galranex_M2011_MovimentosExpedicao_lin where not bitM2011Integrado group by intM2011NumEncomenda, intM2011IdEncLin, bitM2011Bonus;
+
+create view USR_LorraVia_View_ExpedicaoIntegrar_Lin_lotes as
+    select intM2011NumEncomenda, intM2011IdEncLin, strM2011LoteInterno, sum(fltM2011QtdExpedida) as Qtd_Expedida
+    from USR_Galranex_M2011_MovimentosExpedicao_lin where not bitM2011Integrado group by intM2011NumEncomenda, intM2011IdEncLin, strM2011LoteInterno;

@@ -29,7 +29,7 @@ Partial Public Class FormRst1ArmExpedicao
     Friend WithEvents CheckBoxFacturaReserva As System.Windows.Forms.CheckBox
     Friend WithEvents ComboBoxRst2Serie As ComboBox
 
-    Private Sub GravaParaSap(sender As System.Object, e As System.EventArgs)
+    Private Sub GravaParaSap(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Dim serie As Integer
         Dim linhaBonus As Boolean
         Dim QuantidadeExpedida As Double
@@ -382,14 +382,14 @@ Partial Public Class FormRst1ArmExpedicao
         CarregaListaSeries()
 
     End Sub
-    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
         Panel5.Visible = False
     End Sub
 
     ''' <summary>
     ''' The on-screen keyboard opens only when the global keyboard setting is on.
     ''' </summary>
-    Private Sub TextBoxMatricula_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBoxMatricula_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBoxMatricula.MouseClick
         If Class_RstGlobais.Teclado Then
             Dim teclado1 As New FormRst2Keyboard
             teclado1.ShowDialog()
@@ -401,7 +401,7 @@ Partial Public Class FormRst1ArmExpedicao
     End Sub
 
 
-    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
         PanelGoogleMaps.Visible = False
     End Sub
 
@@ -413,7 +413,7 @@ Partial Public Class FormRst1ArmExpedicao
     ''' Closing the delete panel rebuilds the SSCC panels from current data, so they reflect any
     ''' removals made there.
     ''' </summary>
-    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
         PanelEliminaLinSSCC.Visible = False
         FlowLayoutPanelSSCC.Controls.Clear()
         FlowLayoutPanelRstSCCStock.Controls.Clear()
@@ -436,40 +436,178 @@ Partial Public Class FormRst1ArmExpedicao
     End Sub
 
 
+    ' Clears the customer's labels.
     Private Sub limpaValoresDocumento()
-        Throw New NotImplementedException("Shipment")
+        LabelRstCodigoPostal.Text = ""
+        LabelrstEstado.Text = ""
+        LabelRstMoradaLin2.Text = ""
+        LabelRstMoradaLin1.Text = ""
+        LabelRstNumCliente.Text = 0
+        LabelRstNomeCliente.Text = ""
     End Sub
 
+    ' Clears the order line's labels.
     Private Sub LimpaValoresEncomenda()
-        Throw New NotImplementedException("Shipment")
+        LabelRstQtdEmFalta.Text = 0
+        LabelRstQtd.Text = 0
+        LabelRstQtdBonus.Text = 0
+        LabelRstQtdEnc.Text = 0
+        LabelRstStockSSCCAberto.Text = 0
+        LabelRstStockArm.Text = 0
+        LabelRslDescricao.Text = ""
+        LabelRstCodArtigo.Text = ""
     End Sub
 
+    ' Clears the mixed pallet's header labels.
     Private Sub LimpaValoresGeralSSCCMistoCab()
-        Throw New NotImplementedException("Shipment")
+        LabelRstGeralIdLinhaEnc.Text = ""
+        LabelRstGeralQuantidade.Text = ""
+        LabelRstGeralLote.Text = ""
+        LabelRstGeralCodArtigo.Text = ""
+        LabelRstGeralArtigoId.Text = ""
+        LabelRstGeralNumItemMovimento.Text = ""
+        LabelRstGeralNumItem.Text = ""
+        LabelRstGeralEstadoSSCC.Text = ""
+        LabelRstGeralTipoSSCC.Text = ""
+        LabelRstGeralCodTipoMovimento.Text = ""
+        LabelRstGeralIdCabSSCC.Text = ""
+        LabelRstGeralIdLinhaSSCC.Text = ""
+        LabelRstGeralUser.Text = ""
+        LabelRstGeralDataRegisto.Text = ""
+        LabelRstGeralPeso.Text = ""
+        LabelRstGeralModulo.Text = ""
+        LabelRstGeral422PaisOrigem.Text = ""
+        LabelRstGeral403CodRota.Text = ""
+        LabelRstGeral402NumEncomenda.Text = ""
+        LabelRstGeral400NumRequesicao.Text = ""
+        LabelRstGeral00SSCC.Text = ""
     End Sub
 
+    ' Clears the mixed pallet's line labels.
     Private Sub LimpaValoresGeralSSCCMistoLin()
-        Throw New NotImplementedException("Shipment")
+        LabelRstGeralIdLinhaBonus.Text = 0
+        LabelRstGeralArmazem.Text = 0
+        LabeRstGerallQuantAnulada.Text = 0
+        LabelRstGeralQtdSat.Text = 0
+        LabelRstGeralQtdPend.Text = 0
+        LabelRstGeralIdLinha.Text = 0
+        LabelRstGeralIdArtigo.Text = 0
+        LabelRstGeralCodIva.Text = 0
+        LabelRstGeralDesc3.Text = 0
+        LabelRstGeralTipoLinha.Text = 0
+        LabelRstGeralPrecoUn.Text = 0
+        LabelRstGeralDesc2.Text = 0
+        LabelRstGeralTaxaIva.Text = 0
+        LabelRstGeralDesc1.Text = 0
     End Sub
 
+    ' Clears the movement header's labels.
     Private Sub LimpaValoresMovCab()
-        Throw New NotImplementedException("Shipment")
+        LabelRstGeralenc.Text = ""
+        LabelRstGeralDirecao.Text = 0
+        LabelRstGeralEncCliCabIdEnc.Text = 0
+        LabelRstIdDepartamento.Text = 0
+        LabelRstIdTipoDocumento.Text = 0
+        LabelRstIdCab.Text = 0
     End Sub
 
+    ' The section's delivery-note series, as "NN name" (GravaParaSap drops the first three characters).
     Private Sub CarregaListaSeries()
-        Throw New NotImplementedException("Shipment")
+        ComboBoxRst2Serie.Items.Clear()
+        Dim ligacao As New SqlConnection(Class_RstGlobais.conecçao)
+        ligacao.Open()
+        Dim comando As New SqlCommand("select Series, SeriesName from NNM1 where ObjectCode = 15 and SeriesName like @seccao order by Series", ligacao)
+        comando.Parameters.AddWithValue("@seccao", Class_RstGlobais.secçao & "-%")
+        Dim leitor As SqlDataReader = comando.ExecuteReader
+        While leitor.Read
+            ComboBoxRst2Serie.Items.Add(Format(leitor("Series"), "00") & " " & Mid(leitor("SeriesName"), Len(Class_RstGlobais.secçao) + 2))
+        End While
+        leitor.Close()
+        ligacao.Close()
     End Sub
 
+    Private Function Botao(ByVal texto As String, ByVal etiqueta As Object) As Button
+        Dim b As New Button
+        b.Text = texto
+        b.Tag = etiqueta
+        b.Width = 240
+        b.Height = 50
+        Return b
+    End Function
+
+    ' Each row of a query on the company database as a button in a panel.
+    Private Sub Botoes(ByVal painel As FlowLayoutPanel, ByVal sql As String, ByVal valor As Object, ByVal texto As Func(Of SqlDataReader, String), ByVal etiqueta As String)
+        painel.Controls.Clear()
+        Dim ligacao As New SqlConnection(Class_RstGlobais.conecçao)
+        ligacao.Open()
+        Dim comando As New SqlCommand(sql, ligacao)
+        comando.Parameters.AddWithValue("@valor", valor)
+        Dim leitor As SqlDataReader = comando.ExecuteReader
+        While leitor.Read
+            painel.Controls.Add(Botao(texto(leitor), leitor(etiqueta)))
+        End While
+        leitor.Close()
+        ligacao.Close()
+    End Sub
+
+    ' The order's lines.
     Private Sub actualizaBotoesLinhaSSCC()
-        Throw New NotImplementedException("Shipment")
+        Botoes(FlowLayoutPanelRstLinEnc, "select LineNum, ItemCode, Dscription, OpenQty, Quantity from RDR1 where DocEntry = @valor order by LineNum", TextBoxRstNumEncomenda.Tag,
+               Function(r) r("ItemCode") & Chr(13) & Chr(10) & r("Dscription") & Chr(13) & Chr(10) & r("OpenQty") & " de " & r("Quantity"), "LineNum")
     End Sub
 
+    ' The pallets in stock of the order's items.
     Private Sub actualizaSSCCbotons()
-        Throw New NotImplementedException("Shipment")
+        Botoes(FlowLayoutPanelRstSCCStock, "select strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003IA_10_Lote, fltM2003QtdActual from USR_Galranex_M2003_SSCC_Cab " &
+               "where fltM2003QtdActual > 0 and strM2003ArtigoCodigo in (select ItemCode from RDR1 where DocEntry = @valor) order by intM2003IdCab", TextBoxRstNumEncomenda.Tag,
+               Function(r) r("strM2003IA_00_SSCC") & Chr(13) & Chr(10) & r("strM2003ArtigoCodigo") & " " & r("strM2003IA_10_Lote") & " - " & r("fltM2003QtdActual"), "strM2003IA_00_SSCC")
     End Sub
 
+    ' The pallets already on this order's shipment.
     Private Sub actualizaSSCCExpedidos()
-        Throw New NotImplementedException("Shipment")
+        Botoes(FlowLayoutPanelRstSSCCExpedidos, "select strM2011SSCC, strM2011CodArtigo, fltM2011QtdExpedida from USR_Galranex_M2011_MovimentosExpedicao_lin where intM2011NumEncomenda = @valor order by intM2011IdLin",
+               Val(TextBoxRstNumEncomenda.Text), Function(r) r("strM2011SSCC") & Chr(13) & Chr(10) & r("strM2011CodArtigo") & " - " & r("fltM2011QtdExpedida"), "strM2011SSCC")
+    End Sub
+
+    ' The order number finds the order: its DocEntry goes in the Tag and the panels are filled.
+    Private Sub CarregaEncomenda()
+        limpaValoresDocumento()
+        LimpaValoresEncomenda()
+        TextBoxRstNumEncomenda.Tag = Nothing
+        Dim numero As Integer
+        If Integer.TryParse(TextBoxRstNumEncomenda.Text, numero) Then
+            Dim ligacao As New SqlConnection(Class_RstGlobais.conecçao)
+            ligacao.Open()
+            Dim comando As New SqlCommand("select DocEntry, CardCode, CardName, Address, Comments from ORDR where DocNum = @numero", ligacao)
+            comando.Parameters.AddWithValue("@numero", numero)
+            Dim leitor As SqlDataReader = comando.ExecuteReader
+            If leitor.Read Then
+                TextBoxRstNumEncomenda.Tag = leitor("DocEntry")
+                LabelRstNumCliente.Text = leitor("CardCode") & ""
+                LabelRstNomeCliente.Text = leitor("CardName") & ""
+                LabelRstMoradaLin1.Text = leitor("Address") & ""
+                LabelRstObs.Text = leitor("Comments") & ""
+            End If
+            leitor.Close()
+            ligacao.Close()
+        End If
+        actualizaBotoesLinhaSSCC()
+        actualizaSSCCbotons()
+        actualizaSSCCExpedidos()
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        CarregaEncomenda()
+    End Sub
+
+    Private Sub TextBoxRstNumEncomenda_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxRstNumEncomenda.KeyDown
+        If e.KeyCode = Keys.Enter Then CarregaEncomenda()
+    End Sub
+
+    ' Opens the integration panel with the series.
+    Private Sub ButtonRstGravar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRstGravar.Click
+        CarregaListaSeries()
+        Panel5.Visible = True
     End Sub
 
 End Class

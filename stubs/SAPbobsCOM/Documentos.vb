@@ -224,6 +224,8 @@ Namespace SAPbobsCOM
             For Each l In linhas
                 CompletaDaBase(l)
                 VerificaArtigo(Empresa, l.ItemCode)
+                ' With no warehouse, a line takes its item's default one.
+                If String.IsNullOrEmpty(l.WarehouseCode) Then l.WarehouseCode = Valor(Empresa.Consulta("select DfltWH from OITM where ItemCode = @p0", l.ItemCode).Rows(0), "DfltWH")
                 If Not String.IsNullOrEmpty(l.WarehouseCode) Then VerificaArmazem(Empresa, l.WarehouseCode)
             Next
             If Origem IsNot Nothing Then VerificaArmazem(Empresa, Origem)
