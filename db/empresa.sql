@@ -168,3 +168,52 @@ create view USR_LorraVia_View_ExpedicaoIntegrar_Lin as
 create view USR_LorraVia_View_ExpedicaoIntegrar_Lin_lotes as
     select intM2011NumEncomenda, intM2011IdEncLin, strM2011LoteInterno, sum(fltM2011QtdExpedida) as Qtd_Expedida
     from USR_Galranex_M2011_MovimentosExpedicao_lin where not bitM2011Integrado group by intM2011NumEncomenda, intM2011IdEncLin, strM2011LoteInterno;
+
+-- Quality: product (lot) types, their physical-chemical specifications, and lot analyses.
+create table USR_Galranex_T2015_QualidadeTiposLote (
+    StrCodigo varchar(4) primary key,
+    StrDescricao varchar(100),
+    StrValidade varchar(20),
+    StrMascaraLote varchar(50)
+);
+
+create table USR_Galranex_T2016_EspecificacoesFQ (
+    IntId serial primary key,
+    StrParametro varchar(50),
+    StrCodTipoLote varchar(4),
+    FltValorMin float,
+    FltValorMax float,
+    StrObs varchar(254),
+    BitBA boolean
+);
+
+create table USR_Galranex_M2019_QualidadeAnalisesLoteCab (
+    IntId serial primary key,
+    StrCodTipoLote varchar(4),
+    StrLote varchar(36),
+    DtmDataHora timestamp,
+    StrDescricao varchar(254),
+    BitBoletimAnalise boolean,
+    StrResposnsavel varchar(50)
+);
+
+create table USR_Galranex_M2020_QualidadeAnalisesLoteLin (
+    IntId serial primary key,
+    IntIdCab integer,
+    StrCodParametro varchar(50),
+    FltValor float,
+    StrDescricao varchar(254),
+    StrObs varchar(254)
+);
+
+-- Each analysis header, its date as the grid shows it (dd-MM-yyyy HH:mm).
+create view USR_LorraVia_View_ConsultaAnalises as
+    select IntId, StrCodTipoLote, StrLote, to_char(DtmDataHora, 'DD-MM-YYYY HH24:MI') as DataAnalise, BitBoletimAnalise
+    from USR_Galranex_M2019_QualidadeAnalisesLoteCab;
+
+create view USR_LorraVia_View_MovimentosAnaliseLinha as
+    select IntId, IntIdCab, StrCodParametro, FltValor, StrDescricao, StrObs from USR_Galranex_M2020_QualidadeAnalisesLoteLin;
+
+-- The parameters specified for each product type.
+create view USR_LorraVia_View_ParametrosPorProduto as
+    select distinct StrCodTipoLote as StrCodigo, StrParametro from USR_Galranex_T2016_EspecificacoesFQ;
