@@ -54,6 +54,15 @@ Module Base
         Return Module2.oCompany
     End Function
 
+    ''' <summary>A grid's rows, without the new-row line.</summary>
+    Public Function Linhas(ByVal grelha As DataGridView) As List(Of DataGridViewRow)
+        Return grelha.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
+    End Function
+
+    Public Function Botoes(ByVal painel As Control) As List(Of Button)
+        Return painel.Controls.OfType(Of Button).ToList()
+    End Function
+
     Public Function Corre(ByVal programa As String, ByVal argumentos As String) As String
         Dim p = Process.Start(New ProcessStartInfo(programa, argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim saida = p.StandardOutput.ReadToEnd()

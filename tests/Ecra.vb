@@ -49,7 +49,7 @@ Public Class Ecra
     End Sub
 
     ''' <summary>Raises a control's event as a user's click or key would (OnClick, OnMouseClick, ...).</summary>
-    Public Shared Sub Dispara(ByVal controlo As Control, ByVal metodo As String, ByVal args As EventArgs)
+    Public Shared Sub Dispara(ByVal controlo As Object, ByVal metodo As String, ByVal args As EventArgs)
         controlo.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(controlo, {args})
     End Sub
 

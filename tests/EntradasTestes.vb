@@ -24,10 +24,6 @@ Public Class EntradasTestes
         Ecra.Dispara(f.TextBoxRstNossaEncomenda, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
-    Private Shared Function Botoes(ByVal painel As Control) As List(Of Button)
-        Return painel.Controls.OfType(Of Button).ToList()
-    End Function
-
     <Fact>
     Public Sub Encomenda_FornecedorELinhasComoBotoes()
         Configura()

@@ -112,4 +112,34 @@ Public Class PrincipalTestes
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MenusEBotoes_AbremOSeuEcra()
+        Configura()
+        Dim ecras As New Dictionary(Of String, String) From {
+            {"Adm_Utilizadores", "FormRst1Utilizadores"}, {"Adm_AlterarPassword", "FormRst1MudaPassword"}, {"Rec_Entradas", "FormRst1Entradas"},
+            {"ToolStripEntradas", "FormRst1Entradas"}, {"Arm_ConsultaStocks", "FormRst1MovimentosArmazem"}, {"ToolStripButton3", "FormRst1MovimentosArmazem"},
+            {"Arm_TransferenciasArmazem", "FormRst2TranfArmazem"}, {"ToolStripButton11", "FormRst2TranfArmazem"}, {"Plan_ProducaoExpedicao", "FormRst1Planeamento"},
+            {"ToolStripButton10", "FormRst1Planeamento"}, {"Prod_Paletizacao", "FormRst1Paletizacao"}, {"ToolStripButton4", "FormRst1Paletizacao"},
+            {"Prod_Producao", "FormRst1Producao"}, {"ToolStripButton12", "FormRst1Producao"}, {"ListasDeMateriaisToolStripMenuItem", "FormListasMateriais"},
+            {"VinagreiraToolStripMenuItem", "FormRst1Vinagreira"}, {"ToolStripButton1", "FormRst1Vinagreira"}, {"Exp_Expedicao", "FormRst1ArmExpedicao"},
+            {"ToolStripButtonRstArmExpedicao", "FormRst1ArmExpedicao"}, {"DevoluçoesAFornecedorToolStripMenuItem", "FormRst1DevolucoesFornecedor"},
+            {"Util_Lembretes", "FormRst3CentralMensagens"}, {"ToolStripButton9", "FormRst3CentralMensagens"}, {"Util_Mensagens", "FormRst3CentralMensagens"},
+            {"Util_Calculadora", "FormRstCalculadora"}, {"ToolStripButton7", "FormRstCalculadora"}, {"Util_X64", "FormRst1X64Comunications"},
+            {"ToolStripButton8", "FormRst2Utilitarios"}, {"AnalisesFQToolStripMenuItem", "FormRst2QualidadeBA"}, {"GruposDeArtigosToolStripMenuItem", "FormRstTabGrupoArtigos"},
+            {"TiposDeParametrosToolStripMenuItem", "FormRstTabTiposParametro"}, {"ParametrosToolStripMenuItem", "FormRstTabParametros"},
+            {"TiposDeProdutoToolStripMenuItem", "FormRstTabTiposProduto"}, {"EspecificaçõesFQToolStripMenuItem", "FormRstTabEspecificacoesFQ"},
+            {"TestesDev_DataGrid", "FormTesteDataGrid"}, {"TestesDev_EANUCC128", "FormRstxTesteClasse"}, {"TestesDev_TreeView", "FormRstxTree"}}
+        Using ecra As New Ecra
+            Dim principal = Entra(ecra, "admin", "admin")
+            For Each par In ecras
+                Dim item = principal.GetType().GetProperty(par.Key, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(principal)
+                Ecra.Dispara(item, "OnClick", EventArgs.Empty)
+                Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = par.Value AndAlso x.Visible)
+                Assert.True(f IsNot Nothing, par.Key)
+                Assert.True(f.MdiParent Is principal OrElse par.Value.StartsWith("FormRstx"), par.Key)
+                f.Close()
+            Next
+        End Using
+    End Sub
+
 End Class

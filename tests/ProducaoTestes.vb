@@ -17,14 +17,6 @@ Public Class ProducaoTestes
                 "('PAL-A', 'VIN-A', 'Ácido', 'LA1', 100, 'VN', 'L1'), ('PAL-B', 'VIN-B', 'Água', 'LB1', 500, 'VN', 'L2')")
     End Sub
 
-    Private Shared Function Botoes(ByVal painel As Control) As List(Of Button)
-        Return painel.Controls.OfType(Of Button).ToList()
-    End Function
-
-    Private Shared Function Linhas(ByVal grelha As DataGridView) As List(Of DataGridViewRow)
-        Return grelha.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
-    End Function
-
     ''' <summary>Fills the production screen for a valid save of the order.</summary>
     Private Shared Sub Preenche(ByVal p As FormRst1Producao, ByVal ordem As String)
         p.TextBoxRst2Qtd.Text = "4"

@@ -10,10 +10,6 @@ Public Class QualidadeTestes
                 "delete from USR_Galranex_M2020_QualidadeAnalisesLoteLin; delete from USR_Galranex_M2019_QualidadeAnalisesLoteCab")
     End Sub
 
-    Private Shared Function Linhas(ByVal grelha As DataGridView) As List(Of DataGridViewRow)
-        Return grelha.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
-    End Function
-
     Private Shared Sub Escolhe(ByVal caixa As ComboBox, ByVal texto As String)
         caixa.SelectedIndex = caixa.Items.Cast(Of Object).ToList().FindIndex(Function(i) CStr(i).StartsWith(texto))
     End Sub

@@ -9,10 +9,6 @@ Public Class UtilizadoresTestes
         Return principal.MdiChildren.OfType(Of FormRst1Utilizadores).Single()
     End Function
 
-    Private Shared Function Linhas(ByVal grelha As DataGridView) As List(Of DataGridViewRow)
-        Return grelha.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
-    End Function
-
     Private Shared Sub Escolhe(ByVal grelha As DataGridView, ByVal coluna As String, ByVal valor As Object)
         grelha.CurrentCell = Linhas(grelha).First(Function(r) Equals(r.Cells(coluna).Value, valor)).Cells(0)
     End Sub
