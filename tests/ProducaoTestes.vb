@@ -54,14 +54,14 @@ Public Class ProducaoTestes
             Ecra.ClicaRato(v.TextBoxArmazem1)
             Assert.Equal({"VN"}, armazens)
 
-            ' A component row chosen, removed, and added again (its total quantity entered). Mono
-            ' ignores values written to a read-only row, so Button10's update is not seen here.
+            ' A component row updated, removed, and added again (its total quantity entered).
             v.TextBoxQtdArtigo.Text = "4"
             v.DataGridViewComponentes.CurrentCell = Linhas(v.DataGridViewComponentes)(1).Cells(0)
             Ecra.Dispara(v.DataGridViewComponentes, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
             Assert.Equal("VIN-B", v.TextBoxCodComponente.Text)
             v.TextBoxQtdComponenteTotal.Text = "12"
-            Assert.Equal("3", v.TextBoxQtdComponente.Text)
+            Ecra.Clica(v.Button10)
+            Assert.Equal("3", Linhas(v.DataGridViewComponentes)(1).Cells("Qtd").Value)
             Ecra.Dispara(v.DataGridViewComponentes, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
             Ecra.Clica(v.Button6)
             Assert.Single(Linhas(v.DataGridViewComponentes))
