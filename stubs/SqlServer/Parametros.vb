@@ -18,8 +18,6 @@ Module Parametros
                 Return CDate(valor).ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture)
             Case TypeOf valor Is Boolean
                 Return If(CBool(valor), "1", "0")
-            Case TypeOf valor Is Byte()
-                Return Encoding.UTF8.GetString(CType(valor, Byte()))
             Case Else
                 Return Convert.ToString(valor, CultureInfo.InvariantCulture)
         End Select
@@ -30,7 +28,7 @@ Module Parametros
         Dim tipo = d(p)
         p += 1
         Select Case tipo
-            Case &H26, &H68, &H6D, &H6F, &H6E, &H24 ' INTN, BITN, FLTN, DATETIMN, MONEYN, GUID
+            Case &H26, &H68, &H6D, &H6F ' INTN, BITN, FLTN, DATETIMN
                 p += 1
                 Dim n = d(p)
                 p += 1 + n
@@ -43,13 +41,9 @@ Module Parametros
                         Return d(i) <> 0
                     Case &H6D
                         Return If(n = 4, CDbl(BitConverter.ToSingle(d, i)), BitConverter.ToDouble(d, i))
-                    Case &H6F
+                    Case Else
                         If n = 4 Then Return Base.AddDays(BitConverter.ToUInt16(d, i)).AddMinutes(BitConverter.ToUInt16(d, i + 2))
                         Return Base.AddDays(BitConverter.ToInt32(d, i)).AddMilliseconds(BitConverter.ToUInt32(d, i + 4) * 10 / 3)
-                    Case &H6E
-                        Return If(n = 4, BitConverter.ToInt32(d, i), (CLng(BitConverter.ToInt32(d, i)) << 32) Or BitConverter.ToUInt32(d, i + 4)) / 10000D
-                    Case Else
-                        Return New Guid(d.Skip(i).Take(16).ToArray())
                 End Select
             Case &H6A, &H6C ' DECIMALN, NUMERICN
                 Dim escala = d(p + 2)
@@ -62,22 +56,9 @@ Module Parametros
                     valor = valor * 256 + d(k)
                 Next
                 Return If(d(p - n) = 1, 1, -1) * valor / CDec(Math.Pow(10, escala))
-            Case &H2A ' DATETIME2N
-                Dim escala = d(p)
-                p += 1
-                Dim n = d(p)
-                p += 1 + n
-                If n = 0 Then Return Nothing
-                Dim i = p - n
-                Dim tempo As Long = 0
-                For k = i + n - 4 To i Step -1
-                    tempo = tempo * 256 + d(k)
-                Next
-                Dim dias = d(p - 3) Or (CInt(d(p - 2)) << 8) Or (CInt(d(p - 1)) << 16)
-                Return New Date(1, 1, 1).AddDays(dias).AddTicks(tempo * CLng(Math.Pow(10, 7 - escala)))
-            Case &HE7, &HA7, &HEF, &HAF, &HA5, &HAD ' NVARCHAR, VARCHAR, NCHAR, CHAR, VARBINARY, BINARY
+            Case &HE7, &HA7, &HEF, &HAF ' NVARCHAR, VARCHAR, NCHAR, CHAR
                 Dim maximo = BitConverter.ToUInt16(d, p)
-                p += If(tipo = &HA5 OrElse tipo = &HAD, 2, 7)
+                p += 7
                 Dim bytes As Byte()
                 If maximo = &HFFFF Then
                     If BitConverter.ToUInt64(d, p) = ULong.MaxValue Then p += 8 : Return Nothing
@@ -98,17 +79,7 @@ Module Parametros
                     bytes = d.Skip(p).Take(n).ToArray()
                     p += n
                 End If
-                If tipo = &HA5 OrElse tipo = &HAD Then Return bytes
                 Return If(tipo = &HE7 OrElse tipo = &HEF, Encoding.Unicode, Encoding.Latin1).GetString(bytes)
-            Case &H63, &H23 ' NTEXT, TEXT
-                p += 4 + 5
-                Dim ponteiro = d(p)
-                p += 1
-                If ponteiro = 0 Then Return Nothing
-                p += ponteiro + 8
-                Dim n = BitConverter.ToInt32(d, p)
-                p += 4 + n
-                Return If(tipo = &H63, Encoding.Unicode, Encoding.Latin1).GetString(d, p - n, n)
             Case Else
                 Throw New NotSupportedException("TDS type " & tipo)
         End Select
