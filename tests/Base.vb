@@ -63,6 +63,29 @@ Module Base
         Return painel.Controls.OfType(Of Button).ToList()
     End Function
 
+    ''' <summary>
+    ''' A released production order added through the ERP stand-in, with a line per component
+    ''' (item, warehouse, base quantity); its key.
+    ''' </summary>
+    Public Function OrdemDeProducao(ByVal artigo As String, ByVal armazem As String, ByVal quantidade As Double, ByVal ParamArray componentes As Object()()) As String
+        Dim erp = LigaErp()
+        Dim o As SAPbobsCOM.ProductionOrders = erp.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oProductionOrders)
+        o.ItemNo = artigo
+        o.Warehouse = armazem
+        o.PlannedQuantity = quantidade
+        o.ProductionOrderStatus = SAPbobsCOM.BoProductionOrderStatusEnum.boposReleased
+        For i = 0 To componentes.Length - 1
+            If i > 0 Then o.Lines.Add()
+            o.Lines.ItemNo = componentes(i)(0)
+            o.Lines.Warehouse = componentes(i)(1)
+            o.Lines.BaseQuantity = componentes(i)(2)
+        Next
+        Assert.Equal(0, o.Add())
+        Dim chave As String = ""
+        erp.GetNewObjectCode(chave)
+        Return chave
+    End Function
+
     Public Function Corre(ByVal programa As String, ByVal argumentos As String) As String
         Dim p = Process.Start(New ProcessStartInfo(programa, argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim saida = p.StandardOutput.ReadToEnd()

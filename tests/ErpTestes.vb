@@ -50,23 +50,13 @@ Public Class ErpTestes
     <Fact>
     Public Sub ProcuraSerieEFechaOrdemDeProducao()
         Artigos()
-        Dim erp = LigaErp()
+        LigaErp()
         Executa(Empresa, "delete from NNM1 where Series in (70, 71); insert into NNM1 values (70, 60, 'A-ACERT'), (71, 59, 'A-ACERT')")
         Dim serie As Integer
         Call New Obj_RstSAP().ProcuraSerie("A", "ACERT", 59, serie)
         Assert.Equal(71, serie)
 
-        Dim ordem As SAPbobsCOM.ProductionOrders = erp.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oProductionOrders)
-        ordem.ItemNo = "ERP-A"
-        ordem.Warehouse = "E1"
-        ordem.PlannedQuantity = 10
-        ordem.ProductionOrderStatus = SAPbobsCOM.BoProductionOrderStatusEnum.boposReleased
-        ordem.Lines.ItemNo = "ERP-B"
-        ordem.Lines.Warehouse = "E1"
-        ordem.Lines.BaseQuantity = 2
-        Assert.Equal(0, ordem.Add())
-        Dim chave As String = ""
-        erp.GetNewObjectCode(chave)
+        Dim chave = OrdemDeProducao("ERP-A", "E1", 10, {"ERP-B", "E1", 2})
         Dim numero = CStr(Consulta(Empresa, "select DocNum from OWOR where DocEntry = " & chave))
 
         Dim erro As String = ""

@@ -100,22 +100,7 @@ Public Class ProducaoTestes
 
     ''' <summary>A released production order of VIN-1 made through the ERP stand-in; its number.</summary>
     Private Shared Function Ordem(ByVal armazem As String) As String
-        Dim erp = LigaErp()
-        Dim o As SAPbobsCOM.ProductionOrders = erp.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oProductionOrders)
-        o.ItemNo = "VIN-1"
-        o.Warehouse = "VN"
-        o.PlannedQuantity = 4
-        o.ProductionOrderStatus = SAPbobsCOM.BoProductionOrderStatusEnum.boposReleased
-        o.Lines.ItemNo = "VIN-A"
-        o.Lines.Warehouse = "VN"
-        o.Lines.BaseQuantity = 0.5
-        o.Lines.Add()
-        o.Lines.ItemNo = "VIN-B"
-        o.Lines.Warehouse = "VN"
-        o.Lines.BaseQuantity = 2
-        Assert.Equal(0, o.Add())
-        Dim chave As String = ""
-        erp.GetNewObjectCode(chave)
+        Dim chave = OrdemDeProducao("VIN-1", "VN", 4, {"VIN-A", "VN", 0.5}, {"VIN-B", "VN", 2})
         Executa(Empresa, "update OWOR set Warehouse = '" & armazem & "' where DocEntry = " & chave)
         Return CStr(Consulta(Empresa, "select DocNum from OWOR where DocEntry = " & chave))
     End Function
