@@ -249,7 +249,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = UsernameTextBox.Text
             frm2.ShowDialog()
+            UsernameTextBox.Text = frm2.keybString
 
         End If
 
@@ -282,7 +284,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = PasswordTextBox.Text
             frm2.ShowDialog()
+            PasswordTextBox.Text = frm2.keybString
 
         End If
 
@@ -312,7 +316,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = ComboBoxRstsERVIDOR.Text
             frm2.ShowDialog()
+            ComboBoxRstsERVIDOR.Text = frm2.keybString
 
 
         End If
@@ -334,7 +340,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = ComboBoxRstBd.Text
             frm2.ShowDialog()
+            ComboBoxRstBd.Text = frm2.keybString
 
 
         End If
@@ -372,7 +380,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = TextBoxRstEtiPass.Text
             frm2.ShowDialog()
+            TextBoxRstEtiPass.Text = frm2.keybString
 
 
         End If
@@ -384,7 +394,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = TextBoxRstPaisEan.Text
             frm2.ShowDialog()
+            TextBoxRstPaisEan.Text = frm2.keybString
 
 
         End If
@@ -394,7 +406,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = sender.Text
             frm2.ShowDialog()
+            sender.Text = frm2.keybString
 
 
         End If
@@ -404,7 +418,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = TextBoxRstSqlPass.Text
             frm2.ShowDialog()
+            TextBoxRstSqlPass.Text = frm2.keybString
         End If
     End Sub
 
@@ -412,7 +428,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = ComboBoxRstEtiUser.Text
             frm2.ShowDialog()
+            ComboBoxRstEtiUser.Text = frm2.keybString
         End If
 
     End Sub
@@ -421,7 +439,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = ComboBoxRstExercício.Text
             frm2.ShowDialog()
+            ComboBoxRstExercício.Text = frm2.keybString
         End If
 
     End Sub
@@ -430,7 +450,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = ComboBoxRstSessao.Text
             frm2.ShowDialog()
+            ComboBoxRstSessao.Text = frm2.keybString
         End If
 
     End Sub
@@ -439,7 +461,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = ComboBoxRstSistema.Text
             frm2.ShowDialog()
+            ComboBoxRstSistema.Text = frm2.keybString
         End If
 
     End Sub
@@ -448,7 +472,9 @@ Public Class FormRst0Login
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
+            frm2.keybString = ComboBoxRstSqlUser.Text
             frm2.ShowDialog()
+            ComboBoxRstSqlUser.Text = frm2.keybString
         End If
     End Sub
 

@@ -392,7 +392,9 @@ Partial Public Class FormRst1ArmExpedicao
     Private Sub TextBoxMatricula_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBoxMatricula.MouseClick
         If Class_RstGlobais.Teclado Then
             Dim teclado1 As New FormRst2Keyboard
+            teclado1.keybString = TextBoxMatricula.Text
             teclado1.ShowDialog()
+            TextBoxMatricula.Text = teclado1.keybString
         End If
 
     End Sub

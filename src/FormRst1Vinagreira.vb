@@ -862,7 +862,9 @@ Public Class FormRst1Vinagreira
         ' The on-screen keyboard opens only when the global flag is set, and it is modal.
         If Class_RstGlobais.Teclado = True Then
             Dim FormkeyBoard As New FormRst2Keyboard
+            FormkeyBoard.keybString = ComboBox1.Text
             FormkeyBoard.ShowDialog()
+            ComboBox1.Text = FormkeyBoard.keybString
         End If
     End Sub
 End Class

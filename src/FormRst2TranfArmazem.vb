@@ -309,7 +309,9 @@ Public Class FormRst2TranfArmazem
 
         If (Class_RstGlobais.Teclado = True) Then
             Dim teclado As New FormRst2Keyboard
+            teclado.keybString = TextBoxSSCC.Text
             teclado.ShowDialog()
+            TextBoxSSCC.Text = teclado.keybString
         End If
 
     End Sub

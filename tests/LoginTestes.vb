@@ -87,6 +87,8 @@ Public Class LoginTestes
                     k.ButtonRstKbPassword.PerformClick()
                     mascara = k.TextBox1.UseSystemPasswordChar
                     k.Button10.PerformClick()
+                    k.ButtonDelete.PerformClick()
+                    k.ButtonDelete.PerformClick()
                     k.ButtonEnter.PerformClick()
                 End Sub)
             Ecra.ClicaRato(login.UsernameTextBox)
@@ -94,9 +96,20 @@ Public Class LoginTestes
             Assert.True(multilinha)
             Assert.True(abertoAposEnter)
             Assert.True(mascara)
+            Assert.Equal("Q1", login.UsernameTextBox.Text)
 
-            ecra.AoAbrir(Of FormRst2Keyboard)(Sub(k) k.ButtonExit.PerformClick())
-            Ecra.ClicaRato(login.PasswordTextBox)
+            ' A field's text is handed in, edited, and goes back to the field that was clicked.
+            login.TextBoxPrint.Text = "PDF"
+            ecra.AoAbrir(Of FormRst2Keyboard)(
+                Sub(k)
+                    textos.Add(k.TextBox1.Text)
+                    k.ButtonDelete.PerformClick()
+                    k.ButtonX.PerformClick()
+                    k.ButtonExit.PerformClick()
+                End Sub)
+            Ecra.ClicaRato(login.TextBoxPrint)
+            Assert.Equal("PDF", textos.Last())
+            Assert.Equal("PDX", login.TextBoxPrint.Text)
             Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is FormRst2Keyboard)
         End Using
     End Sub
