@@ -135,6 +135,7 @@ Public Class FormRst0Login
 
     Sub PreencheComboboxServidores()
         actualizaConecao()
+        ComboBoxRstsERVIDOR.Items.Add(Server)
 
         LabelRstBD.Text = BDados
         LabelRstServer.Text = Server
@@ -219,6 +220,7 @@ Public Class FormRst0Login
             Call LerRegistry()
             Call lerLicença()
             Call atualizaCombobox()
+            Call PreencheComboboxServidores()
 
             LabelRstBD.Text = BDados
             LabelRstServer.Text = Server

@@ -28,9 +28,9 @@ Public Class PrincipalTestes
             Assert.Equal("", login.PasswordTextBox.Text)
             Assert.Equal(1, CInt(Consulta("FabrikamSistema", "select count(*) from (select BitT1000In from USR_GALRANEX_T000_Logs order by IntT1000Id desc limit 1) u where not BitT1000In")))
 
-            ' Choosing a server lists the databases named in its log.
-            login.ComboBoxRstsERVIDOR.Items.Add("localhost")
-            login.ComboBoxRstsERVIDOR.SelectedIndex = 0
+            ' The stored server is in the list; choosing it lists the databases named in its log.
+            Assert.Equal(0, login.ComboBoxRstBd.Items.Count)
+            login.ComboBoxRstsERVIDOR.SelectedIndex = login.ComboBoxRstsERVIDOR.Items.IndexOf("localhost")
             Assert.Contains("LORRAVIA", login.ComboBoxRstBd.Items.Cast(Of String))
         End Using
     End Sub
