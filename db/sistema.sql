@@ -7,12 +7,12 @@ create table USR_GALRANEX_T1003Perfis (
 
 create table USR_GALRANEX_T1001Utilizadores (
     IntT1001IdUtilizador serial primary key,
-    StrT1001Login varchar(50),
+    StrT1001Login citext,
     StrT1001Utilizador varchar(100),
     IntT1001IdPerfil integer,
     IntT1001IdEticadata integer default 0,
     Str1001Lingua varchar(20) default '',
-    StrT1001Password varchar(50) default '',
+    StrT1001Password citext default '',
     Str1001Email varchar(100) default '',
     Str1001Telefone varchar(30) default '',
     Str1001Telemovel varchar(30) default '',

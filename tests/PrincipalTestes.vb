@@ -12,7 +12,8 @@ Public Class PrincipalTestes
 
             Dim entradas = CInt(Consulta("FabrikamSistema", "select count(*) from USR_GALRANEX_T000_Logs where BitT1000In = 1 and StrT1000Login = 'admin'"))
             Corre("lpoptions", "-d LORRAVIA-TESTE")
-            Dim principal = Entra(ecra, "admin", "admin")
+            ' The login and password compare without case, as on SQL Server.
+            Dim principal = Entra(ecra, "ADMIN", "ADMIN")
             Assert.NotNull(principal)
             Assert.Contains(ecra.Mensagens, Function(m) m.Contains("Ligacao efectuada com exito ao SAP"))
             Assert.True(principal.ToolStripButtonLigaGestao.Available)
