@@ -635,7 +635,8 @@ Partial Public Class FormRst1Producao
 
     ' Fills the form from the production order whose number is in TextBoxRstNumOrdemProducao: its
     ' DocEntry in the Tag, the produced item, the pallet's values from what is entered, and a grid
-    ' row per component line with the pallet it is taken from (NumOrdLote 0 when none has stock).
+    ' row per component line with the pallet it is taken from, the first whose stock covers the
+    ' quantity used (NumOrdLote 0 when none does).
     Private Sub actualizaformSscc()
         DataGridView1.Columns.Clear()
         For Each coluna In {"IdLin", "codigo", "SSCC", "Lote", "QtdUtilizada", "NumOrdLote"}
@@ -658,7 +659,7 @@ Partial Public Class FormRst1Producao
         LabelRstGeralCodigoArtigo.Text = leitor("ItemCode")
         LabelRst2DescArtProd.Text = leitor("ItemName") & ""
         LabelRstGeral01GTIN.Text = leitor("CodeBars") & ""
-        If TextBoxRst2CodArmazem.Text = "" Then TextBoxRst2CodArmazem.Text = leitor("Warehouse") & ""
+        TextBoxRst2CodArmazem.Text = leitor("Warehouse") & ""
         leitor.Close()
 
         Dim quantidade As Double = If(IsNumeric(TextBoxRst2Qtd.Text), CDbl(TextBoxRst2Qtd.Text), 0)
@@ -682,8 +683,9 @@ Partial Public Class FormRst1Producao
         linhas.Load(componentes.ExecuteReader)
         For Each linha As DataRow In linhas.Rows
             Dim palete As New SqlCommand("select strM2003IA_00_SSCC, strM2003IA_10_Lote, count(*) over () as Paletes from USR_Galranex_M2003_SSCC_Cab " &
-                                         "where strM2003ArtigoCodigo = @artigo and strCodArmazem = @armazem and fltM2003QtdActual > 0 order by intM2003IdCab", ligacao)
+                                         "where strM2003ArtigoCodigo = @artigo and strCodArmazem = @armazem and fltM2003QtdActual > 0 and fltM2003QtdActual >= @quantidade order by intM2003IdCab", ligacao)
             palete.Parameters.AddWithValue("@artigo", linha("ItemCode"))
+            palete.Parameters.AddWithValue("@quantidade", Math.Round(linha("BaseQty") * quantidade, 5))
             palete.Parameters.AddWithValue("@armazem", linha("wareHouse"))
             leitor = palete.ExecuteReader
             If leitor.Read Then

@@ -5,6 +5,7 @@ Public Class FormRst1Vinagreira
     ''' case.
     ''' </summary>
     Private Sub CriaDataGridView()
+        DataGridViewComponentes.Rows.Clear()
         DataGridViewComponentes.Columns.Clear()
         DataGridViewComponentes.Columns.Add("Arm", "Arm")
         DataGridViewComponentes.Columns.Add("codigo", "Codigo Artigo")

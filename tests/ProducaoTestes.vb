@@ -7,10 +7,10 @@ Public Class ProducaoTestes
     Private Shared Sub Dados()
         Executa(Empresa, "delete from OWHS where WhsCode in ('VN', 'V2'); insert into OWHS values ('VN', 'Vinagreira'), ('V2', 'Vinagreira 2');" &
                 "delete from OITM where ItemCode like 'VIN%'; insert into OITM (ItemCode, ItemName, DfltWH, AvgPrice, ManBtchNum, CodeBars) values " &
-                "('VIN-1', 'Vinagre', 'VN', 1, 'Y', '5601234000024'), ('VIN-A', 'Ácido', 'VN', 0.5, 'Y', ''), ('VIN-B', 'Água', 'VN', 0.1, 'Y', '');" &
+                "('VIN-1', 'Vinagre', 'VN', 1, 'Y', '5601234000024'), ('VIN-2', 'Vinagre 2', 'VN', 1, 'Y', ''), ('VIN-A', 'Ácido', 'VN', 0.5, 'Y', ''), ('VIN-B', 'Água', 'VN', 0.1, 'Y', '');" &
                 "delete from OITW where ItemCode like 'VIN%'; insert into OITW values ('VIN-1', 'VN', 0), ('VIN-A', 'VN', 100), ('VIN-A', 'V2', 0), ('VIN-B', 'VN', 500);" &
-                "delete from OITT where Code = 'VIN-1'; insert into OITT values ('VIN-1', 10, '', '2024-01-01');" &
-                "delete from ITT1 where Father = 'VIN-1'; insert into ITT1 values ('VIN-1', 0, 'VIN-A', 5, 'VN'), ('VIN-1', 1, 'VIN-B', 20, 'VN');" &
+                "delete from OITT where Code like 'VIN%'; insert into OITT values ('VIN-1', 10, '', '2024-01-01'), ('VIN-2', 10, '', '2024-01-01');" &
+                "delete from ITT1 where Father like 'VIN%'; insert into ITT1 values ('VIN-1', 0, 'VIN-A', 5, 'VN'), ('VIN-1', 1, 'VIN-B', 20, 'VN'), ('VIN-2', 0, 'VIN-B', 30, 'VN');" &
                 "delete from NNM1 where Series between 80 and 85; insert into NNM1 values (80, 202, '26-PROD'), (81, 60, '26-PROD'), (82, 59, '26-PROD'), (83, 60, '26-ACERT'), (84, 59, '26-ACERT');" &
                 "delete from USR_Galranex_M2003_SSCC_Cab where strM2003ArtigoCodigo like 'VIN%'; delete from USR_Galranex_M2004_SSCC_Lin;" &
                 "insert into USR_Galranex_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, fltM2003QtdActual, strCodArmazem, StrM2003Localizacao) values " &
@@ -40,6 +40,13 @@ Public Class ProducaoTestes
             Botoes(v.FlowLayoutPanelArtigosDeposito).Single().PerformClick()
             Assert.Contains("LA1", Botoes(v.FlowLayoutPanel2).Single().Text)
 
+            ' A first item loaded, then another in the same opening: the other's components are listed.
+            v.TextBoxCodArtigo.Text = "VIN-2"
+            Ecra.Dispara(v.TextBoxCodArtigo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            Assert.Equal({"VIN-B|3"}, Linhas(v.DataGridViewComponentes).Select(Function(r) r.Cells("codigo").Value & "|" & r.Cells("Qtd").Value))
+            ' The user clicks the grid's empty line, then the item box (which clears the order).
+            v.DataGridViewComponentes.CurrentCell = v.DataGridViewComponentes.Rows(v.DataGridViewComponentes.NewRowIndex).Cells(0)
+            Ecra.ClicaRato(v.TextBoxCodArtigo)
             v.TextBoxCodArtigo.Text = "VIN-1"
             Ecra.Dispara(v.TextBoxCodArtigo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.Equal("Vinagre", v.LabelProdDescArtigo.Text)
@@ -165,6 +172,16 @@ Public Class ProducaoTestes
             Dim entradaAcerto = Consulta(Empresa, "select max(DocEntry) from OIGN where Series = 84 and Comments like '%" & sscc & "%'")
             Assert.Equal("VIN-1 LV1 4", Consulta(Empresa, "select b.ItemCode || ' ' || b.BatchNum || ' ' || b.Quantity from IBT1 b where b.BaseType = 60 and b.BaseEntry = " & saidaAcerto))
             Assert.Equal("VIN-A LA1,VIN-B LB1", Consulta(Empresa, "select string_agg(b.ItemCode || ' ' || b.BatchNum, ',' order by b.ItemCode) from IBT1 b where b.BaseType = 59 and b.BaseEntry = " & entradaAcerto))
+
+            ' An order of another warehouse: its pallet is stored there, and a component comes from
+            ' the first pallet that holds the quantity used.
+            Executa(Empresa, "update USR_Galranex_M2003_SSCC_Cab set fltM2003QtdActual = 7 where strM2003IA_00_SSCC = 'PAL-B';" &
+                    "insert into USR_Galranex_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, fltM2003QtdActual, strCodArmazem, StrM2003Localizacao) values ('PAL-B2', 'VIN-B', 'Água', 'LB2', 500, 'VN', 'L2')")
+            Preenche(p, Ordem("V2"))
+            p.ButtonRstPrint.PerformClick()
+            Assert.Equal("V2", Consulta(Empresa, "select strCodArmazem from USR_Galranex_M2003_SSCC_Cab where strM2003ArtigoCodigo = 'VIN-1' and strM2003IA_00_SSCC <> '" & sscc & "'"))
+            Assert.Equal(7.0, Consulta(Empresa, "select fltM2003QtdActual from USR_Galranex_M2003_SSCC_Cab where strM2003IA_00_SSCC = 'PAL-B'"))
+            Assert.Equal(492.0, Consulta(Empresa, "select fltM2003QtdActual from USR_Galranex_M2003_SSCC_Cab where strM2003IA_00_SSCC = 'PAL-B2'"))
         End Using
     End Sub
 
@@ -174,7 +191,7 @@ Public Class ProducaoTestes
         Dados()
         Using ecra As New Ecra
             Dim p = AbreProducao(ecra)
-            Executa(Empresa, "update USR_Galranex_M2003_SSCC_Cab set fltM2003QtdActual = 0 where strM2003IA_00_SSCC = 'PAL-B'")
+            Executa(Empresa, "update USR_Galranex_M2003_SSCC_Cab set fltM2003QtdActual = 7 where strM2003IA_00_SSCC = 'PAL-B'")
             Preenche(p, Ordem("VN"))
             ecra.Mensagens.Clear()
             p.ButtonRstPrint.PerformClick()
