@@ -682,16 +682,17 @@ Partial Public Class FormRst1Producao
         Dim linhas As New DataTable
         linhas.Load(componentes.ExecuteReader)
         For Each linha As DataRow In linhas.Rows
+            Dim usada As Double = Math.Round(linha("BaseQty") * quantidade, 5)
             Dim palete As New SqlCommand("select strM2003IA_00_SSCC, strM2003IA_10_Lote, count(*) over () as Paletes from USR_Galranex_M2003_SSCC_Cab " &
                                          "where strM2003ArtigoCodigo = @artigo and strCodArmazem = @armazem and fltM2003QtdActual > 0 and fltM2003QtdActual >= @quantidade order by intM2003IdCab", ligacao)
             palete.Parameters.AddWithValue("@artigo", linha("ItemCode"))
-            palete.Parameters.AddWithValue("@quantidade", Math.Round(linha("BaseQty") * quantidade, 5))
+            palete.Parameters.AddWithValue("@quantidade", usada)
             palete.Parameters.AddWithValue("@armazem", linha("wareHouse"))
             leitor = palete.ExecuteReader
             If leitor.Read Then
-                DataGridView1.Rows.Add(linha("LineNum"), linha("ItemCode"), leitor("strM2003IA_00_SSCC"), leitor("strM2003IA_10_Lote"), Math.Round(linha("BaseQty") * quantidade, 5), leitor("Paletes"))
+                DataGridView1.Rows.Add(linha("LineNum"), linha("ItemCode"), leitor("strM2003IA_00_SSCC"), leitor("strM2003IA_10_Lote"), usada, leitor("Paletes"))
             Else
-                DataGridView1.Rows.Add(linha("LineNum"), linha("ItemCode"), "", "", Math.Round(linha("BaseQty") * quantidade, 5), 0)
+                DataGridView1.Rows.Add(linha("LineNum"), linha("ItemCode"), "", "", usada, 0)
             End If
             leitor.Close()
         Next
