@@ -629,7 +629,7 @@ Partial Public Class FormRst1Producao
     End Sub
 
 
-    Private Sub TextBoxRstNumOrdemProducao_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxRstNumOrdemProducao.TextChanged
+    Private Sub TextBoxRstNumOrdemProducao_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxRstNumOrdemProducao.TextChanged, TextBoxRst2Qtd.TextChanged
         actualizaformSscc()
     End Sub
 

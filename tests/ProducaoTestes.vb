@@ -98,6 +98,8 @@ Public Class ProducaoTestes
             Dim p = principal.MdiChildren.OfType(Of FormRst1Producao).Single()
             Assert.Equal({numero, "L1", "4"}, {p.TextBoxRstNumOrdemProducao.Text, p.ComboBox1.Text, p.TextBoxRst2Qtd.Text})
             Assert.Equal("VIN-1", p.LabelRst2CodigoArtigoProduzido.Text)
+            ' The quantity handed on after the order's number sets the quantities used.
+            Assert.Equal({"2", "10"}, Linhas(p.DataGridView1).Select(Function(r) CStr(r.Cells("QtdUtilizada").Value)))
 
             Ecra.Clica(v.Button2)
             Assert.Equal("L", Consulta(Empresa, "select Status from OWOR where DocNum = " & numero))
