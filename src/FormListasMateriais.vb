@@ -64,6 +64,7 @@ Public Class FormListasMateriais
 
 	Private Sub TextBoxRst2CodArtigo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxRst2CodArtigo.KeyDown
 		If TextBoxRst2CodArtigo.Text = "" Then Exit Sub
+		LimpaListaComponentes()
 		CarregaArtigoFather()
 		CarregaListaMateriais()
 	End Sub
@@ -120,7 +121,7 @@ Public Class FormListasMateriais
 		Dim oGalranex As SAPbobsCOM.Recordset
 		oGalranex = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
 		oGalranex.DoQuery("SELECT Father, ChildNum, Code, Quantity,ItemName FROM OITM INNER JOIN ITT1 ON OITM.ItemCode = ITT1.Code where father = '" + Replace(TextBoxRst2CodArtigo.Text, "'", "''") + "'")
-		' Any failure ends the loop silently, keeping the rows already added.
+		' Any failure ends the loop and is shown, keeping the rows already added.
 		Try
 			Do Until oGalranex.EoF
 				ChildNum = oGalranex.Fields.Item("ChildNum").Value
@@ -142,6 +143,7 @@ Public Class FormListasMateriais
 				Me.DataGridViewComponentes.Rows.Item(Me.DataGridViewComponentes.Rows.Count - 2).ReadOnly = True
 			Loop
 		Catch ex As Exception
+			MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
 		End Try
 
 	End Sub

@@ -20,10 +20,10 @@ Public Class FormRst0Login
         Server = ComboBoxRstsERVIDOR.Text
         GlobalUtilizador = login
 
+        ' Conecção com a base de dados
+        Dim con1 As SqlConnection = New SqlConnection
         Try
 
-            ' Conecção com a base de dados
-            Dim con1 As SqlConnection = New SqlConnection
             con1.ConnectionString = conecçaolog
             con1.Open()
             ' Criaçao do comando de execuçao. Trata-se de uma instruçao SELECT
@@ -37,6 +37,7 @@ Public Class FormRst0Login
             Dim ClassregistryDbDados As Obj_RstRegistry
             Dim rstreadetic As SqlDataReader = cmd.ExecuteReader
             If rstreadetic.HasRows = False Then
+                con1.Close()
                 MsgBox("Utilizador ou password erradas", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Falha na autenticação")
                 ValidaLogin = False
 
@@ -55,6 +56,7 @@ Public Class FormRst0Login
                 FormRst0Principal.LabelRstUtilizador.Text = rstreadetic("StrT1001Utilizador")
 
                 GlobalSuperUtilizador = rstreadetic("Bln1001SuperUtilizador")
+                con1.Close()
 
                 'Verificaçao Versao do A2k executavel
                 Try
@@ -81,6 +83,7 @@ Public Class FormRst0Login
         Catch ex2 As Exception
 
             MsgBox("Erro: " + ex2.Message + Chr(10) + "Fonte:" + ex2.Source + Chr(10) + "Detalhe:" + ex2.StackTrace)
+            con1.Close()
 
         End Try
         acturalizaconecçao()
@@ -176,6 +179,7 @@ Public Class FormRst0Login
         Catch ex As Exception
 
             MsgBox("Erro: " + ex.Message + Chr(10) + "Fonte:" + ex.Source + Chr(10) + "Detalhe:" + ex.StackTrace)
+            con1.Close()
 
         End Try
 

@@ -14,24 +14,30 @@ Public Class FormRst0Principal
     Dim ExisteLembretes As Boolean
 
     ''' <summary>
-    ''' Looks only at the direct drop-down items of each top-level menu. Deeper items, such as those
-    ''' under Qualidade &gt; Tabelas, are never matched by name. Nothing is assigned to the result,
-    ''' so callers always get False.
+    ''' Looks at the drop-down items of every menu at any depth, such as those under Qualidade &gt;
+    ''' Tabelas. Nothing is assigned to the result, so callers always get False.
     ''' </summary>
     Public Function PercorreMenus(ByVal menuname As String, ByVal activo As Boolean) As Boolean
         Dim TagMenu As String
         Dim MNU As ToolStripMenuItem = CType(MenuStrip1.Items(0), ToolStripMenuItem)
         TagMenu = ""
         Try
+            ' The top-level menus, followed by the drop-down items of each menu in the list.
+            Dim menus As New List(Of ToolStripItem)(MenuStrip1.Items.Cast(Of ToolStripItem))
+            Dim k As Integer = 0
+            Do While k < menus.Count
+                If TypeOf menus(k) Is ToolStripMenuItem Then menus.AddRange(CType(menus(k), ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem))
+                k += 1
+            Loop
             'Efectua a pesquisa do menu, pois os menus estão dependuradso uns dos outros
-            For i As Integer = 0 To MenuStrip1.Items.Count - 1
-                MNU = CType(MenuStrip1.Items(i), ToolStripMenuItem)
+            For i As Integer = 0 To menus.Count - 1
+                MNU = TryCast(menus(i), ToolStripMenuItem)
                 If MNU IsNot Nothing Then
                     For j As Integer = 0 To MNU.DropDownItems.Count - 1
                         If MNU.DropDownItems(j).Name = menuname And activo = True Then
                             MNU.DropDownItems(j).Enabled = True
                             TagMenu = MNU.DropDownItems(j).Tag
-                            If Not IsDBNull(TagMenu) Then
+                            If Me.ToolStrip1.Items.ContainsKey(TagMenu) Then
                                 ' The Tag holds the Name of the toolbar button that mirrors this
                                 ' menu item. For example, Prod_Paletizacao carries
                                 ' "ToolStripButton4", so enabling or disabling Paletização also
@@ -41,7 +47,7 @@ Public Class FormRst0Principal
                         ElseIf MNU.DropDownItems(j).Name = menuname And activo = False Then
                             MNU.DropDownItems(j).Enabled = False
                             TagMenu = MNU.DropDownItems(j).Tag
-                            If Not IsDBNull(TagMenu) Then
+                            If Me.ToolStrip1.Items.ContainsKey(TagMenu) Then
                                 Me.ToolStrip1.Items(TagMenu).Enabled = False
                             End If
                         End If
@@ -58,8 +64,8 @@ Public Class FormRst0Principal
     ''' whether it is active. Items with no row keep their designer state.
     ''' </summary>
     Public Sub ActivaMenu(ByVal IdUtilizador, ByVal IdPerfil)
+        Dim conexao As New SqlClient.SqlConnection
         Try
-            Dim conexao As New SqlClient.SqlConnection
             conexao.ConnectionString = conecçaolog
             conexao.Open()
             Dim comando As New SqlClient.SqlCommand
@@ -82,6 +88,7 @@ Public Class FormRst0Principal
             conexao.Close()
         Catch excepcao As Exception
             MsgBox("Erro: " & excepcao.Message & vbLf & "Fonte:" & excepcao.Source & vbLf & "Detalhe:" & excepcao.StackTrace)
+            conexao.Close()
         End Try
     End Sub
 
@@ -156,12 +163,12 @@ Public Class FormRst0Principal
 
     ''' <summary>
     ''' Sets ExisteLembretes to True only when the view returns a row for this user and today's
-    ''' date. Any failure, including a connection error, leaves it False.
+    ''' date. Any failure, including a connection error, leaves it False and the connection closed.
     ''' </summary>
     Private Sub verificaQtdLembretes()
         'Determina se existem ou não lembretes dos que estão agendados para hoje 
+        Dim conn1 As New SqlConnection(conecçao)
         Try
-            Dim conn1 As New SqlConnection(conecçao)
             Dim cmd1 As New SqlCommand
             Dim reader1 As SqlDataReader
             Dim qtdLembretes As Integer
@@ -194,6 +201,7 @@ Public Class FormRst0Principal
                 conn1.Close()
         Catch excepcao As Exception
             ExisteLembretes = False
+            conn1.Close()
         End Try
     End Sub
 
@@ -218,8 +226,8 @@ Public Class FormRst0Principal
         With oCompany
             .Server = Server
 
-            ' Only these two exact strings pick a server type. Anything else shows the message and
-            ' closes the form.
+            ' Only these two exact strings pick a server type. Anything else shows the message,
+            ' closes the form and ends the load.
             If TipoSQL = "SQL 2005" Then
                 .DbServerType = SAPbobsCOM.BoDataServerTypes.dst_MSSQL2005
             ElseIf TipoSQL = "SQL 2008" Then
@@ -227,6 +235,7 @@ Public Class FormRst0Principal
             Else
                 MsgBox("Seleccione um tipo de SQL Correcto")
                 Me.Close()
+                Exit Sub
             End If
 
             .DbUserName = usersql
@@ -294,7 +303,7 @@ Public Class FormRst0Principal
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
-        Dim oCompanySair As SAPbobsCOM.Company = New SAPbobsCOM.CompanyClass
+        Dim oCompanySair As SAPbobsCOM.Company = oCompany
         oCompanySair.Disconnect()
         Application.Exit()
     End Sub

@@ -73,14 +73,16 @@ Partial Public Class FormRst1ArmExpedicao
 
 
         ' Every DI Add from here on runs in this one transaction. Each failure path rolls it
-        ' back before leaving, and it is committed only near the end, after the SQL update.
+        ' back before leaving, an error thrown on the way too, and it is committed only near the
+        ' end, after the SQL update.
         oCompany.StartTransaction()
+        Try
         Dim docf As SAPbobsCOM.Documents
         docf = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oDeliveryNotes)
         Dim SerieGuia As New Obj_RstSAP
         ' The combo text is passed without its first three characters, so "01 ABC" gives
-        ' "ABC". Text shorter than three characters makes Right throw. 15 is the DI object
-        ' type of delivery notes.
+        ' "ABC". Text shorter than three characters makes Right throw, which rolls back. 15 is
+        ' the DI object type of delivery notes.
         SerieGuia.ProcuraSerie(Class_RstGlobais.secçao, Strings.Right(ComboBoxRst2Serie.Text, Len(ComboBoxRst2Serie.Text) - 3), 15, serie)
         docf.Series = serie
         docf.CardCode = documento.CardCode
@@ -185,6 +187,8 @@ Partial Public Class FormRst1ArmExpedicao
                                 If Not item.GetByKey(reclass1) Then
                                     MsgBox("Artigo de Bonus que Pretende adicionar não existe")
                                     If oCompany.InTransaction Then oCompany.EndTransaction(SAPbobsCOM.BoWfTransOpt.wf_RollBack)
+                                    conn2LotesPendentes.Close()
+                                    conn1Lst.Close()
                                     Exit Sub
                                 End If
                                 If item.ManageBatchNumbers = SAPbobsCOM.BoYesNoEnum.tYES Then
@@ -196,6 +200,8 @@ Partial Public Class FormRst1ArmExpedicao
                                     oCompany.GetLastError(erro, mensagemsap)
                                     MsgBox("erro - " & CStr(erro) & " - " & mensagemsap)
                                     If oCompany.InTransaction Then oCompany.EndTransaction(SAPbobsCOM.BoWfTransOpt.wf_RollBack)
+                                    conn2LotesPendentes.Close()
+                                    conn1Lst.Close()
                                     Exit Sub
                                 Else
                                 End If
@@ -219,6 +225,8 @@ Partial Public Class FormRst1ArmExpedicao
                                 If Not itemReclass.GetByKey(reclass) Then
                                     MsgBox("Artigo de Bonus que pretende adicionar, não existe!")
                                     If oCompany.InTransaction Then oCompany.EndTransaction(SAPbobsCOM.BoWfTransOpt.wf_RollBack)
+                                    conn2LotesPendentes.Close()
+                                    conn1Lst.Close()
                                     Exit Sub
                                 End If
                                 ' The receipt is valued at the item's average or standard
@@ -242,6 +250,8 @@ Partial Public Class FormRst1ArmExpedicao
                                     oCompany.GetLastError(erro, mensagemsap)
                                     MsgBox("erro - " & CStr(erro) & " - " & mensagemsap)
                                     If oCompany.InTransaction Then oCompany.EndTransaction(SAPbobsCOM.BoWfTransOpt.wf_RollBack)
+                                    conn2LotesPendentes.Close()
+                                    conn1Lst.Close()
 
                                     Exit Sub
                                 Else
@@ -267,10 +277,10 @@ Partial Public Class FormRst1ArmExpedicao
 
                     myReader.Close()
                     conn2LotesPendentes.Close()
+                    ' The counter rises only for rows whose base line is open, as only those add
+                    ' a line.
+                    Integer_Contador_Contador_Repeticao += 1
                 End If
-                ' The counter rises for every view row, including rows whose base line is not
-                ' open.
-                Integer_Contador_Contador_Repeticao += 1
             Loop
         Loop While _MyReader1Lst.NextResult
 
@@ -380,6 +390,10 @@ Partial Public Class FormRst1ArmExpedicao
         MsgBox("Documento inserido com sucesso!" & vbCrLf & " Guia Entrega: " & tmpcode)
         ' The series list is reloaded after the delivery note is added.
         CarregaListaSeries()
+        Catch ex As Exception
+            If oCompany.InTransaction Then oCompany.EndTransaction(SAPbobsCOM.BoWfTransOpt.wf_RollBack)
+            MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+        End Try
 
     End Sub
     Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click

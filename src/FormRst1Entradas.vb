@@ -281,7 +281,7 @@ Partial Public Class FormRst1Entradas
             LabelRstGTIN.Text = oDocument.Lines.BarCode
             '
 
-            If LabelRstNumEntrada.Text = 0 Then
+            If LabelRstNumEntrada.Text = "0" Then
             Else
             End If
 
@@ -349,7 +349,7 @@ Partial Public Class FormRst1Entradas
             Exit Sub
         End If
 
-        If TextBoxRstQtdSSCC.Text = "" Then
+        If Not IsNumeric(TextBoxRstQtdSSCC.Text) Then
             MsgBox(" Falta inserir a Quantidade ")
             Exit Sub
         End If

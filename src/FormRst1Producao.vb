@@ -215,7 +215,7 @@ Partial Public Class FormRst1Producao
 
             FormRst0Principal.ToolStripProgressBar1.Value = 20
 
-            StockVerCmd = New SqlCommand("select StrM2003SSCCCab,intM2004LineNum, strM2004CodArtigo from USR_LorraVia_View_ConsultaSSCCLinAgrupado " & _
+            StockVerCmd = New SqlCommand("select StrM2003SSCCCab,intM2004LineNum, strM2004CodArtigo, Qtd from USR_LorraVia_View_ConsultaSSCCLinAgrupado " & _
                                      " where StrM2003SSCCCab = @sscc", StockVerCon)
             StockVerCmd.Parameters.AddWithValue("@sscc", LabelRstGeral00SSCC.Text)
 
@@ -307,6 +307,9 @@ Partial Public Class FormRst1Producao
                     StockVerCom_Lin_Lotes.Dispose()
                     StockVerCon_Lin_Lotes.Close()
 
+                Else
+                    ' Without batches the line takes the quantity the pallet used of it.
+                    oStockDoc.Lines.Quantity = Math.Round(StockVerReader("Qtd"), 5)
                 End If
 
                 t = t + 1

@@ -107,6 +107,7 @@ Public Class FormRst1Utilizadores
 
         Catch ex As System.Exception
             MsgBox("Erro: " & ex.Message & Chr(10) & "Fonte:" & ex.Source & Chr(10) & "Detalhe:" & ex.StackTrace)
+            thisConnection.Close()
 
         End Try
     End Sub
@@ -155,6 +156,7 @@ Public Class FormRst1Utilizadores
 
         Catch ex As System.Exception
             MsgBox("Erro: " & ex.Message & Chr(10) & "Fonte:" & ex.Source & Chr(10) & "Detalhe:" & ex.StackTrace)
+            thisConnectionAcesso.Close()
 
         End Try
 
@@ -304,9 +306,9 @@ Public Class FormRst1Utilizadores
         End Try
 
         Try
-            Me.TextBoxRstVoipUser.Text = myreaderutilizador("Str1001voipuser")
-            Me.TextBoxRstVoipPassword.Text = myreaderutilizador("Str1001voippassword")
-            Me.TextBoxRstVoipUser.Text = myreaderutilizador("Str1001voipuser")
+            Me.TextBoxRstVoipUser.Text = myreaderutilizador("Str1001voipuser") & ""
+            Me.TextBoxRstVoipPassword.Text = myreaderutilizador("Str1001voippassword") & ""
+            Me.TextBoxRstVoipUser.Text = myreaderutilizador("Str1001voipuser") & ""
             Me.ComboBoxRstLingua.Text = myreaderutilizador("Str1001lingua")
             Me.CheckBoxBln1001SuperUtilizador.Checked = myreaderutilizador("Bln1001SuperUtilizador")
         Catch ex As Exception

@@ -20,6 +20,7 @@ Public Class FormRst1Vinagreira
         TextBoxQtdComponente.Text = ""
         TextBoxQtdComponenteTotal.Text = ""
         LabelProdDescComponente.Text = ""
+        TextBoxCodComponente.Tag = ""
     End Sub
     ''' <summary>
     ''' Fills the component grid from the bill of materials: first the header quantity, then the
@@ -286,8 +287,8 @@ Public Class FormRst1Vinagreira
             ' to the control after the call returns.
             ConsultaDescricao(TextBoxCodArtigo.Text, Me.LabelProdDescArtigo.Text)
             ConsultaArmazemPredefenido(TextBoxCodArtigo.Text, Me.TextBoxArmazem1.Text)
-            ' Appends rows to the grid without clearing it. The grid is emptied only by
-            ' CriaDataGridView.
+            ' The grid is emptied first, so the rows listed are this item's alone.
+            CriaDataGridView()
             CarregaListaMateriais()
 
         End If
@@ -458,7 +459,7 @@ Public Class FormRst1Vinagreira
     End Sub
 
     Private Sub Button10_Click(sender As System.Object, e As System.EventArgs) Handles Button10.Click
-        If Me.TextBoxCodComponente.Text = "" Then
+        If Me.TextBoxCodComponente.Text = "" OrElse Me.TextBoxCodComponente.Tag & "" = "" Then
             Me.TextBoxCodComponente.Tag = ""
             MsgBox("Não seleccionou qual a linha a actualizar")
         Else
@@ -576,7 +577,7 @@ Public Class FormRst1Vinagreira
             Ligacao.Close()
 
         Catch ex As Exception
-
+            If Ligacao IsNot Nothing Then Ligacao.Close()
         End Try
 
     End Sub
@@ -651,13 +652,15 @@ Public Class FormRst1Vinagreira
             Ligacao.Close()
 
         Catch ex As Exception
-
+            If Ligacao IsNot Nothing Then Ligacao.Close()
         End Try
 
     End Sub
     Private Sub respondebotoesStockDepositos(sender As System.Object, e As System.EventArgs)
         Dim oBotao As Button
         oBotao = CType(sender, Button)
+        ' Lot buttons share this handler; a lot is not a warehouse, so their lot list stays.
+        If oBotao.Parent Is FlowLayoutPanel2 Then Exit Sub
         LabelDeposito.Text = oBotao.Tag
 
         ' The article comes from the hidden label set when an article button was clicked.
@@ -715,7 +718,7 @@ Public Class FormRst1Vinagreira
                 Ligacao.Close()
 
             Catch ex As Exception
-
+                If Ligacao IsNot Nothing Then Ligacao.Close()
             End Try
         Else
             Try
@@ -763,7 +766,7 @@ Public Class FormRst1Vinagreira
                 Ligacao.Close()
 
             Catch ex As Exception
-
+                If Ligacao IsNot Nothing Then Ligacao.Close()
             End Try
         End If
 
@@ -855,7 +858,7 @@ Public Class FormRst1Vinagreira
             Ligacao.Close()
 
         Catch ex As Exception
-
+            If Ligacao IsNot Nothing Then Ligacao.Close()
         End Try
     End Sub
 

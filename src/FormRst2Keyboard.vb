@@ -75,9 +75,8 @@ Public Class FormRst2Keyboard
             Exit Sub
         End If
         ' Guarded above because Substring(0, -1) throws on an empty string. In multi-line mode a
-        ' line break is two characters, so "AB" & vbCrLf (length 4) becomes "AB" & vbCr (length 3)
-        ' after one Delete, and a second press is needed to drop the CR.
-        keybString = keybString.Substring(0, keybString.Length - 1)
+        ' line break is two characters, and one Delete drops both: "AB" & vbCrLf becomes "AB".
+        keybString = keybString.Substring(0, keybString.Length - If(keybString.EndsWith(vbCrLf), 2, 1))
         Call atualizaTextBox1()
     End Sub
 

@@ -311,12 +311,12 @@ Public Class FormRst2QualidadeBA
             Do
                 Do While sqlRDR.Read() = True
                     StrBA = False
+                    FltValor = 0
+                    StrDescricao = String.Empty
+                    StrOBS = String.Empty
 
-
-
-                    ' These variables are declared outside the loop and are not reset per row. A
-                    ' NULL column in a later row therefore shows the previous row's value, and on
-                    ' the first row it shows the initial default.
+                    ' These variables are declared outside the loop. Value, description and
+                    ' observations are reset per row, so a NULL one shows empty (0 for the value).
                     Try
                         StrIntId = sqlRDR.Item("IntId")
                     Catch ex As Exception
@@ -488,9 +488,11 @@ Public Class FormRst2QualidadeBA
 
     ''' <summary>
     ''' Opening the dropdown reloads the product list and clears the selection, the parameter fields
-    ''' and both grids. LabelIdAnalise is left unchanged here, unlike in ButtonNova_Click.
+    ''' and both grids. LabelIdAnalise goes back to "0", as in ButtonNova_Click: the analysis chosen
+    ''' belongs to the product and lot it was chosen with.
     ''' </summary>
     Private Sub ComboBoxTipoProduto_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTipoProduto.DropDown
+        LabelIdAnalise.Text = "0"
         CarregaListaProdutos()
         LimpaDadosParametro()
         LimpaDadosProduto()
@@ -514,6 +516,7 @@ Public Class FormRst2QualidadeBA
     Private Sub ComboBoxTipoProduto_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTipoProduto.SelectedIndexChanged
         ' CarregaDadosProduto cuts the text to four characters again, so passing the full item
         ' would give the same code.
+        LabelIdAnalise.Text = "0"
         CarregaDadosProduto(Strings.Left(ComboBoxTipoProduto.SelectedItem, 4))
     End Sub
 
@@ -543,8 +546,8 @@ Public Class FormRst2QualidadeBA
         ' inserted first; otherwise the selected header is updated. Either way, the line insert
         ' below reads its IntIdCab from this label.
         If LabelIdAnalise.Text = "0" Then
+            Dim cnSql As New SqlConnection(Class_RstGlobais.conecçao)
             Try
-                Dim cnSql As New SqlConnection(Class_RstGlobais.conecçao)
                 Dim comando As New SqlCommand
                 comando.CommandText = "insert into USR_Galranex_M2019_QualidadeAnalisesLoteCab (StrCodTipoLote,StrLote,DtmDataHora,StrDescricao,BitBoletimAnalise,StrResposnsavel) values(@StrCodTipoLote,@StrLote,@DtmDataHora,@StrDescricao,@BitBoletimAnalise,@StrResposnsavel)"
                 comando.Parameters.AddWithValue("@StrCodTipoLote", Strings.Left(ComboBoxTipoProduto.Text, 4))
@@ -569,14 +572,15 @@ Public Class FormRst2QualidadeBA
                 ' Returning here skips the line insert, so a failed header write never leaves a
                 ' line behind.
                 MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+                cnSql.Close()
                 Return
             End Try
             ' This must run before the line insert, because the insert takes IntIdCab from
             ' LabelIdAnalise. If the lookup fails, the label stays "0".
             CarregaUltimoIdAnalise()
         Else
+            Dim cnSql As New SqlConnection(Class_RstGlobais.conecçao)
             Try
-                Dim cnSql As New SqlConnection(Class_RstGlobais.conecçao)
                 Dim comando As New SqlCommand
                 comando.CommandText = "Update USR_Galranex_M2019_QualidadeAnalisesLoteCab set StrCodTipoLote=@StrCodTipoLote ,StrLote=@StrLote,StrDescricao=@StrDescricao,BitBoletimAnalise=@BitBoletimAnalise,StrResposnsavel=@StrResposnsavel where IntId = @IntId"
                 comando.Parameters.AddWithValue("@StrCodTipoLote", Strings.Left(ComboBoxTipoProduto.Text, 4))
@@ -593,13 +597,14 @@ Public Class FormRst2QualidadeBA
 
             Catch ex As Exception
                 MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+                cnSql.Close()
                 Return
             End Try
         End If
 
 
+        Dim cnSqlLinha As New SqlConnection(Class_RstGlobais.conecçao)
         Try
-            Dim cnSql As New SqlConnection(Class_RstGlobais.conecçao)
             Dim comando As New SqlCommand
             comando.CommandText = "insert into USR_Galranex_M2020_QualidadeAnalisesLoteLin (IntIdCab,StrCodParametro,FltValor,StrDescricao,StrObs) values(@IntIdCab,@StrCodParametro,@FltValor,@StrDescricao,@StrObs)"
             comando.Parameters.AddWithValue("@IntIdCab", LabelIdAnalise.Text)
@@ -607,14 +612,15 @@ Public Class FormRst2QualidadeBA
             comando.Parameters.AddWithValue("@FltValor", modGeralII.DoubleToQuery(TextBoxValor.Text))
             comando.Parameters.AddWithValue("@StrDescricao", TextBoxDescricao.Text)
             comando.Parameters.AddWithValue("@StrObs", TextBoxObs.Text)
-            comando.Connection = cnSql
-            cnSql.Open()
+            comando.Connection = cnSqlLinha
+            cnSqlLinha.Open()
             comando.ExecuteNonQuery()
             Dim resultado As Int32 = InsereNoLog(True, comando.CommandText, False)
-            cnSql.Close()
+            cnSqlLinha.Close()
 
         Catch ex As Exception
             MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+            cnSqlLinha.Close()
             ' On failure the inputs are kept and the grids are not reloaded.
             Return
         End Try
@@ -644,6 +650,7 @@ Public Class FormRst2QualidadeBA
             ' The production lot is the lot text followed by the four-character type code. For
             ' example, lot "0105" with type "AB12" gives "0105AB12".
             TextBoxStrLote.Text = ComboBoxLote.Text & Strings.Left(ComboBoxTipoProduto.Text, 4)
+            LabelIdAnalise.Text = "0"
             CarregaGrelhaAnalises()
             CarregaGrelhaParametrosPorAnalise()
         End If
@@ -654,6 +661,7 @@ Public Class FormRst2QualidadeBA
     ''' </summary>
     Private Sub ComboBoxLote_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxLote.SelectedIndexChanged
         TextBoxStrLote.Text = ComboBoxLote.Text & Strings.Left(ComboBoxTipoProduto.Text, 4)
+        LabelIdAnalise.Text = "0"
         CarregaGrelhaAnalises()
         CarregaGrelhaParametrosPorAnalise()
     End Sub

@@ -12,9 +12,11 @@ Public Class FormRst2TranfArmazem
         End If
     End Sub
     Private Sub CarregaSSCC(ByVal SSCC As String)
+        Dim conexao As New SqlConnection(Class_RstGlobais.conecçao)
         Try
             Dim consulta As SqlCommand
-            Dim conexao As New SqlConnection(Class_RstGlobais.conecçao)
+            ' The previous pallet's values go first, so a code that matches no pallet shows none.
+            Limpavalores()
 
             conexao.Open()
             consulta = New SqlCommand("select strM2003IA_00_SSCC,strM2003ArtigoDescricao, strM2003ArtigoCodigo, fltM2003QtdActual,strM2003IA_10_Lote,strCodArmazem " & _
@@ -25,8 +27,7 @@ Public Class FormRst2TranfArmazem
             Dim THASSCC As Boolean = False
 
             ' Each field below is read in its own Try. A missing or null column leaves only that
-            ' label unchanged. When no row matches, every read fails and the labels keep the
-            ' previous pallet's values.
+            ' label empty. When no row matches, every read fails and the labels stay empty.
             leitor.Read()
             THASSCC = True
 
@@ -63,7 +64,8 @@ Public Class FormRst2TranfArmazem
             leitor.Close()
             carregaArmazens()
         Catch ex As Exception
-
+            MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+            conexao.Close()
 
         End Try
     End Sub
@@ -187,6 +189,8 @@ Public Class FormRst2TranfArmazem
         ' The destination label must be set first, because insereNaGrelha copies it into the row.
         insereNaGrelha()
         TextBoxSSCC.Text = ""
+        ' The queued pallet's values and warehouse buttons go, so it cannot be queued twice.
+        Limpavalores()
         TextBoxSSCC.Focus()
     End Sub
 
@@ -195,17 +199,14 @@ Public Class FormRst2TranfArmazem
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' The empty-queue check runs only when the SSCC box holds text.
-        If (TextBoxSSCC.Text = "") Then
-        Else
-            If (DataGridViewSSCCTransferir.Rows.Count = 1) Then
-                MsgBox("Não contem itens de Transferencia")
-                Exit Sub
-            End If
+        ' The empty-queue check runs whatever the SSCC box holds.
+        If (DataGridViewSSCCTransferir.Rows.Count = 1) Then
+            MsgBox("Não contem itens de Transferencia")
+            Exit Sub
         End If
 
         ' Commit happens only after every pallet row has been updated. A failed update shows a
-        ' message, the loop goes on, and the stock transfer is still committed.
+        ' message and rolls the stock transfer back; the queue stays, to be transferred again.
         oCompany.StartTransaction()
         Dim oStockTransfer As SAPbobsCOM.StockTransfer
         oStockTransfer = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oStockTransfer)
@@ -225,9 +226,10 @@ Public Class FormRst2TranfArmazem
                 oStockTransfer.Lines.Add()
             End If
             Dim strSSCC As String = DataGridViewSSCCTransferir.Rows(index).Cells("SSCC").Value
-            ' FromWarehouse is a document header field, so each row overwrites it and the origin
-            ' of the last queued row is the one posted.
+            ' FromWarehouse is a document header field, so each row overwrites it; each line also
+            ' takes its own row's origin, as pallets may come from different warehouses.
             oStockTransfer.FromWarehouse = DataGridViewSSCCTransferir.Rows(index).Cells("ArmOrigem").Value
+            oStockTransfer.Lines.FromWarehouseCode = DataGridViewSSCCTransferir.Rows(index).Cells("ArmOrigem").Value
             oStockTransfer.Lines.ItemCode = DataGridViewSSCCTransferir.Rows(index).Cells("CodArtigo").Value
             oStockTransfer.Lines.Quantity = DataGridViewSSCCTransferir.Rows(index).Cells("Qtd").Value
 
@@ -262,9 +264,9 @@ Public Class FormRst2TranfArmazem
 
             For index = 0 To DataGridViewSSCCTransferir.Rows.Count - 2
                 Dim strSSCC As String = DataGridViewSSCCTransferir.Rows(index).Cells("SSCC").Value
+                Dim conexao As New SqlConnection(Class_RstGlobais.conecçao)
                 Try
 
-                    Dim conexao As New SqlConnection(Class_RstGlobais.conecçao)
                     conexao.Open()
                     Dim consulta As New SqlCommand
                     consulta.Connection = conexao
@@ -288,6 +290,9 @@ Public Class FormRst2TranfArmazem
                     conexao.Close()
                 Catch ex As Exception
                     MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+                    conexao.Close()
+                    If (oCompany.InTransaction()) Then oCompany.EndTransaction(SAPbobsCOM.BoWfTransOpt.wf_RollBack)
+                    Exit Sub
                 End Try
             Next
             If (oCompany.InTransaction()) Then

@@ -45,7 +45,7 @@ Public Class FormRstTabEspecificacoesFQ
             cn.Close()
 
         Catch ex As Exception
-
+            MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
         End Try
     End Sub
 
@@ -79,7 +79,7 @@ Public Class FormRstTabEspecificacoesFQ
             cn.Close()
 
         Catch ex As Exception
-
+            MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
         End Try
     End Sub
 
@@ -151,7 +151,9 @@ Public Class FormRstTabEspecificacoesFQ
 
 
         Catch ex As Exception
-
+            ' Nothing of the record was read: the form is cleared, so a save cannot write the
+            ' fields of another record under this Id.
+            LimpaForm()
         End Try
     End Sub
 
@@ -271,8 +273,8 @@ Public Class FormRstTabEspecificacoesFQ
         If TextBoxId.Text = "" Then
 
             Dim Linhas_alteradas As Integer
+            Dim cn As New SqlConnection(Class_RstGlobais.conecçao)
             Try
-                Dim cn As New SqlConnection(Class_RstGlobais.conecçao)
                 Dim cmd As New SqlCommand
                 cmd.CommandText = "insert into USR_Galranex_T2016_EspecificacoesFQ (StrParametro,StrCodTipoLote,FltValorMin,FltValorMax,StrObs,BitBA) values(@StrParametro,@StrCodTipoLote,@FltValorMin,@FltValorMax,@StrObs,@BitBA)"
                 cmd.Parameters.AddWithValue("@StrParametro", ComboBoxParametro.Text)
@@ -294,6 +296,7 @@ Public Class FormRstTabEspecificacoesFQ
                 cn.Close()
             Catch ex As Exception
                 MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+                cn.Close()
                 Exit Sub
             End Try
             Dim Id As Integer
@@ -303,8 +306,8 @@ Public Class FormRstTabEspecificacoesFQ
 
         Else
             Dim Linhas_alteradas As Integer
+            Dim cn As New SqlConnection(Class_RstGlobais.conecçao)
             Try
-                Dim cn As New SqlConnection(Class_RstGlobais.conecçao)
                 Dim cmd As New SqlCommand
                 cmd.CommandText = "Update USR_Galranex_T2016_EspecificacoesFQ set StrParametro=@StrParametro,StrCodTipoLote= @StrCodTipoLote,FltValorMin= @FltValorMin,FltValorMax=@FltValorMax, StrObs=@StrObs, BitBA=@BitBA   where IntId = @IntId"
                 cmd.Parameters.AddWithValue("@StrParametro", ComboBoxParametro.Text)
@@ -321,6 +324,7 @@ Public Class FormRstTabEspecificacoesFQ
                 cn.Close()
             Catch ex As Exception
                 MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+                cn.Close()
                 Exit Sub
             End Try
 
@@ -405,8 +409,8 @@ Public Class FormRstTabEspecificacoesFQ
         response = MessageBox.Show("Deseja Eliminar este Item? ", "Edição Tabelas", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If response = DialogResult.Yes Then
             Dim Linhas_alteradas As Integer
+            Dim cn As New SqlConnection(Class_RstGlobais.conecçao)
             Try
-                Dim cn As New SqlConnection(Class_RstGlobais.conecçao)
                 Dim cmd As New SqlCommand
                 cmd.CommandText = "Delete from USR_Galranex_T2016_EspecificacoesFQ where IntId = @IntId"
                 cmd.Parameters.AddWithValue("@IntId", TextBoxId.Text)
@@ -418,6 +422,7 @@ Public Class FormRstTabEspecificacoesFQ
             Catch ex As Exception
 
                 MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+                cn.Close()
                 Exit Sub
             End Try
             LimpaForm()

@@ -11,8 +11,10 @@ Public Class Obj_RstRegistry
     Public Sub Verifica(ByRef Exists As Boolean)
         Exists = False
         Try
-            If Not My.Computer.Registry.CurrentUser.OpenSubKey("Software\CybeZo\LorraViaZenvilor") Is Nothing Then
+            Dim chave As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\CybeZo\LorraViaZenvilor")
+            If Not chave Is Nothing Then
                 Exists = True
+                chave.Close()
             End If
         Finally
             My.Computer.Registry.CurrentUser.Close()
@@ -50,6 +52,7 @@ Public Class Obj_RstRegistry
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CybeZo\LorraViaZenvilor\v2.0", "EtiPass", keyEtiPass)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CybeZo\LorraViaZenvilor\v2.0", "Empresa", "")
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CybeZo\LorraViaZenvilor\v2.0", "PrintDefault", KeyPrint)
+        oRegKey.Close()
 
         Class_RstGlobais.Server = KeyServidorSQL
         Class_RstGlobais.BdRst = KeyBdRst

@@ -24,8 +24,8 @@ Public Class Obj_RstSAP
     ''' <summary>
     ''' Reverses a production pallet in two postings. First a goods issue removes the pallet
     ''' quantity and its batch. Then a goods receipt returns the consumed components with their
-    ''' batches. If the issue fails, the receipt is not attempted. If the receipt fails, the issue
-    ''' stays posted.
+    ''' batches. If the pallet or its components cannot be read, or the issue fails, nothing more
+    ''' is posted. If the receipt fails, the issue stays posted.
     ''' </summary>
     Public Sub EliminaSSCCProd_SAP(ByVal sscc As String, ByRef erro As Boolean, ByRef strErro As String)
         Dim lote As String = String.Empty
@@ -48,8 +48,8 @@ Public Class Obj_RstSAP
         sqlConn1 = New SqlClient.SqlConnection(Class_RstGlobais.conecçao)
         sqlConn1.Open()
         Try
-            ' Only the first matching row is read. When the SSCC has no row, the field reads throw
-            ' and erro is set.
+            ' Only the first matching row is read. When the SSCC has no row, the field reads throw,
+            ' erro is set and nothing is posted.
             cmd1 = New SqlClient.SqlCommand("select strM2003IA_00_SSCC,strM2003ArtigoCodigo,strM2003IA_10_Lote,fltM2003QtdActual,strCodArmazem from USR_Galranex_M2003_SSCC_Cab where strM2003IA_00_SSCC = @sscc ", sqlConn1)
             cmd1.Parameters.AddWithValue("@sscc", sscc)
             reader1 = cmd1.ExecuteReader
@@ -64,10 +64,12 @@ Public Class Obj_RstSAP
         Catch ex As Exception
             erro = True
             strErro = "Erro: " & ex.Message & ControlChars.Lf & "Fonte:" & ex.Source & ControlChars.Lf & "Detalhe:" & ex.StackTrace
+            sqlConn1.Close()
+            Exit Sub
         End Try
         sqlConn1.Close()
 
-        UCase(lote)
+        lote = UCase(lote)
 
         Dim oDraft As SAPbobsCOM.Documents
         Dim oItems As SAPbobsCOM.Items
@@ -180,11 +182,14 @@ Public Class Obj_RstSAP
                         '#################################################################################################################
                         'Guardar SQL
                         '#################################################################################################################
-                        rowFoundLog2 = Class_RstGlobais.InsereNoLog(True, cmd1.CommandText, False)
+                        rowFoundLog2 = Class_RstGlobais.InsereNoLog(True, cmd2_Lotes.CommandText, False)
                         reader2_Lotes.Close()
+                    Else
+                        oDraft.Lines.Quantity = quantidade
                     End If
                 Catch x As Exception
-
+                    sqlConn2.Close()
+                    Throw
                 End Try
                 sqlConn2.Close()
 
@@ -200,6 +205,8 @@ Public Class Obj_RstSAP
         Catch ex As Exception
             erro = True
             strErro = "Erro: " & ex.Message & ControlChars.Lf & "Fonte:" & ex.Source & ControlChars.Lf & "Detalhe:" & ex.StackTrace
+            sqlConn1.Close()
+            Exit Sub
         End Try
         sqlConn1.Close()
         retCode = oDraft.Add
@@ -207,6 +214,7 @@ Public Class Obj_RstSAP
             oCompany.GetLastError(retCode, errMsg)
             MsgBox("erro - " & retCode & " - " & errMsg)
             erro = True
+            strErro = "erro - " & retCode & " - " & errMsg
             Exit Sub
         End If
 

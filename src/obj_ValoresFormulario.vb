@@ -10,10 +10,10 @@ Public Class obj_ValoresFormulario
                                              ByRef IdDepartamento As Integer, ByRef AbrevDocumento As String,
                                              ByRef descDepartamento As String)
 
+        Dim SqlConn2 As New SqlClient.SqlConnection(Class_RstGlobais.conecçao)
         Try
             'PROCURAR 'TIPO DOCUMENTO DEFEITO' POR DEFEITO
 
-            Dim SqlConn2 As New SqlClient.SqlConnection(Class_RstGlobais.conecçao)
             SqlConn2.Open()
             Dim cmd As New SqlClient.SqlCommand("select strT2010Codigo, intT2007IdDocumento, strT2007Abreviatura, intT2006IdDepartamento, strT2006Descricao FROM USR_LorraVia_view_ValoresPorDefeitoNoModulo WHERE strT2010Codigo = @CodModulo", SqlConn2)
             cmd.Parameters.AddWithValue("@CodModulo", CodModulo)
@@ -46,7 +46,7 @@ Public Class obj_ValoresFormulario
             reader.Close()
             SqlConn2.Close()
         Catch ex As Exception
-
+            SqlConn2.Close()
         End Try
 
 

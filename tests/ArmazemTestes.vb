@@ -39,8 +39,18 @@ Public Class ArmazemTestes
             Ecra.Clica(t.Button2)
             Assert.Equal({"Não contem itens de Transferencia"}, ecra.Mensagens)
 
+            ' A code of no pallet shows nothing of the pallet read before it.
+            t.TextBoxSSCC.Text = "999999999999999999"
+            Ecra.Dispara(t.TextBoxSSCC, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            Assert.Equal({"", "", ""}, {t.LabelRstCodArtigo.Text, t.LabelRstQuantidade.Text, t.LabelRstArmazemOrigem.Text})
+            Assert.Empty(Armazens(t))
+            t.TextBoxSSCC.Text = "156012340000000018"
+            Ecra.Dispara(t.TextBoxSSCC, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+
+            ' Queued once: its warehouse buttons go with it.
             Armazens(t).First(Function(b) CStr(b.Tag) = "T2").PerformClick()
             Assert.Equal(2, t.DataGridViewSSCCTransferir.Rows.Count)
+            Assert.Empty(Armazens(t))
             Ecra.Clica(t.Button2)
             Assert.Equal("T2", Consulta(Empresa, "select strCodArmazem from USR_Galranex_M2003_SSCC_Cab where strM2003IA_00_SSCC = '156012340000000018'"))
             Assert.Equal("admin", Consulta(Empresa, "select strM2003UserAlteracao from USR_Galranex_M2003_SSCC_Cab where strM2003IA_00_SSCC = '156012340000000018'"))
@@ -65,6 +75,40 @@ Public Class ArmazemTestes
             Assert.Equal("", t.LabelRstCodArtigo.Text)
             Ecra.Clica(t.Button1)
             Assert.True(t.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Transferencia_OrigensDiferentesEPaleteQueNaoMuda()
+        Configura()
+        Dados()
+        Executa(Empresa, "update USR_Galranex_M2003_SSCC_Cab set fltM2003QtdActual = 3, strCodArmazem = 'T3' where strM2003IA_00_SSCC = '156012340000000025'; update OITW set OnHand = 3 where ItemCode = 'TRF-1' and WhsCode = 'T3'")
+        Dim stock = "select string_agg(WhsCode || ' ' || OnHand, ',' order by WhsCode) from OITW where ItemCode = 'TRF-1'"
+        Using ecra As New Ecra
+            Dim t = Abre(ecra)
+            Armazens(t).First(Function(b) CStr(b.Tag) = "T2").PerformClick()
+            t.TextBoxSSCC.Text = "156012340000000025"
+            Ecra.Dispara(t.TextBoxSSCC, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            Armazens(t).First(Function(b) CStr(b.Tag) = "T2").PerformClick()
+
+            ' A pallet that cannot be moved: the error is shown, the transfer undone, the queue kept.
+            Dim transferencias = Consulta(Empresa, "select count(*) from OWTR")
+            Executa(Empresa, "alter table USR_Galranex_M2003_SSCC_Cab add constraint teste_palete_fica check (strCodArmazem <> 'T2' or strM2003IA_00_SSCC <> '156012340000000025')")
+            Try
+                Ecra.Clica(t.Button2)
+            Finally
+                Executa(Empresa, "alter table USR_Galranex_M2003_SSCC_Cab drop constraint teste_palete_fica")
+            End Try
+            Assert.Contains(ecra.Mensagens, Function(m) m.StartsWith("Erro: "))
+            Assert.Equal(transferencias, Consulta(Empresa, "select count(*) from OWTR"))
+            Assert.Equal("T1 7,T2 0,T3 3", Consulta(Empresa, stock))
+            Assert.False(Module2.oCompany.InTransaction)
+            Assert.Equal(3, t.DataGridViewSSCCTransferir.Rows.Count)
+
+            ' Transferred again: each pallet leaves its own warehouse.
+            Ecra.Clica(t.Button2)
+            Assert.Equal("T1 0,T2 10,T3 0", Consulta(Empresa, stock))
+            Assert.Equal(2L, Convert.ToInt64(Consulta(Empresa, "select count(*) from USR_Galranex_M2003_SSCC_Cab where strM2003ArtigoCodigo = 'TRF-1' and strCodArmazem = 'T2'")))
         End Using
     End Sub
 

@@ -79,6 +79,12 @@ Public Class EntradasTestes
             f.DateTimePickerRstDataValidade.Value = New Date(2027, 3, 31)
             f.ButtonRstGrava.PerformClick()
             Assert.Equal({" Falta Inserir o Numero do Documento ", " Falta inserir o Lote do Fornecedor ", " Falta inserir a Data de Validade ", " Falta inserir a Quantidade "}, ecra.Mensagens.Skip(2))
+            ' A quantity that is no number stops the save too, before the entry's header is written.
+            Dim cabecalhos = Consulta(Empresa, "select count(*) from USR_Galranex_M2001_EntradasCab")
+            f.TextBoxRstQtdSSCC.Text = "vinte"
+            f.ButtonRstGrava.PerformClick()
+            Assert.Equal(" Falta inserir a Quantidade ", ecra.Mensagens.Last())
+            Assert.Equal(cabecalhos, Consulta(Empresa, "select count(*) from USR_Galranex_M2001_EntradasCab"))
             Assert.Equal(0L, Convert.ToInt64(Consulta(Empresa, "select count(*) from USR_Galranex_M2002_EntradasLin where intM2002NumEncomenda = 9001")))
 
             f.TextBoxRstQtdSSCC.Text = "20"

@@ -32,6 +32,10 @@ Public Class ErpTestes
             Assert.Equal(1.12346, CDbl(linhas(0).Cells("Qtd").Value))
             Assert.Equal("Garrafa", linhas(0).Cells("Desc").Value)
 
+            ' A key pressed in the code box lists the components again, not twice.
+            Ecra.Dispara(lista.TextBoxRst2CodArtigo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            Assert.Equal(2, lista.DataGridViewComponentes.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
             ' An unknown code leaves the header as it was.
             lista.TextBoxRst2CodArtigo.Text = "NAO-EXISTE"
             Ecra.Dispara(lista.TextBoxRst2CodArtigo, "OnKeyDown", New KeyEventArgs(Keys.Enter))

@@ -78,8 +78,15 @@ Public Class ExpedicaoTestes
         Dim guias = CInt(Consulta(Empresa, "select count(*) from ODLN"))
         Dim saidas = CInt(Consulta(Empresa, "select count(*) from OIGE"))
         Using ecra As New Ecra
-            ' The ERP refuses an unknown pallet item: the bonus movements already added are undone too.
+            ' No series chosen: the error is shown and the transaction undone.
             Dim f = Abre(ecra)
+            Prepara(f, "PAL")
+            f.ComboBoxRst2Serie.Text = ""
+            Ecra.Clica(f.Button4)
+            Assert.Contains(ecra.Mensagens, Function(m) m.StartsWith("Erro: "))
+            Assert.False(Module2.oCompany.InTransaction)
+
+            ' The ERP refuses an unknown pallet item: the bonus movements already added are undone too.
             Prepara(f, "NAO-EXISTE")
             Ecra.Clica(f.Button4)
             Assert.Contains(ecra.Mensagens, Function(m) m.StartsWith("erro - ") AndAlso m.Contains("NAO-EXISTE"))
@@ -109,6 +116,21 @@ Public Class ExpedicaoTestes
             Ecra.Clica(f.Button10)
             Ecra.Clica(f.Button4)
             Assert.Contains("Encomenda já integrada no sistema SAP", ecra.Mensagens)
+
+            ' An order whose first shipped line is already closed: the note holds the open line alone.
+            Executa(Empresa, "delete from ORDR where DocEntry = 9102; delete from RDR1 where DocEntry = 9102;" &
+                    "insert into ORDR (DocEntry, DocNum, CardCode, CardName, Address, SlpCode, DocStatus) values (9102, 9102, 'C1', 'Cliente Um', 'Rua B', 3, 'O');" &
+                    "insert into RDR1 (DocEntry, LineNum, ItemCode, Dscription, Quantity, OpenQty, Price, WhsCode, LineStatus) values " &
+                    "(9102, 0, 'EXP-1', 'Vinagre 1L', 4, 0, 1, 'EX', 'C'), (9102, 1, 'EXP-1', 'Vinagre 1L', 3, 3, 1, 'EX', 'O');" &
+                    "delete from USR_Galranex_M2011_MovimentosExpedicao_lin where intM2011NumEncomenda = 9102;" &
+                    "insert into USR_Galranex_M2011_MovimentosExpedicao_lin (intM2011NumEncomenda, intM2011IdEncLin, strM2011SSCC, strM2011CodArtigo, strM2011LoteInterno, fltM2011QtdExpedida, bitM2011Bonus) values " &
+                    "(9102, 0, 'S5', 'EXP-1', 'LA', 4, false), (9102, 1, 'S6', 'EXP-1', 'LA', 3, false)")
+            f.TextBoxRstNumEncomenda.Text = "9102"
+            Ecra.Clica(f.Button10)
+            Ecra.Clica(f.ButtonRstGravar)
+            f.ComboBoxRst2Serie.Text = "90 GUIA"
+            Ecra.Clica(f.Button4)
+            Assert.Equal("1 EXP-1 3", Consulta(Empresa, "select string_agg(BaseLine || ' ' || ItemCode || ' ' || Quantity, ',') from DLN1 where DocEntry = (select max(DocEntry) from ODLN)"))
         End Using
     End Sub
 

@@ -88,7 +88,6 @@ Public Class LoginTestes
                     mascara = k.TextBox1.UseSystemPasswordChar
                     k.Button10.PerformClick()
                     k.ButtonDelete.PerformClick()
-                    k.ButtonDelete.PerformClick()
                     k.ButtonEnter.PerformClick()
                 End Sub)
             Ecra.ClicaRato(login.UsernameTextBox)

@@ -64,7 +64,8 @@ Public Class PrincipalTestes
     <Fact>
     Public Sub Menus_SeguemOPerfil()
         Configura()
-        Executa("FabrikamSistema", "update USR_GALRANEX_T1002AcessosMenus set BitT1002Activo = 0 where IntT1002IdPerfil = 1 and StrT1002NomeMenu in ('Arm_ConsultaStocks', 'Rec_Entradas')")
+        Executa("FabrikamSistema", "update USR_GALRANEX_T1002AcessosMenus set BitT1002Activo = 0 where IntT1002IdPerfil = 1 and StrT1002NomeMenu in ('Arm_ConsultaStocks', 'Rec_Entradas');" &
+                "insert into USR_GALRANEX_T1002AcessosMenus (IntT1002IdPerfil, StrT1002NomeMenu, BitT1002Activo) values (1, 'AnalisesFQToolStripMenuItem', false)")
         Try
             Using ecra As New Ecra
                 Dim principal = Entra(ecra, "admin", "admin")
@@ -74,9 +75,11 @@ Public Class PrincipalTestes
                 Assert.False(principal.ToolStripEntradas.Enabled)
                 Assert.True(principal.Arm_TransferenciasArmazem.Enabled)
                 Assert.True(principal.ToolStripButton11.Enabled)
+                ' A menu item under a submenu (Qualidade > Laboratório) follows the profile too.
+                Assert.False(principal.AnalisesFQToolStripMenuItem.Enabled)
             End Using
         Finally
-            Executa("FabrikamSistema", "update USR_GALRANEX_T1002AcessosMenus set BitT1002Activo = 1")
+            Executa("FabrikamSistema", "delete from USR_GALRANEX_T1002AcessosMenus where StrT1002NomeMenu = 'AnalisesFQToolStripMenuItem'; update USR_GALRANEX_T1002AcessosMenus set BitT1002Activo = 1")
         End Try
     End Sub
 
@@ -93,6 +96,18 @@ Public Class PrincipalTestes
             principal.TimerRstLembretes.Start()
             Ecra.Espera(300)
             Assert.True(principal.ToolStripButton9.Available)
+
+            ' With the view failing, each check closes its connection: none is left open.
+            Dim ligacoes = "select count(*) from pg_stat_activity where datname = '" & Empresa & "'"
+            Executa(Empresa, "alter view USR_Galranex_View_NumeroLembretesPendentes rename to lembretes_fora")
+            Try
+                Dim antes = CInt(Consulta(Empresa, ligacoes))
+                Ecra.Espera(300)
+                Assert.False(principal.ToolStripButton9.Available)
+                Assert.InRange(CInt(Consulta(Empresa, ligacoes)), 0, antes + 1)
+            Finally
+                Executa(Empresa, "alter view lembretes_fora rename to USR_Galranex_View_NumeroLembretesPendentes")
+            End Try
         End Using
         Executa(Empresa, "delete from USR_Galranex_Lembretes")
     End Sub

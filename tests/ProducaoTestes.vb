@@ -39,9 +39,14 @@ Public Class ProducaoTestes
             Botoes(v.FlowLayoutPanelArtigos).First(Function(b) CStr(b.Tag) = "VIN-A").PerformClick()
             Botoes(v.FlowLayoutPanelArtigosDeposito).Single().PerformClick()
             Assert.Contains("LA1", Botoes(v.FlowLayoutPanel2).Single().Text)
+            ' A lot's own button leaves the lots listed.
+            Ecra.Clica(Botoes(v.FlowLayoutPanel2).Single())
+            Assert.Contains("LA1", Botoes(v.FlowLayoutPanel2).Single().Text)
 
-            ' A first item loaded, then another in the same opening: the other's components are listed.
+            ' A first item loaded, then another in the same opening: the other's components are listed,
+            ' once however often Enter is pressed.
             v.TextBoxCodArtigo.Text = "VIN-2"
+            Ecra.Dispara(v.TextBoxCodArtigo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Ecra.Dispara(v.TextBoxCodArtigo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.Equal({"VIN-B|3"}, Linhas(v.DataGridViewComponentes).Select(Function(r) r.Cells("codigo").Value & "|" & r.Cells("Qtd").Value))
             ' The user clicks the grid's empty line, then the item box (which clears the order).
@@ -51,6 +56,13 @@ Public Class ProducaoTestes
             Ecra.Dispara(v.TextBoxCodArtigo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.Equal("Vinagre", v.LabelProdDescArtigo.Text)
             Assert.Equal("VN", v.TextBoxArmazem1.Text)
+            Assert.Equal({"VIN-A|0,5", "VIN-B|2"}, Linhas(v.DataGridViewComponentes).Select(Function(r) r.Cells("codigo").Value & "|" & r.Cells("Qtd").Value))
+            ' Remove, or update with a code typed in the cleared box, before any row is chosen: no row changes.
+            Ecra.Clica(v.Button6)
+            Ecra.ClicaRato(v.TextBoxCodComponente)
+            v.TextBoxCodComponente.Text = "VIN-B"
+            Ecra.Clica(v.Button10)
+            Assert.Contains("Não seleccionou qual a linha a actualizar", ecra.Mensagens)
             Assert.Equal({"VIN-A|0,5", "VIN-B|2"}, Linhas(v.DataGridViewComponentes).Select(Function(r) r.Cells("codigo").Value & "|" & r.Cells("Qtd").Value))
 
             Dim armazens As New List(Of String)
@@ -176,14 +188,40 @@ Public Class ProducaoTestes
             Assert.Equal("VIN-A LA1,VIN-B LB1", Consulta(Empresa, "select string_agg(b.ItemCode || ' ' || b.BatchNum, ',' order by b.ItemCode) from IBT1 b where b.BaseType = 59 and b.BaseEntry = " & entradaAcerto))
 
             ' An order of another warehouse: its pallet is stored there, and a component comes from
-            ' the first pallet that holds the quantity used.
-            Executa(Empresa, "update USR_Galranex_M2003_SSCC_Cab set fltM2003QtdActual = 7 where strM2003IA_00_SSCC = 'PAL-B';" &
+            ' the first pallet that holds the quantity used. That component now has no batches.
+            Executa(Empresa, "update USR_Galranex_M2003_SSCC_Cab set fltM2003QtdActual = 7 where strM2003IA_00_SSCC = 'PAL-B'; update OITM set ManBtchNum = 'N' where ItemCode = 'VIN-B';" &
                     "insert into USR_Galranex_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, fltM2003QtdActual, strCodArmazem, StrM2003Localizacao) values ('PAL-B2', 'VIN-B', 'Água', 'LB2', 500, 'VN', 'L2')")
             Preenche(p, Ordem("V2"))
             p.ButtonRstPrint.PerformClick()
             Assert.Equal("V2", Consulta(Empresa, "select strCodArmazem from USR_Galranex_M2003_SSCC_Cab where strM2003ArtigoCodigo = 'VIN-1' and strM2003IA_00_SSCC <> '" & sscc & "'"))
             Assert.Equal(7.0, Consulta(Empresa, "select fltM2003QtdActual from USR_Galranex_M2003_SSCC_Cab where strM2003IA_00_SSCC = 'PAL-B'"))
             Assert.Equal(492.0, Consulta(Empresa, "select fltM2003QtdActual from USR_Galranex_M2003_SSCC_Cab where strM2003IA_00_SSCC = 'PAL-B2'"))
+            Dim sscc2 = CStr(Consulta(Empresa, "select strM2003IA_00_SSCC from USR_Galranex_M2003_SSCC_Cab where strM2003ArtigoCodigo = 'VIN-1' and strM2003IA_00_SSCC <> '" & sscc & "'"))
+            Assert.Equal(8.0, Consulta(Empresa, "select l.Quantity from IGE1 l inner join OIGE o on o.DocEntry = l.DocEntry where o.Comments = '" & sscc2 & "' and l.ItemCode = 'VIN-B' order by o.DocEntry desc limit 1"))
+            Ecra.Espera(2500)
+
+            ' Reversing it: when its batches cannot be read no receipt is posted; done again, the
+            ' component without batches comes back with its quantity.
+            Dim entradas = Consulta(Empresa, "select count(*) from OIGN")
+            Executa(Empresa, "alter view USR_LorraVia_View_ConsultaLinhasSSCCEliminarLotes rename to lotes_fora")
+            Try
+                Call New Obj_RstSAP().EliminaSSCCProd_SAP(sscc2, erro, texto)
+            Finally
+                Executa(Empresa, "alter view lotes_fora rename to USR_LorraVia_View_ConsultaLinhasSSCCEliminarLotes")
+            End Try
+            Assert.True(erro)
+            Assert.Equal(entradas, Consulta(Empresa, "select count(*) from OIGN"))
+            Call New Obj_RstSAP().EliminaSSCCProd_SAP(sscc2, erro, texto)
+            Assert.False(erro)
+            Assert.Equal(8.0, Consulta(Empresa, "select l.Quantity from IGN1 l inner join OIGN o on o.DocEntry = l.DocEntry where o.Series = 84 and o.Comments like '%" & sscc2 & "%' and l.ItemCode = 'VIN-B' order by o.DocEntry desc limit 1"))
+
+            ' A pallet that does not exist: an error, and nothing posted.
+            ecra.Mensagens.Clear()
+            Dim saidas = Consulta(Empresa, "select count(*) from OIGE")
+            Call New Obj_RstSAP().EliminaSSCCProd_SAP("NAO-EXISTE", erro, texto)
+            Assert.True(erro)
+            Assert.Empty(ecra.Mensagens)
+            Assert.Equal(saidas, Consulta(Empresa, "select count(*) from OIGE"))
         End Using
     End Sub
 

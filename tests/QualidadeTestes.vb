@@ -66,6 +66,14 @@ Public Class QualidadeTestes
             Ecra.Dispara(q.DataGridViewListaAnalises, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
             Assert.Equal(CStr(Consulta(Empresa, "select min(IntId) from USR_Galranex_M2019_QualidadeAnalisesLoteCab")), q.LabelIdAnalise.Text)
             Assert.Equal(2, Linhas(q.DataGridViewListaParametrosAnalise).Count)
+
+            ' Another product chosen after that analysis: the parameter saved starts its own analysis.
+            Escolhe(q.ComboBoxTipoProduto, "VB01")
+            q.ComboBoxLote.Text = "0200"
+            q.ComboBoxParametro.Text = "Acidez"
+            q.TextBoxValor.Text = "5,5"
+            q.ButtonGravaParametro.PerformClick()
+            Assert.Equal("VT01 0105,VT01 0105,VB01 0200", Consulta(Empresa, "select string_agg(StrCodTipoLote || ' ' || StrLote, ',' order by IntId) from USR_Galranex_M2019_QualidadeAnalisesLoteCab"))
         End Using
     End Sub
 

@@ -16,7 +16,8 @@ Public Class UtilizadoresTestes
     <Fact>
     Public Sub Ecra_ListaUtilizadoresPerfisDetalheEMenus()
         Configura()
-        Executa("FabrikamSistema", "delete from USR_GALRANEX_T1001Utilizadores where StrT1001Login = 'maria'; insert into USR_GALRANEX_T1001Utilizadores (StrT1001Login, StrT1001Utilizador, IntT1001IdPerfil, IntT1001IdEticadata, Str1001Lingua, StrT1001Password, Str1001Email, Str1001Telefone, Str1001Telemovel, Str1001VoipUser, Str1001VoipPassword, Bln1001SuperUtilizador) values ('maria', 'Maria Silva', 1, 7, 'PT', 'm1', 'maria@exemplo.pt', '210000000', '910000000', 'voip', 'vp', true)")
+        Executa("FabrikamSistema", "delete from USR_GALRANEX_T1001Utilizadores where StrT1001Login in ('maria', 'rui');" &
+                "insert into USR_GALRANEX_T1001Utilizadores (StrT1001Login, StrT1001Utilizador, IntT1001IdPerfil, Str1001Lingua, Str1001VoipUser, Str1001VoipPassword) values ('rui', 'Rui Lopes', 1, 'EN', null, null); insert into USR_GALRANEX_T1001Utilizadores (StrT1001Login, StrT1001Utilizador, IntT1001IdPerfil, IntT1001IdEticadata, Str1001Lingua, StrT1001Password, Str1001Email, Str1001Telefone, Str1001Telemovel, Str1001VoipUser, Str1001VoipPassword, Bln1001SuperUtilizador) values ('maria', 'Maria Silva', 1, 7, 'PT', 'm1', 'maria@exemplo.pt', '210000000', '910000000', 'voip', 'vp', true)")
         Using ecra As New Ecra
             Dim principal As FormRst0Principal = Nothing
             Dim f = Abre(ecra, principal)
@@ -27,6 +28,10 @@ Public Class UtilizadoresTestes
                          {f.TextBoxRstNomeUtilizador.Text, f.TextBoxRstLogin.Text, f.TextBoxRstPassword.Text, f.ComboBoxRstIDPerfil.Text, f.ComboBoxRstLingua.Text,
                           f.TextBoxRstIDEticadata.Text, f.TextBoxRstEmail.Text, f.TextBoxRstTelefone.Text, f.TextBoxRstTelemovel.Text, f.TextBoxRstVoipUser.Text, f.TextBoxRstVoipPassword.Text})
             Assert.True(f.CheckBoxBln1001SuperUtilizador.Checked)
+            ' A user with no VoIP account shows his own language and rights, not the last user's.
+            Escolhe(f.DataGridViewRstUtilizadores, "StrT1001Login", "rui")
+            Assert.Equal({"", "EN"}, {f.TextBoxRstVoipUser.Text, f.ComboBoxRstLingua.Text})
+            Assert.False(f.CheckBoxBln1001SuperUtilizador.Checked)
 
             f.TabControlRstUtilizadores.SelectedTab = f.TabPage2RstUtilizadores
             Escolhe(f.DataGridViewRstPerfis, "StrT1003NomePerfil", "Administrador")

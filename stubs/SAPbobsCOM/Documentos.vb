@@ -79,6 +79,7 @@ Namespace SAPbobsCOM
         Public Property Quantity As Double
         Public Property Price As Double
         Public Property WarehouseCode As String
+        Public Property FromWarehouseCode As String
         Public Property BaseType As Integer
         Public Property BaseEntry As Integer
         Public Property BaseLine As Integer
@@ -242,7 +243,7 @@ Namespace SAPbobsCOM
                                     Tipo, entrada, i, l.ItemCode, lote.BatchNumber, l.WarehouseCode, lote.Quantity, If(lote.ExpiryDate = Nothing, Nothing, CObj(lote.ExpiryDate)))
                 Next
                 If Origem IsNot Nothing Then
-                    MoveStock(Empresa, l.ItemCode, Origem, -l.Quantity, lotes)
+                    MoveStock(Empresa, l.ItemCode, If(l.FromWarehouseCode, Origem), -l.Quantity, lotes)
                     MoveStock(Empresa, l.ItemCode, l.WarehouseCode, l.Quantity, lotes)
                 ElseIf Sinal(Tipo) <> 0 Then
                     MoveStock(Empresa, l.ItemCode, l.WarehouseCode, Sinal(Tipo) * l.Quantity, lotes)
@@ -292,7 +293,10 @@ Namespace SAPbobsCOM
         End Sub
     End Class
 
-    ''' <summary>A stock transfer: its lines go from FromWarehouse to their own warehouse.</summary>
+    ''' <summary>
+    ''' A stock transfer: its lines go from their FromWarehouseCode, else from FromWarehouse, to
+    ''' their own warehouse.
+    ''' </summary>
     Public Class StockTransfer
         Inherits Documents
         Public Property FromWarehouse As String
