@@ -51,12 +51,8 @@ Module Class_RstGlobais
         actualizaConecao()
     End Sub
 
-    Public Sub actualizaConecao()
-        acturalizaconecçao()
-    End Sub
-
     ''' <summary>Builds conecçao (catalog BDados) and conecçaolog (catalog BDLog) on Server.</summary>
-    Public Sub acturalizaconecçao()
+    Public Sub actualizaConecao()
         Dim ligacao As New SqlConnectionStringBuilder
         ligacao.DataSource = Server
         ligacao.UserID = usersql

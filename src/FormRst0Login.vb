@@ -86,7 +86,7 @@ Public Class FormRst0Login
             con1.Close()
 
         End Try
-        acturalizaconecçao()
+        actualizaConecao()
 
     End Function
 

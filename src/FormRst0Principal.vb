@@ -215,7 +215,7 @@ Public Class FormRst0Principal
         Else
             Me.ToolStripToutch.Checked = True
         End If
-        acturalizaconecçao()
+        actualizaConecao()
 
         '
         '                           |                         CONEXAO AO SAP                                |
