@@ -81,9 +81,8 @@ Partial Public Class FormRst1ArmExpedicao
         docf = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oDeliveryNotes)
         Dim SerieGuia As New Obj_RstSAP
         ' The combo text is passed without its first three characters, so "01 ABC" gives
-        ' "ABC". Text shorter than three characters makes Right throw, which rolls back. 15 is
-        ' the DI object type of delivery notes.
-        SerieGuia.ProcuraSerie(Class_RstGlobais.secçao, Strings.Right(ComboBoxRst2Serie.Text, Len(ComboBoxRst2Serie.Text) - 3), 15, serie)
+        ' "ABC". Text shorter than three characters makes Right throw, which rolls back.
+        SerieGuia.ProcuraSerie(Class_RstGlobais.secçao, Strings.Right(ComboBoxRst2Serie.Text, Len(ComboBoxRst2Serie.Text) - 3), SAPbobsCOM.BoObjectTypes.oDeliveryNotes, serie)
         docf.Series = serie
         docf.CardCode = documento.CardCode
         docf.ShipToCode = documento.ShipToCode
@@ -169,13 +168,13 @@ Partial Public Class FormRst1ArmExpedicao
 
                                 Dim documento1 As SAPbobsCOM.Documents
                                 ' A bonus batch is first taken out of the "0" item as a goods
-                                ' issue (object type 60). It is then received into the sold
-                                ' item below, so the delivery can draw it from there.
+                                ' issue. It is then received into the sold item below, so the
+                                ' delivery can draw it from there.
                                 documento1 = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oInventoryGenExit)
                                 Dim record As SAPbobsCOM.Recordset = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
 
                                 Dim SerieReclass As New Obj_RstSAP
-                                SerieReclass.ProcuraSerie(Class_RstGlobais.secçao, "BONUS", 60, serieBonus)
+                                SerieReclass.ProcuraSerie(Class_RstGlobais.secçao, "BONUS", SAPbobsCOM.BoObjectTypes.oInventoryGenExit, serieBonus)
                                 documento1.Series = serieBonus
                                 documento1.DocDate = Today
                                 documento1.Lines.Quantity = QuantidadeExpedida
@@ -210,12 +209,12 @@ Partial Public Class FormRst1ArmExpedicao
                                 Dim reclass As String
                                 reclass = documento.Lines.ItemCode
 
-                                ' This is the goods receipt (object type 59) that puts the
-                                ' same quantity and batch into the sold item.
+                                ' This is the goods receipt that puts the same quantity and
+                                ' batch into the sold item.
                                 docReclass = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oInventoryGenEntry)
                                 Dim SerieReclass1 As New Obj_RstSAP
 
-                                SerieReclass1.ProcuraSerie(Class_RstGlobais.secçao, "BONUS", 59, seriefac)
+                                SerieReclass1.ProcuraSerie(Class_RstGlobais.secçao, "BONUS", SAPbobsCOM.BoObjectTypes.oInventoryGenEntry, seriefac)
                                 docReclass.Series = seriefac
                                 docReclass.DocDate = Today
                                 docReclass.Lines.Quantity = QuantidadeExpedida

@@ -368,8 +368,7 @@ Partial Public Class FormRst1Entradas
         '
         Respostaetiqueta = MessageBox.Show("Deseja Etiqueta Pequena Para Rotulos?", "Escolha a Etiqueta", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning)
 
-        ' YesNoCancel returns 6 for Yes, 7 for No and 2 for Cancel. Cancel stops before anything
-        ' is written; Yes picks the small label and No the large one.
+        ' Cancel stops before anything is written; Yes picks the small label and No the large one.
         If Respostaetiqueta = vbCancel Then
             Exit Sub
         End If
@@ -420,7 +419,7 @@ Partial Public Class FormRst1Entradas
         ''ultima opção maior que no copia dos racius
         Select Case Respostaetiqueta
             'Caso Resposta == 6 Para Etiquetas Pequenas 
-            Case 6
+            Case vbYes
                 ''Etiqueta2
                 FormRst9Etiqueta2.LabelRstCodBarSSCC.Text = ""
                 FormRst9Etiqueta2.AxBarCodeSSCC.DataToEncode = ""

@@ -191,9 +191,8 @@ Partial Public Class FormRst1Producao
             oStockDoc.DocDate = Date.Today
 
             Dim oMovSAP As New Obj_RstSAP
-            ' 60 is the goods issue object type. The series found for this section and object type
-            ' is returned in Sql.
-            oMovSAP.ProcuraSerie(Class_RstGlobais.secçao, "PROD", 60, Sql)
+            ' The goods issue series found for this section is returned in Sql.
+            oMovSAP.ProcuraSerie(Class_RstGlobais.secçao, "PROD", SAPbobsCOM.BoObjectTypes.oInventoryGenExit, Sql)
             oStockDoc.Series = Sql
             ' The pallet code goes into the document comments so that, once the document is added,
             ' its Comments read back from OIGE can confirm that the new key belongs to this
@@ -247,9 +246,8 @@ Partial Public Class FormRst1Producao
                 ArtigoSSCC = oProduction.Lines.ItemNo
 
                 oStockDoc.Lines.BaseEntry = oProduction.AbsoluteEntry
-                ' 202 is the production order object type, so each issue line is tied to the order
-                ' line given in BaseLine.
-                oStockDoc.Lines.BaseType = 202
+                ' Each issue line is tied to the production order line given in BaseLine.
+                oStockDoc.Lines.BaseType = SAPbobsCOM.BoObjectTypes.oProductionOrders
                 oStockDoc.Lines.BaseLine = oProduction.Lines.LineNumber
 
 
@@ -443,16 +441,15 @@ Partial Public Class FormRst1Producao
             'ENTRADA NO ARMAZÉM.............
 
             Dim oprodAcab As New Obj_RstSAP
-            ' 59 is the goods receipt object type, so the receipt takes its own series for the
-            ' same section.
-            oprodAcab.ProcuraSerie(Class_RstGlobais.secçao, "PROD", 59, Sql2)
+            ' The goods receipt takes its own series for the same section.
+            oprodAcab.ProcuraSerie(Class_RstGlobais.secçao, "PROD", SAPbobsCOM.BoObjectTypes.oInventoryGenEntry, Sql2)
             docEntrada.Series = Sql2
 
             ' The entered quantity is used both as the line quantity and as the quantity of its
             ' single batch, so the two always match.
             docEntrada.Lines.Quantity = TextBoxRst2Qtd.Text
             docEntrada.Lines.BaseEntry = oProduction.AbsoluteEntry
-            docEntrada.Lines.BaseType = 202
+            docEntrada.Lines.BaseType = SAPbobsCOM.BoObjectTypes.oProductionOrders
 
 
             ' The receipt lot is stored in upper case, like the lot saved with GravaLote and the

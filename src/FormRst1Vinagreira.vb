@@ -167,7 +167,7 @@ Public Class FormRst1Vinagreira
 
 
         Dim vNumeroDaSerie As Integer
-        ' This is the DI object type number for production orders, the same 202 passed to
+        ' This is the DI object type number for production orders, the type passed to
         ' ProcuraSerie when saving.
         Dim vTipoObjecto As String = "202"
         Dim valorSerie As String = Class_RstGlobais.secçao
@@ -349,7 +349,7 @@ Public Class FormRst1Vinagreira
             ' Drops the first three characters of the series name. A 10-character name keeps its
             ' last 7. Names shorter than 3 characters make Right raise an exception.
             serieString = Microsoft.VisualBasic.Right(serieString, Len(ComboBoxSeries.Text) - 3) ' retira os numeros da serie
-            Options.ProcuraSerie(Class_RstGlobais.secçao, serieString, 202, Serie)
+            Options.ProcuraSerie(Class_RstGlobais.secçao, serieString, SAPbobsCOM.BoObjectTypes.oProductionOrders, Serie)
 
             ordemFabric.Series = Serie
             ordemFabric.ProductionOrderStatus = SAPbobsCOM.BoProductionOrderStatusEnum.boposPlanned

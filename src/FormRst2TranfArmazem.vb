@@ -213,7 +213,7 @@ Public Class FormRst2TranfArmazem
         Dim ObjSerie As Obj_RstSAP
         ObjSerie = New Obj_RstSAP
         Dim nserie As Integer
-        ObjSerie.ProcuraSerie(Class_RstGlobais.secçao, "PRIMA", 67, nserie)
+        ObjSerie.ProcuraSerie(Class_RstGlobais.secçao, "PRIMA", SAPbobsCOM.BoObjectTypes.oStockTransfer, nserie)
         oStockTransfer.Series = nserie
 
         ' The grid keeps its empty new-row placeholder as the last row, so only rows 0 to Count -

@@ -83,7 +83,7 @@ Public Class Obj_RstSAP
         Dim ObjCom As New Obj_RstSAP
 
         'SERIE ENTRADA
-        ObjCom.ProcuraSerie(Class_RstGlobais.secçao, "ACERT", 60, SerieEntrada)
+        ObjCom.ProcuraSerie(Class_RstGlobais.secçao, "ACERT", SAPbobsCOM.BoObjectTypes.oInventoryGenExit, SerieEntrada)
         oDraft.Series = SerieEntrada
 
         'LOTE ENTRADA
@@ -119,7 +119,7 @@ Public Class Obj_RstSAP
 
         'SERIE SAIDA
         oDraft = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oInventoryGenEntry)
-        ObjCom.ProcuraSerie(Class_RstGlobais.secçao, "ACERT", 59, SerieEntrada)
+        ObjCom.ProcuraSerie(Class_RstGlobais.secçao, "ACERT", SAPbobsCOM.BoObjectTypes.oInventoryGenEntry, SerieEntrada)
         oDraft.Series = SerieEntrada
 
         'DATA DO DOCUMENTO
