@@ -37,7 +37,7 @@ Partial Class FormRst0Login
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.TextBoxRstPC = New System.Windows.Forms.TextBox
-        Me.ComboBoxRstsERVIDOR = New System.Windows.Forms.ComboBox
+        Me.ComboBoxRstServidor = New System.Windows.Forms.ComboBox
         Me.ComboBoxRstBd = New System.Windows.Forms.ComboBox
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Label5 = New System.Windows.Forms.Label
@@ -164,14 +164,14 @@ Partial Class FormRst0Login
         Me.TextBoxRstPC.TabIndex = 10
         Me.TextBoxRstPC.Text = "."
         '
-        'ComboBoxRstsERVIDOR
+        'ComboBoxRstServidor
         '
-        Me.ComboBoxRstsERVIDOR.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ComboBoxRstsERVIDOR.FormattingEnabled = True
-        Me.ComboBoxRstsERVIDOR.Location = New System.Drawing.Point(103, 9)
-        Me.ComboBoxRstsERVIDOR.Name = "ComboBoxRstsERVIDOR"
-        Me.ComboBoxRstsERVIDOR.Size = New System.Drawing.Size(285, 21)
-        Me.ComboBoxRstsERVIDOR.TabIndex = 11
+        Me.ComboBoxRstServidor.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBoxRstServidor.FormattingEnabled = True
+        Me.ComboBoxRstServidor.Location = New System.Drawing.Point(103, 9)
+        Me.ComboBoxRstServidor.Name = "ComboBoxRstServidor"
+        Me.ComboBoxRstServidor.Size = New System.Drawing.Size(285, 21)
+        Me.ComboBoxRstServidor.TabIndex = 11
         '
         'ComboBoxRstBd
         '
@@ -372,7 +372,7 @@ Partial Class FormRst0Login
         Me.Panel2.Controls.Add(Me.ComboBoxRstSqlUser)
         Me.Panel2.Controls.Add(Me.ComboBoxRstExercício)
         Me.Panel2.Controls.Add(Me.Label6)
-        Me.Panel2.Controls.Add(Me.ComboBoxRstsERVIDOR)
+        Me.Panel2.Controls.Add(Me.ComboBoxRstServidor)
         Me.Panel2.Controls.Add(Me.ComboBoxRstBd)
         Me.Panel2.Location = New System.Drawing.Point(3, 46)
         Me.Panel2.Name = "Panel2"
@@ -593,7 +593,7 @@ Partial Class FormRst0Login
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents TextBoxRstPC As System.Windows.Forms.TextBox
-    Friend WithEvents ComboBoxRstsERVIDOR As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxRstServidor As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBoxRstBd As System.Windows.Forms.ComboBox
     Friend WithEvents TecladoToutch As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

@@ -17,7 +17,7 @@ Public Class FormRst0Login
         login = UsernameTextBox.Text
         senha = PasswordTextBox.Text
         BDados = ComboBoxRstBd.Text
-        Server = ComboBoxRstsERVIDOR.Text
+        Server = ComboBoxRstServidor.Text
         GlobalUtilizador = login
 
         ' Conecção com a base de dados
@@ -46,7 +46,7 @@ Public Class FormRst0Login
 
                 ClassregistryDbDados = New Obj_RstRegistry
 
-                ClassregistryDbDados.ActualizaBase(ComboBoxRstsERVIDOR.Text, ComboBoxRstBd.Text, ComboBoxRstExercício.Text, ComboBoxRstSessao.Text, ComboBoxRstSistema.Text, ComboBoxRstSqlUser.Text, TextBoxRstSqlPass.Text, TextBoxRstRegCodipor.Text, TextBoxRstPaisEan.Text, "FabrikamSistema", ComboBoxRstEtiUser.Text, TextBoxRstEtiPass.Text, TextBoxPrint.Text)
+                ClassregistryDbDados.ActualizaBase(ComboBoxRstServidor.Text, ComboBoxRstBd.Text, ComboBoxRstExercício.Text, ComboBoxRstSessao.Text, ComboBoxRstSistema.Text, ComboBoxRstSqlUser.Text, TextBoxRstSqlPass.Text, TextBoxRstRegCodipor.Text, TextBoxRstPaisEan.Text, "FabrikamSistema", ComboBoxRstEtiUser.Text, TextBoxRstEtiPass.Text, TextBoxPrint.Text)
 
 
                 rstreadetic.Read()
@@ -138,7 +138,7 @@ Public Class FormRst0Login
 
     Sub PreencheComboboxServidores()
         actualizaConecao()
-        ComboBoxRstsERVIDOR.Items.Add(Server)
+        ComboBoxRstServidor.Items.Add(Server)
 
         LabelRstBD.Text = BDados
         LabelRstServer.Text = Server
@@ -197,14 +197,14 @@ Public Class FormRst0Login
         ComboBoxRstSqlUser.Text = usersql
         ComboBoxRstSistema.Text = Sistema
         ComboBoxRstSessao.Text = secçao
-        ComboBoxRstsERVIDOR.Text = Server
+        ComboBoxRstServidor.Text = Server
         ComboBoxRstExercício.Text = BdRst
         ComboBoxRstBd.Text = BDados
         ComboBoxRstEtiUser.Text = GlobalUtilizadoreticadata
         TextBoxRstEtiPass.Text = GlobalPassEticadata
         LabelRstBD.Text = ComboBoxRstBd.Text
         LabelRstExercicio.Text = ComboBoxRstExercício.Text
-        LabelRstServer.Text = ComboBoxRstsERVIDOR.Text
+        LabelRstServer.Text = ComboBoxRstServidor.Text
         LabelRstSessao.Text = ComboBoxRstSessao.Text
         TextBoxPrint.Text = Impressora
 
@@ -317,28 +317,28 @@ Public Class FormRst0Login
 
     End Sub
 
-    Private Sub ComboBoxRstsERVIDOR_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBoxRstsERVIDOR.MouseClick
+    Private Sub ComboBoxRstsERVIDOR_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBoxRstServidor.MouseClick
 
         If Teclado = True Then
 
             Dim frm2 As New FormRst2Keyboard
-            frm2.keybString = ComboBoxRstsERVIDOR.Text
+            frm2.keybString = ComboBoxRstServidor.Text
             frm2.ShowDialog()
-            ComboBoxRstsERVIDOR.Text = frm2.keybString
+            ComboBoxRstServidor.Text = frm2.keybString
 
 
         End If
 
     End Sub
 
-    Private Sub ComboBoxRstsERVIDOR_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxRstsERVIDOR.SelectedValueChanged
-        Server = ComboBoxRstsERVIDOR.Text
+    Private Sub ComboBoxRstsERVIDOR_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxRstServidor.SelectedValueChanged
+        Server = ComboBoxRstServidor.Text
         LabelRstBD.Text = BDados
         LabelRstServer.Text = Server
 
         preenchecomboboxbd()
         ComboBoxRstBd.Text = BDados
-        ComboBoxRstsERVIDOR.Text = Server
+        ComboBoxRstServidor.Text = Server
     End Sub
 
     Private Sub ComboBoxRstBd_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBoxRstBd.MouseClick
@@ -371,10 +371,10 @@ Public Class FormRst0Login
         If sta = False Then
 
             'New Data
-            classregistry.NovaBase(ComboBoxRstsERVIDOR.Text, ComboBoxRstBd.Text, ComboBoxRstExercício.Text, ComboBoxRstSessao.Text, ComboBoxRstSistema.Text, ComboBoxRstSqlUser.Text, TextBoxRstSqlPass.Text, TextBoxRstRegCodipor.Text, TextBoxRstPaisEan.Text, "FabrikamSistema", ComboBoxRstEtiUser.Text, TextBoxRstEtiPass.Text, TextBoxPrint.Text)
+            classregistry.NovaBase(ComboBoxRstServidor.Text, ComboBoxRstBd.Text, ComboBoxRstExercício.Text, ComboBoxRstSessao.Text, ComboBoxRstSistema.Text, ComboBoxRstSqlUser.Text, TextBoxRstSqlPass.Text, TextBoxRstRegCodipor.Text, TextBoxRstPaisEan.Text, "FabrikamSistema", ComboBoxRstEtiUser.Text, TextBoxRstEtiPass.Text, TextBoxPrint.Text)
 
         Else
-            classregistry.ActualizaBase(ComboBoxRstsERVIDOR.Text, ComboBoxRstBd.Text, ComboBoxRstExercício.Text, ComboBoxRstSessao.Text, ComboBoxRstSistema.Text, ComboBoxRstSqlUser.Text, TextBoxRstSqlPass.Text, TextBoxRstRegCodipor.Text, TextBoxRstPaisEan.Text, "FabrikamSistema", ComboBoxRstEtiUser.Text, TextBoxRstEtiPass.Text, TextBoxPrint.Text)
+            classregistry.ActualizaBase(ComboBoxRstServidor.Text, ComboBoxRstBd.Text, ComboBoxRstExercício.Text, ComboBoxRstSessao.Text, ComboBoxRstSistema.Text, ComboBoxRstSqlUser.Text, TextBoxRstSqlPass.Text, TextBoxRstRegCodipor.Text, TextBoxRstPaisEan.Text, "FabrikamSistema", ComboBoxRstEtiUser.Text, TextBoxRstEtiPass.Text, TextBoxPrint.Text)
 
         End If
         Panel2.Visible = False

@@ -36,7 +36,7 @@ Partial Class FormRst1ArmExpedicao
         Me.LabelRstGeralArmazem = New System.Windows.Forms.Label
         Me.Label24 = New System.Windows.Forms.Label
         Me.Label17 = New System.Windows.Forms.Label
-        Me.LabeRstGerallQuantAnulada = New System.Windows.Forms.Label
+        Me.LabelRstGeralQuantAnulada = New System.Windows.Forms.Label
         Me.Label26 = New System.Windows.Forms.Label
         Me.LabelRstGeralQtdSat = New System.Windows.Forms.Label
         Me.Label27 = New System.Windows.Forms.Label
@@ -162,7 +162,7 @@ Partial Class FormRst1ArmExpedicao
         Me.LabelRstObs = New System.Windows.Forms.Label
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.LabelRstCodigoPostal = New System.Windows.Forms.Label
-        Me.LabelrstEstado = New System.Windows.Forms.Label
+        Me.LabelRstEstado = New System.Windows.Forms.Label
         Me.LabelRstMoradaLin2 = New System.Windows.Forms.Label
         Me.LabelRstMoradaLin1 = New System.Windows.Forms.Label
         Me.LabelRstNumCliente = New System.Windows.Forms.Label
@@ -174,7 +174,7 @@ Partial Class FormRst1ArmExpedicao
         Me.LabelRstSSCCCab = New System.Windows.Forms.Label
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
         Me.Panel4 = New System.Windows.Forms.Panel
-        Me.LabelRslDescricao = New System.Windows.Forms.Label
+        Me.LabelRstDescricao = New System.Windows.Forms.Label
         Me.LabelRstCodArtigo = New System.Windows.Forms.Label
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel
         Me.ButtonRstSair = New System.Windows.Forms.Button
@@ -487,7 +487,7 @@ Partial Class FormRst1ArmExpedicao
         Me.GroupBox1.Controls.Add(Me.LabelRstGeralArmazem)
         Me.GroupBox1.Controls.Add(Me.Label24)
         Me.GroupBox1.Controls.Add(Me.Label17)
-        Me.GroupBox1.Controls.Add(Me.LabeRstGerallQuantAnulada)
+        Me.GroupBox1.Controls.Add(Me.LabelRstGeralQuantAnulada)
         Me.GroupBox1.Controls.Add(Me.Label26)
         Me.GroupBox1.Controls.Add(Me.LabelRstGeralQtdSat)
         Me.GroupBox1.Controls.Add(Me.Label27)
@@ -576,14 +576,14 @@ Partial Class FormRst1ArmExpedicao
         Me.Label17.TabIndex = 1
         Me.Label17.Text = "ArtigoId:"
         '
-        'LabeRstGerallQuantAnulada
+        'LabelRstGeralQuantAnulada
         '
-        Me.LabeRstGerallQuantAnulada.AutoSize = True
-        Me.LabeRstGerallQuantAnulada.Location = New System.Drawing.Point(58, 110)
-        Me.LabeRstGerallQuantAnulada.Name = "LabeRstGerallQuantAnulada"
-        Me.LabeRstGerallQuantAnulada.Size = New System.Drawing.Size(13, 13)
-        Me.LabeRstGerallQuantAnulada.TabIndex = 2
-        Me.LabeRstGerallQuantAnulada.Text = "0"
+        Me.LabelRstGeralQuantAnulada.AutoSize = True
+        Me.LabelRstGeralQuantAnulada.Location = New System.Drawing.Point(58, 110)
+        Me.LabelRstGeralQuantAnulada.Name = "LabelRstGeralQuantAnulada"
+        Me.LabelRstGeralQuantAnulada.Size = New System.Drawing.Size(13, 13)
+        Me.LabelRstGeralQuantAnulada.TabIndex = 2
+        Me.LabelRstGeralQuantAnulada.Text = "0"
         '
         'Label26
         '
@@ -1867,7 +1867,7 @@ Partial Class FormRst1ArmExpedicao
         'Panel2
         '
         Me.Panel2.Controls.Add(Me.LabelRstCodigoPostal)
-        Me.Panel2.Controls.Add(Me.LabelrstEstado)
+        Me.Panel2.Controls.Add(Me.LabelRstEstado)
         Me.Panel2.Controls.Add(Me.LabelRstMoradaLin2)
         Me.Panel2.Controls.Add(Me.LabelRstMoradaLin1)
         Me.Panel2.Controls.Add(Me.LabelRstNumCliente)
@@ -1887,14 +1887,14 @@ Partial Class FormRst1ArmExpedicao
         Me.LabelRstCodigoPostal.TabIndex = 3
         Me.LabelRstCodigoPostal.Text = "Codigo Postal"
         '
-        'LabelrstEstado
+        'LabelRstEstado
         '
-        Me.LabelrstEstado.Location = New System.Drawing.Point(319, 37)
-        Me.LabelrstEstado.Name = "LabelrstEstado"
-        Me.LabelrstEstado.Size = New System.Drawing.Size(59, 13)
-        Me.LabelrstEstado.TabIndex = 5
-        Me.LabelrstEstado.Text = "Portugal"
-        Me.LabelrstEstado.Visible = False
+        Me.LabelRstEstado.Location = New System.Drawing.Point(319, 37)
+        Me.LabelRstEstado.Name = "LabelRstEstado"
+        Me.LabelRstEstado.Size = New System.Drawing.Size(59, 13)
+        Me.LabelRstEstado.TabIndex = 5
+        Me.LabelRstEstado.Text = "Portugal"
+        Me.LabelRstEstado.Visible = False
         '
         'LabelRstMoradaLin2
         '
@@ -2005,23 +2005,23 @@ Partial Class FormRst1ArmExpedicao
         Me.Panel4.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Panel4.BackColor = System.Drawing.Color.AliceBlue
-        Me.Panel4.Controls.Add(Me.LabelRslDescricao)
+        Me.Panel4.Controls.Add(Me.LabelRstDescricao)
         Me.Panel4.Controls.Add(Me.LabelRstCodArtigo)
         Me.Panel4.Location = New System.Drawing.Point(3, 437)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(708, 38)
         Me.Panel4.TabIndex = 22
         '
-        'LabelRslDescricao
+        'LabelRstDescricao
         '
-        Me.LabelRslDescricao.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.LabelRstDescricao.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.LabelRslDescricao.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelRslDescricao.Location = New System.Drawing.Point(119, 5)
-        Me.LabelRslDescricao.Name = "LabelRslDescricao"
-        Me.LabelRslDescricao.Size = New System.Drawing.Size(585, 31)
-        Me.LabelRslDescricao.TabIndex = 0
-        Me.LabelRslDescricao.Text = "Descrição"
+        Me.LabelRstDescricao.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelRstDescricao.Location = New System.Drawing.Point(119, 5)
+        Me.LabelRstDescricao.Name = "LabelRstDescricao"
+        Me.LabelRstDescricao.Size = New System.Drawing.Size(585, 31)
+        Me.LabelRstDescricao.TabIndex = 0
+        Me.LabelRstDescricao.Text = "Descrição"
         '
         'LabelRstCodArtigo
         '
@@ -2260,7 +2260,7 @@ Partial Class FormRst1ArmExpedicao
     Friend WithEvents LabelRstGeralArmazem As System.Windows.Forms.Label
     Friend WithEvents Label24 As System.Windows.Forms.Label
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents LabeRstGerallQuantAnulada As System.Windows.Forms.Label
+    Friend WithEvents LabelRstGeralQuantAnulada As System.Windows.Forms.Label
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents LabelRstGeralQtdSat As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label
@@ -2367,7 +2367,7 @@ Partial Class FormRst1ArmExpedicao
     Friend WithEvents LabelRstObs As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents LabelRstCodigoPostal As System.Windows.Forms.Label
-    Friend WithEvents LabelrstEstado As System.Windows.Forms.Label
+    Friend WithEvents LabelRstEstado As System.Windows.Forms.Label
     Friend WithEvents LabelRstMoradaLin2 As System.Windows.Forms.Label
     Friend WithEvents LabelRstMoradaLin1 As System.Windows.Forms.Label
     Friend WithEvents LabelRstNumCliente As System.Windows.Forms.Label
@@ -2376,7 +2376,7 @@ Partial Class FormRst1ArmExpedicao
     Friend WithEvents Button12 As System.Windows.Forms.Button
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents LabelRslDescricao As System.Windows.Forms.Label
+    Friend WithEvents LabelRstDescricao As System.Windows.Forms.Label
     Friend WithEvents LabelRstCodArtigo As System.Windows.Forms.Label
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents ButtonRstSair As System.Windows.Forms.Button

@@ -454,7 +454,7 @@ Partial Public Class FormRst1ArmExpedicao
     ' Clears the customer's labels.
     Private Sub limpaValoresDocumento()
         LabelRstCodigoPostal.Text = ""
-        LabelrstEstado.Text = ""
+        LabelRstEstado.Text = ""
         LabelRstMoradaLin2.Text = ""
         LabelRstMoradaLin1.Text = ""
         LabelRstNumCliente.Text = 0
@@ -469,7 +469,7 @@ Partial Public Class FormRst1ArmExpedicao
         LabelRstQtdEnc.Text = 0
         LabelRstStockSSCCAberto.Text = 0
         LabelRstStockArm.Text = 0
-        LabelRslDescricao.Text = ""
+        LabelRstDescricao.Text = ""
         LabelRstCodArtigo.Text = ""
     End Sub
 
@@ -502,7 +502,7 @@ Partial Public Class FormRst1ArmExpedicao
     Private Sub LimpaValoresGeralSSCCMistoLin()
         LabelRstGeralIdLinhaBonus.Text = 0
         LabelRstGeralArmazem.Text = 0
-        LabeRstGerallQuantAnulada.Text = 0
+        LabelRstGeralQuantAnulada.Text = 0
         LabelRstGeralQtdSat.Text = 0
         LabelRstGeralQtdPend.Text = 0
         LabelRstGeralIdLinha.Text = 0

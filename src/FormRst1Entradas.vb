@@ -299,7 +299,7 @@ Partial Public Class FormRst1Entradas
     Private Sub ButtonRstImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRstImprimir.Click
         ' Nonconformities can only be opened once an article line has been chosen.
         If Not LabelRstCodigoArtigo.Text = "" Then
-            FormRst2Inconformidades.LabelRstConfirmadesCodArtigo.Text = LabelRstCodigoArtigo.Text
+            FormRst2Inconformidades.LabelRstConformidadesCodArtigo.Text = LabelRstCodigoArtigo.Text
             FormRst2Inconformidades.LabelRstConformidadesDescrição.Text = LabelRstDescrição.Text
 
             FormRst2Inconformidades.ShowDialog()

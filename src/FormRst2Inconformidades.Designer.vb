@@ -24,7 +24,7 @@ Partial Class FormRst2Inconformidades
         Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.FlowLayoutPanel2 = New System.Windows.Forms.FlowLayoutPanel()
-        Me.LabelRstConfirmadesCodArtigo = New System.Windows.Forms.Label()
+        Me.LabelRstConformidadesCodArtigo = New System.Windows.Forms.Label()
         Me.LabelRstConformidadesDescrição = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
@@ -66,14 +66,14 @@ Partial Class FormRst2Inconformidades
         Me.FlowLayoutPanel2.Size = New System.Drawing.Size(358, 354)
         Me.FlowLayoutPanel2.TabIndex = 0
         '
-        'LabelRstConfirmadesCodArtigo
+        'LabelRstConformidadesCodArtigo
         '
-        Me.LabelRstConfirmadesCodArtigo.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelRstConfirmadesCodArtigo.Location = New System.Drawing.Point(15, 13)
-        Me.LabelRstConfirmadesCodArtigo.Name = "LabelRstConfirmadesCodArtigo"
-        Me.LabelRstConfirmadesCodArtigo.Size = New System.Drawing.Size(179, 27)
-        Me.LabelRstConfirmadesCodArtigo.TabIndex = 1
-        Me.LabelRstConfirmadesCodArtigo.Text = "AZNMPET001"
+        Me.LabelRstConformidadesCodArtigo.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelRstConformidadesCodArtigo.Location = New System.Drawing.Point(15, 13)
+        Me.LabelRstConformidadesCodArtigo.Name = "LabelRstConformidadesCodArtigo"
+        Me.LabelRstConformidadesCodArtigo.Size = New System.Drawing.Size(179, 27)
+        Me.LabelRstConformidadesCodArtigo.TabIndex = 1
+        Me.LabelRstConformidadesCodArtigo.Text = "AZNMPET001"
         '
         'LabelRstConformidadesDescrição
         '
@@ -102,7 +102,7 @@ Partial Class FormRst2Inconformidades
         Me.ClientSize = New System.Drawing.Size(692, 466)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.LabelRstConformidadesDescrição)
-        Me.Controls.Add(Me.LabelRstConfirmadesCodArtigo)
+        Me.Controls.Add(Me.LabelRstConformidadesCodArtigo)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -118,7 +118,7 @@ Partial Class FormRst2Inconformidades
     Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents LabelRstConfirmadesCodArtigo As System.Windows.Forms.Label
+    Friend WithEvents LabelRstConformidadesCodArtigo As System.Windows.Forms.Label
     Friend WithEvents LabelRstConformidadesDescrição As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

@@ -122,7 +122,7 @@ Public Class EntradasTestes
             Botoes(f.FlowLayoutPanelRstLinhasEncomenda)(0).PerformClick()
             Dim artigo As String = Nothing
             ecra.AoAbrir(Of FormRst2Inconformidades)(Sub(d)
-                                                         artigo = d.LabelRstConfirmadesCodArtigo.Text
+                                                         artigo = d.LabelRstConformidadesCodArtigo.Text
                                                          d.Button1.PerformClick()
                                                      End Sub)
             Ecra.Clica(f.ButtonRstImprimir)

@@ -20,7 +20,7 @@ Public Class LoginTestes
 
             Ecra.Clica(primeiro.LabelRstLicençaNome)
             Assert.True(primeiro.Panel2.Visible)
-            primeiro.ComboBoxRstsERVIDOR.Text = "servidor1"
+            primeiro.ComboBoxRstServidor.Text = "servidor1"
             primeiro.ComboBoxRstBd.Text = "EMPRESA1"
             primeiro.ComboBoxRstSqlUser.Text = "lorravia"
             primeiro.TextBoxRstSqlPass.Text = "segredo"
@@ -34,7 +34,7 @@ Public Class LoginTestes
             Dim segundo As New FormRst0Login
             segundo.Show()
             Assert.DoesNotContain(ecra.Mensagens, Function(m) m.Contains("Necessita"))
-            Assert.Equal("servidor1", segundo.ComboBoxRstsERVIDOR.Text)
+            Assert.Equal("servidor1", segundo.ComboBoxRstServidor.Text)
             Assert.Equal("servidor1", segundo.LabelRstServer.Text)
             Assert.Equal("EMPRESA1", segundo.LabelRstBD.Text)
             Assert.Equal("lorravia", segundo.ComboBoxRstSqlUser.Text)
@@ -45,7 +45,7 @@ Public Class LoginTestes
             Assert.Contains("Initial Catalog=FabrikamSistema", Class_RstGlobais.conecçaolog)
 
             ' A second configuration updates what is stored.
-            segundo.ComboBoxRstsERVIDOR.Text = "servidor2"
+            segundo.ComboBoxRstServidor.Text = "servidor2"
             Ecra.Clica(segundo.Label8)
             Dim terceiro As New FormRst0Login
             terceiro.Show()

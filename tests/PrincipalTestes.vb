@@ -31,7 +31,7 @@ Public Class PrincipalTestes
 
             ' The stored server is in the list; choosing it lists the databases named in its log.
             Assert.Equal(0, login.ComboBoxRstBd.Items.Count)
-            login.ComboBoxRstsERVIDOR.SelectedIndex = login.ComboBoxRstsERVIDOR.Items.IndexOf("localhost")
+            login.ComboBoxRstServidor.SelectedIndex = login.ComboBoxRstServidor.Items.IndexOf("localhost")
             Assert.Contains("LORRAVIA", login.ComboBoxRstBd.Items.Cast(Of String))
         End Using
     End Sub
