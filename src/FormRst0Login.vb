@@ -115,7 +115,7 @@ Public Class FormRst0Login
 
     End Sub
 
-    Private Sub LoginForm1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub FormRst0Login_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
 
         Teclado = True
         Dim nomePC As String

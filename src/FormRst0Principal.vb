@@ -152,7 +152,7 @@ Public Class FormRst0Principal
         NavegMenu.Navega2()
     End Sub
 
-    Private Sub Menu21ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rec_Entradas.Click, ToolStripEntradas.Click
+    Private Sub EntradasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rec_Entradas.Click, ToolStripEntradas.Click
         ' These screens are default instances. Setting MdiParent before Show keeps them inside
         ' this window, and BringToFront raises an instance that is already open instead of leaving
         ' it behind others.
@@ -357,7 +357,7 @@ Public Class FormRst0Principal
         FormRstCalculadora.BringToFront()
     End Sub
 
-    Private Sub Menu111ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestesDev_TreeView.Click
+    Private Sub TreeViewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestesDev_TreeView.Click
         Dim Form As New FormRstxTree
         Form.Show()
     End Sub
@@ -389,7 +389,7 @@ Public Class FormRst0Principal
         FormRst1Planeamento.BringToFront()
     End Sub
 
-    Private Sub ExpediçãoToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_X64.Click
+    Private Sub X64ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_X64.Click
         FormRst1X64Comunications.MdiParent = Me
         FormRst1X64Comunications.Show()
         FormRst1X64Comunications.BringToFront()

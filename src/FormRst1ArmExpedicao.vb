@@ -89,10 +89,10 @@ Partial Public Class FormRst1ArmExpedicao
         docf.UserFields.Fields.Item("U_XX_MTR").Value = TextBoxMatricula.Text
         Dim IntUnidExp As String = String.Empty
 
-        Dim Integer_Contador_Contador_Repeticao As Integer 'este contador é usado para figurar quantas vezes uma encomenda é itirada do sistema devido ao varios lotes de cada encomenda 
+        Dim ContadorRepeticao As Integer 'este contador é usado para figurar quantas vezes uma encomenda é itirada do sistema devido ao varios lotes de cada encomenda 
         'como é apenas adicionada uma linha por encomenda só pode ser inserida uma linha por codigo de encomenda
 
-        Integer_Contador_Contador_Repeticao = 0
+        ContadorRepeticao = 0
 
         Dim conn1Lst As New SqlConnection(Class_RstGlobais.conecçao)
         conn1Lst.Open()
@@ -118,7 +118,7 @@ Partial Public Class FormRst1ArmExpedicao
 
                     ' A new DI document already has one empty line, so Add is called only from
                     ' the second shipped line on.
-                    If Integer_Contador_Contador_Repeticao <> 0 Then
+                    If ContadorRepeticao <> 0 Then
                         docf.Lines.Add()
                     End If
                     ' Base entry, type and line link the delivery line to the order or invoice
@@ -270,7 +270,7 @@ Partial Public Class FormRst1ArmExpedicao
                             docf.Lines.Quantity = docf.Lines.Quantity + QuantidadeExpedida
                             docf.Lines.SalesPersonCode = documento.SalesPersonCode
 
-                            ContadorLotes = Integer_Contador_Contador_Repeticao + 1
+                            ContadorLotes = ContadorRepeticao + 1
                         Loop
                     Loop While myReader.NextResult
 
@@ -278,7 +278,7 @@ Partial Public Class FormRst1ArmExpedicao
                     conn2LotesPendentes.Close()
                     ' The counter rises only for rows whose base line is open, as only those add
                     ' a line.
-                    Integer_Contador_Contador_Repeticao += 1
+                    ContadorRepeticao += 1
                 End If
             Loop
         Loop While _MyReader1Lst.NextResult

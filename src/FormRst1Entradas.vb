@@ -182,7 +182,7 @@ Partial Public Class FormRst1Entradas
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxRstNossaEncomenda.KeyDown
+    Private Sub TextBoxRstNossaEncomenda_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxRstNossaEncomenda.KeyDown
         ' Only the Enter key loads the order; other keys are ignored.
         If e.KeyCode = Keys.Enter Then
             CarregaEncomenda()
@@ -306,7 +306,7 @@ Partial Public Class FormRst1Entradas
         End If
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRstGrava.Click
+    Private Sub ButtonRstGrava_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRstGrava.Click
         ''Gravar apenas linha com valores
         ''Validação de campos necessários
         If TextBoxRstNossaEncomenda.Text = "" Then

@@ -60,8 +60,8 @@ Partial Public Class FormRst1Producao
 
             Dim t As Integer
             Dim rs As Integer
-            Dim Sql As Integer
-            Dim Sql2 As Integer
+            Dim SerieSaida As Integer
+            Dim SerieEntrada As Integer
             Dim iRef1 As Integer
             Dim iRef2 As Integer
             Dim iLine As Integer
@@ -191,9 +191,9 @@ Partial Public Class FormRst1Producao
             oStockDoc.DocDate = Date.Today
 
             Dim oMovSAP As New Obj_RstSAP
-            ' The goods issue series found for this section is returned in Sql.
-            oMovSAP.ProcuraSerie(Class_RstGlobais.secçao, "PROD", SAPbobsCOM.BoObjectTypes.oInventoryGenExit, Sql)
-            oStockDoc.Series = Sql
+            ' The goods issue series found for this section is returned in SerieSaida.
+            oMovSAP.ProcuraSerie(Class_RstGlobais.secçao, "PROD", SAPbobsCOM.BoObjectTypes.oInventoryGenExit, SerieSaida)
+            oStockDoc.Series = SerieSaida
             ' The pallet code goes into the document comments so that, once the document is added,
             ' its Comments read back from OIGE can confirm that the new key belongs to this
             ' pallet.
@@ -442,8 +442,8 @@ Partial Public Class FormRst1Producao
 
             Dim oprodAcab As New Obj_RstSAP
             ' The goods receipt takes its own series for the same section.
-            oprodAcab.ProcuraSerie(Class_RstGlobais.secçao, "PROD", SAPbobsCOM.BoObjectTypes.oInventoryGenEntry, Sql2)
-            docEntrada.Series = Sql2
+            oprodAcab.ProcuraSerie(Class_RstGlobais.secçao, "PROD", SAPbobsCOM.BoObjectTypes.oInventoryGenEntry, SerieEntrada)
+            docEntrada.Series = SerieEntrada
 
             ' The entered quantity is used both as the line quantity and as the quantity of its
             ' single batch, so the two always match.
@@ -544,8 +544,8 @@ Partial Public Class FormRst1Producao
 
             Dim OficialQty As Double
 
-            Dim Cursor As SqlConnection
-            Cursor = New SqlConnection(Class_RstGlobais.conecçao)
+            Dim Actualiza_Stock As SqlConnection
+            Actualiza_Stock = New SqlConnection(Class_RstGlobais.conecçao)
 
             For i = 0 To DataGridView1.Rows.Count - 2
             OficialQty = DataGridView1.Rows(i).Cells("QtdUtilizada").Value
@@ -554,13 +554,13 @@ Partial Public Class FormRst1Producao
             ' named in the grid row.
             Dim command As New SqlCommand("update dbo.USR_Galranex_M2003_SSCC_Cab" & _
                 " set fltM2003QtdActual = fltM2003QtdActual - " & Eticadata.Platinum.modGeralII.DoubleToQuery(OficialQty) & _
-                " where strM2003IA_00_SSCC = @sscc", Cursor)
+                " where strM2003IA_00_SSCC = @sscc", Actualiza_Stock)
             command.Parameters.AddWithValue("@sscc", DataGridView1.Rows(i).Cells("SSCC").Value & "")
 
-            Cursor.Open()
-            command.Connection = Cursor
+            Actualiza_Stock.Open()
+            command.Connection = Actualiza_Stock
             command.ExecuteNonQuery()
-            Cursor.Close()
+            Actualiza_Stock.Close()
             Next i
 
             ' Actualização do campo na tabela do SQL para identificação do documento no sap

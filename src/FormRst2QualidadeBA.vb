@@ -238,7 +238,7 @@ Public Class FormRst2QualidadeBA
 
         End Try
         Dim StrAnalise As String = String.Empty
-        Dim StrBA As Boolean = False
+        Dim BitBA As Boolean = False
         Try
 
             Dim cnSql As New SqlConnection(Class_RstGlobais.conecçao)
@@ -249,7 +249,7 @@ Public Class FormRst2QualidadeBA
             Dim sqlRDR As SqlDataReader = sqlCmmCmd.ExecuteReader()
             Do
                 Do While sqlRDR.Read() = True
-                    StrBA = False
+                    BitBA = False
                     Try
                         ' The date is turned into text by the current culture and cut to 16
                         ' characters, which keeps date, hours and minutes and drops the seconds.
@@ -260,9 +260,9 @@ Public Class FormRst2QualidadeBA
 
                     End Try
                     Try
-                        StrBA = sqlRDR.Item("BitBoletimAnalise")
+                        BitBA = sqlRDR.Item("BitBoletimAnalise")
                     Catch ex As Exception
-                        StrBA = False
+                        BitBA = False
                     End Try
                     DataGridViewListaAnalises.Rows.Add(New Object() {StrAnalise})
                     ' The grid still allows user-added rows, so its last row is the empty new-row
@@ -270,7 +270,7 @@ Public Class FormRst2QualidadeBA
                     ' is turned off, this index points one row too early and fails on the first
                     ' row.
                     DataGridViewListaAnalises.Rows(DataGridViewListaAnalises.Rows.Count - 2).ReadOnly = True
-                    If StrBA = True Then
+                    If BitBA = True Then
                         DataGridViewListaAnalises.Rows(DataGridViewListaAnalises.Rows.Count - 2).DefaultCellStyle.BackColor = Color.LightGreen
                     End If
 
@@ -294,13 +294,13 @@ Public Class FormRst2QualidadeBA
         Catch ex As Exception
 
         End Try
-        Dim StrIntId As Integer
+        Dim IntId As Integer
         Dim StrCodParam As String = String.Empty
         Dim StrDescricao As String = String.Empty
         Dim StrOBS As String = String.Empty
 
         Dim FltValor As Double
-        Dim StrBA As Boolean = False
+        Dim BitBA As Boolean = False
         Try
 
             Dim cnSql As New SqlConnection(Class_RstGlobais.conecçao)
@@ -310,7 +310,7 @@ Public Class FormRst2QualidadeBA
             Dim sqlRDR As SqlDataReader = sqlCmmCmd.ExecuteReader()
             Do
                 Do While sqlRDR.Read() = True
-                    StrBA = False
+                    BitBA = False
                     FltValor = 0
                     StrDescricao = String.Empty
                     StrOBS = String.Empty
@@ -318,7 +318,7 @@ Public Class FormRst2QualidadeBA
                     ' These variables are declared outside the loop. Value, description and
                     ' observations are reset per row, so a NULL one shows empty (0 for the value).
                     Try
-                        StrIntId = sqlRDR.Item("IntId")
+                        IntId = sqlRDR.Item("IntId")
                     Catch ex As Exception
 
                     End Try
@@ -348,7 +348,7 @@ Public Class FormRst2QualidadeBA
 
                     ' The order of these values must match the column order set in
                     ' LimpaGrelhaParametrosPorAnalise: Id, Parametro, Valor, Descrição, Obs.
-                    DataGridViewListaParametrosAnalise.Rows.Add(New Object() {StrIntId, StrCodParam, FltValor, StrDescricao, StrOBS})
+                    DataGridViewListaParametrosAnalise.Rows.Add(New Object() {IntId, StrCodParam, FltValor, StrDescricao, StrOBS})
 
                     ' Same Count - 2 rule as the analyses grid: the last row is the new-row
                     ' placeholder, so the row just added is second to last.

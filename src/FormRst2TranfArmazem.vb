@@ -137,8 +137,8 @@ Public Class FormRst2TranfArmazem
 
     End Sub
     Private Sub carregaArmazens()
-        Dim batoncode As String = String.Empty
-        Dim btondescricao As String = String.Empty
+        Dim codigoArmazem As String = String.Empty
+        Dim descricaoArmazem As String = String.Empty
         FlowLayoutPanelArmazens.Controls.Clear()
         Dim rset As SAPbobsCOM.Recordset
         rset = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
@@ -149,17 +149,17 @@ Public Class FormRst2TranfArmazem
 
             Do Until rset.EoF
                 Dim criabotaoArmazens As New Button
-                btondescricao = rset.Fields.Item("whsname").Value
-                batoncode = rset.Fields.Item("whscode").Value
+                descricaoArmazem = rset.Fields.Item("whsname").Value
+                codigoArmazem = rset.Fields.Item("whscode").Value
                 ' The pallet's current warehouse gets no button, so a move to the same warehouse
                 ' cannot be queued.
-                If (batoncode = LabelRstArmazemOrigem.Text) Then
+                If (codigoArmazem = LabelRstArmazemOrigem.Text) Then
                 Else
 
-                    criabotaoArmazens.Text = batoncode + " - " + btondescricao
+                    criabotaoArmazens.Text = codigoArmazem + " - " + descricaoArmazem
                     ' Tag holds the bare warehouse code. Text also carries the name, so the code
                     ' is read from Tag.
-                    criabotaoArmazens.Tag = batoncode
+                    criabotaoArmazens.Tag = codigoArmazem
                     criabotaoArmazens.Width = 140
                     criabotaoArmazens.Height = 50
                     criabotaoArmazens.FlatAppearance.BorderSize = 0

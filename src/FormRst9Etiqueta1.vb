@@ -7,7 +7,7 @@ Public Class FormRst9Etiqueta1
 
     End Sub
 
-    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelRstDataValidade.Click
+    Private Sub LabelRstDataValidade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelRstDataValidade.Click
 
     End Sub
 

@@ -436,7 +436,7 @@ Public Class FormRstTabEspecificacoesFQ
     ''' The list is reloaded on every drop-down, so it always follows the product chosen at that
     ''' moment.
     ''' </summary>
-    Private Sub ComboBoxGrupoArtigos_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxParametro.DropDown
+    Private Sub ComboBoxParametro_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxParametro.DropDown
         CarregaComboboxParametro()
 
     End Sub
