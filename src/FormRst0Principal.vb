@@ -303,8 +303,7 @@ Public Class FormRst0Principal
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
-        Dim oCompanySair As SAPbobsCOM.Company = oCompany
-        oCompanySair.Disconnect()
+        oCompany.Disconnect()
         Application.Exit()
     End Sub
 
@@ -415,9 +414,6 @@ Public Class FormRst0Principal
     ''' </summary>
     Private Sub SelecionarImpressoraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_SelectImpressora.Click
 
-        Dim B As Boolean = False
-        Dim IMName As String = String.Empty
-
         Dim myScope As ManagementObjectSearcher = New ManagementObjectSearcher("Select * from Win32_Printer")
         Dim myCollection As ManagementObjectCollection = myScope.Get
 
@@ -445,7 +441,6 @@ Public Class FormRst0Principal
     Private Sub respondebotoesImpressora(ByVal sender As Object, ByVal e As EventArgs)
         Dim btn As Button = DirectCast(sender, Button)
 
-        Dim B As Boolean = False
         Dim IMName As String = String.Empty
 
         Dim Registo As New Obj_RstRegistry

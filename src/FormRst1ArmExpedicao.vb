@@ -63,9 +63,7 @@ Partial Public Class FormRst1ArmExpedicao
             ' Only an open base document can be delivered. A closed one is taken to be already
             ' integrated.
             If documento.DocumentStatus = SAPbobsCOM.BoStatus.bost_Open Then
-                Dim encJaIntegrado As Boolean = False
             Else
-                Dim encJaIntegrado As Boolean = True
                 MsgBox("Encomenda já integrada no sistema SAP")
                 Exit Sub
             End If
@@ -87,7 +85,6 @@ Partial Public Class FormRst1ArmExpedicao
         docf.CardCode = documento.CardCode
         docf.ShipToCode = documento.ShipToCode
         docf.UserFields.Fields.Item("U_XX_MTR").Value = TextBoxMatricula.Text
-        Dim IntUnidExp As String = String.Empty
 
         Dim ContadorRepeticao As Integer 'este contador é usado para figurar quantas vezes uma encomenda é itirada do sistema devido ao varios lotes de cada encomenda 
         'como é apenas adicionada uma linha por encomenda só pode ser inserida uma linha por codigo de encomenda
@@ -171,7 +168,6 @@ Partial Public Class FormRst1ArmExpedicao
                                 ' issue. It is then received into the sold item below, so the
                                 ' delivery can draw it from there.
                                 documento1 = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oInventoryGenExit)
-                                Dim record As SAPbobsCOM.Recordset = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
 
                                 Dim SerieReclass As New Obj_RstSAP
                                 SerieReclass.ProcuraSerie(Class_RstGlobais.secçao, "BONUS", SAPbobsCOM.BoObjectTypes.oInventoryGenExit, serieBonus)
@@ -343,7 +339,7 @@ Partial Public Class FormRst1ArmExpedicao
             comando.CommandText = "update dbo.USR_Galranex_M2011_MovimentosExpedicao_lin set bitM2011Integrado = 1, strM2011DocSAP =" & CLng(tmpcode) & " where intM2011NumEncomenda = " & CInt(TextBoxRstNumEncomenda.Text) & ""
             comando.Connection = conn1
             comando.ExecuteNonQuery()
-            Dim numerroLog As Integer = Class_RstGlobais.InsereNoLog(True, comando.CommandText, False)
+            Class_RstGlobais.InsereNoLog(True, comando.CommandText, False)
             conn1.Close()
             CheckBoxRstPaletes.Checked = False
 
@@ -380,8 +376,6 @@ Partial Public Class FormRst1ArmExpedicao
         ' The commit comes last, after the SQL update and the screen reset.
         If oCompany.InTransaction Then oCompany.EndTransaction(SAPbobsCOM.BoWfTransOpt.wf_Commit)
 
-        Dim documentoalterado As Boolean
-        documentoalterado = False
         documento = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oOrders)
         If documento.GetByKey(CInt(TextBoxRstNumEncomenda.Tag)) Then
         End If

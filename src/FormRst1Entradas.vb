@@ -402,7 +402,7 @@ Partial Public Class FormRst1Entradas
         oRstMovSSCC = New obj_RstMovSSCC
         oRstMovSSCC.NovoSSCC(LabelRstCodigoArtigo.Text, LabelRstDescrição.Text, LabelRstArtigoId.Text, Format(Now, "MM-dd-yyyy HH:mm:ss"), _
         LabelRstSSCC.Text, LabelRstGTIN.Text, CStr(EscolhaEtiqueta), "", "", UCase(LabelRstLoteInterno.Text), Format(Now, "yyMMdd"), _
-         "", "", Format(DateTimePickerRstDataValidade.Value, "yyMMdd"), CStr(0), Format(DateTimePickerRstDataValidade.Value, "yyMMdd"), "", "", "", "", "", TextBoxRstQtdSSCC.Text, "", "", _
+         "", "", Format(DateTimePickerRstDataValidade.Value, "yyMMdd"), "0", Format(DateTimePickerRstDataValidade.Value, "yyMMdd"), "", "", "", "", "", TextBoxRstQtdSSCC.Text, "", "", _
           "", "", "", "", TextBoxRstQtdSSCC.Text, "", "", "", "", "", "560", CStr(Me.Tag), CDbl(TextBoxRstQtdSSCC.Text), 0, CDbl(TextBoxRstQtdSSCC.Text), _
         0, 0, 1, 1, 0, Format(Now, "MM-dd-yyyy HH:mm:ss"), Class_RstGlobais.GlobalUtilizador, False, "", "", "", "", False, LabelRstGeralCodLocalArm.Text, ComboBox1.Text)
         '-------------------------------------------

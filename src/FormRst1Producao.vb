@@ -12,11 +12,9 @@ Partial Public Class FormRst1Producao
     Private Sub ButtonRstPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRstPrint.Click
 
         Dim i As Integer
-        Dim br As Integer
 
         TimerPause.Start()
 
-        br = 0
         ' The last grid row is left out, as it is the blank new-row line of the grid.
         For i = 0 To DataGridView1.Rows.Count - 2
             ' A zero NumOrdLote on any component row means that row has no stock. The routine

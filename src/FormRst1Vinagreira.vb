@@ -76,8 +76,6 @@ Public Class FormRst1Vinagreira
     End Sub
     Private Sub TextBoxArmazem1_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles TextBoxArmazem1.MouseClick
         Try
-            Dim whsObj As SAPbobsCOM.Warehouses
-            whsObj = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oWarehouses)
             ' The picker form is a single shared instance used by both warehouse pickers. Clearing
             ' it drops buttons, and their handlers, from the previous use.
             FormRst2ArtigosEAN.FlowLayoutPanelRstArtigosEAN.Controls.Clear()
@@ -87,8 +85,6 @@ Public Class FormRst1Vinagreira
             Dim recordSet As SAPbobsCOM.Recordset
             recordSet = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
 
-
-            recordSet = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
             ' Lists only warehouses that have an OITW record for this article.
             recordSet.DoQuery("select ItemCode, OITW.WhsCode, OWHS.WHSNAME from OITW INNER JOIN OWHS ON OITW.WHSCODE = OWHS.WHSCODE WHERE ITEMCODE = '" & Replace(Me.TextBoxCodArtigo.Text, "'", "''") & "'")
 
@@ -172,7 +168,6 @@ Public Class FormRst1Vinagreira
         Dim vTipoObjecto As String = "202"
         Dim valorSerie As String = Class_RstGlobais.secçao
 
-        Dim PodeFecharPedido As String
 
         Dim rsSerie As SAPbobsCOM.Recordset
         Dim NomeDaSerie As String = String.Empty
@@ -207,15 +202,11 @@ Public Class FormRst1Vinagreira
     Private Sub TextBoxArmazemComponente_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles TextBoxArmazemComponente.MouseClick
 
         Try
-            Dim whsObj As SAPbobsCOM.Warehouses
-            whsObj = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oWarehouses)
             FormRst2ArtigosEAN.FlowLayoutPanelRstArtigosEAN.Controls.Clear()
             Dim vCodigoDoArmazem As String = String.Empty
             Dim vNomeDoArmazem As String = String.Empty
 
             Dim recordSet As SAPbobsCOM.Recordset
-            recordSet = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
-
             recordSet = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
             ' Same picker, filtered by the component code, and it writes into the component
             ' warehouse box.
@@ -267,7 +258,6 @@ Public Class FormRst1Vinagreira
     Private Sub ConsultaDescricao(ByVal codigo As String, ByRef Descricao As String)
 
         Dim Rst As SAPbobsCOM.Recordset = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
-        Rst = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
         Rst.DoQuery("select ItemCode, ItemName from OITM  WHERE ITEMCODE = '" & Replace(codigo, "'", "''") & "'")
         Descricao = Rst.Fields.Item("ItemName").Value
 
@@ -275,7 +265,6 @@ Public Class FormRst1Vinagreira
     Private Sub ConsultaArmazemPredefenido(ByVal codigo As String, ByRef Armazem As String)
 
         Dim Rst As SAPbobsCOM.Recordset = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
-        Rst = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
         Rst.DoQuery("select ItemCode, Dfltwh from OITM  WHERE ITEMCODE = '" & Replace(codigo, "'", "''") & "'")
         Armazem = Rst.Fields.Item("Dfltwh").Value
 
@@ -361,10 +350,7 @@ Public Class FormRst1Vinagreira
             ordemFabric.PlannedQuantity = Me.TextBoxQtdArtigo.Text
 
             contador = 0
-            Dim serieCorte As String = String.Empty
-            Dim CorteDeCalibra As Integer
             Dim qtd As Double
-            Dim cod As String
             ' Stops at Count - 2 so the new-row placeholder is never sent as a line.
             For line = 0 To Me.DataGridViewComponentes.Rows.Count - 2
                 ' The Lines collection already holds one empty line. New lines are added only from
@@ -829,7 +815,6 @@ Public Class FormRst1Vinagreira
         Dim Ligacao As Data.SqlClient.SqlConnection
         Dim commando As Data.SqlClient.SqlCommand
         Dim leitor As Data.SqlClient.SqlDataReader
-        Dim item As String
         Dim vLocalização As String
         Try
 

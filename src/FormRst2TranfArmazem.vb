@@ -24,12 +24,10 @@ Public Class FormRst2TranfArmazem
             consulta.Parameters.AddWithValue("@SSCC", SSCC)
             Dim leitor As SqlDataReader
             leitor = consulta.ExecuteReader
-            Dim THASSCC As Boolean = False
 
             ' Each field below is read in its own Try. A missing or null column leaves only that
             ' label empty. When no row matches, every read fails and the labels stay empty.
             leitor.Read()
-            THASSCC = True
 
             Try
                 LabelRstLote.Text = leitor("strM2003IA_10_Lote")

@@ -30,7 +30,7 @@ Public Class FormRstAberturaSSCC
 
         ' The log receives strCMD, which has the code written in, not the parameterized command
         ' text.
-        Dim iVal As Integer = InsereNoLog(True, strCMD, False)
+        InsereNoLog(True, strCMD, False)
 
         sqlConn.Close()
         TextBoxRstListaSSCCAbertos.Text = TextBoxRstListaSSCCAbertos.Text + Chr(13) + Chr(10) + TextBoxRstSSCCAbrir.Text

@@ -115,7 +115,6 @@ Public Class Obj_RstSAP
         '//SAIDAS//
         Dim strArtigoConsumo As String = String.Empty
         Dim strCodArmazem As String = String.Empty
-        Dim strLote As String = String.Empty
 
         'SERIE SAIDA
         oDraft = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oInventoryGenEntry)

@@ -399,7 +399,4 @@ Namespace SAPbobsCOM
         End Function
     End Class
 
-    Public Class Warehouses
-    End Class
-
 End Namespace

@@ -14,7 +14,6 @@ Namespace SAPbobsCOM
         oPurchaseOrders = 22
         oInventoryGenEntry = 59
         oInventoryGenExit = 60
-        oWarehouses = 64
         oStockTransfer = 67
         oProductionOrders = 202
         BoRecordset = 300
@@ -114,8 +113,6 @@ Namespace SAPbobsCOM
                     Return New Recordset With {.Empresa = Me}
                 Case BoObjectTypes.oItems
                     Return New Items With {.Empresa = Me}
-                Case BoObjectTypes.oWarehouses
-                    Return New Warehouses
                 Case BoObjectTypes.oProductionOrders
                     Return New ProductionOrders With {.Empresa = Me}
                 Case BoObjectTypes.oStockTransfer
