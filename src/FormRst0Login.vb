@@ -317,7 +317,7 @@ Public Class FormRst0Login
 
     End Sub
 
-    Private Sub ComboBoxRstsERVIDOR_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBoxRstServidor.MouseClick
+    Private Sub ComboBoxRstServidor_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBoxRstServidor.MouseClick
 
         If Teclado = True Then
 
@@ -331,7 +331,7 @@ Public Class FormRst0Login
 
     End Sub
 
-    Private Sub ComboBoxRstsERVIDOR_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxRstServidor.SelectedValueChanged
+    Private Sub ComboBoxRstServidor_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxRstServidor.SelectedValueChanged
         Server = ComboBoxRstServidor.Text
         LabelRstBD.Text = BDados
         LabelRstServer.Text = Server

@@ -19,7 +19,7 @@ Public Class FormRst0Principal
     ''' </summary>
     Public Function PercorreMenus(ByVal menuname As String, ByVal activo As Boolean) As Boolean
         Dim TagMenu As String
-        Dim MNU As ToolStripMenuItem = CType(MenuStrip1.Items(0), ToolStripMenuItem)
+        Dim MNU As ToolStripMenuItem
         TagMenu = ""
         Try
             ' The top-level menus, followed by the drop-down items of each menu in the list.
